@@ -31,10 +31,10 @@ Partial Public Class Form1
       ' Catch. Using disposes the reader whether or not reading finishes.
       Using sr As StreamReader = New StreamReader(SettingsPath)
         Dim x As String
-        ' The test sits at the bottom, so the value from the final ReadLine goes through the whole
-        ' chain once before the loop ends.
+        ' The loop ends as soon as ReadLine reaches the end of the file.
         Do
           x = sr.ReadLine
+          If x Is Nothing Then Exit Do
           ' A line must equal the option name exactly. Extra spaces or trailing text keep it from
           ' matching.
           If x = "Amazon" Then
@@ -51,8 +51,7 @@ Partial Public Class Form1
             CityID.Checked = True
           ElseIf x = "ChineseDictionary" Then
             ChineseDictionary.Checked = True
-          ElseIf x = "DODCerts" Then
-            ' The file token is "DODCerts", while the control is DoDCerts.
+          ElseIf x = "DoDCerts" Then
             DoDCerts.Checked = True
           ElseIf x = "Backgrounds" Then
             Backgrounds.Checked = True
@@ -107,7 +106,7 @@ Partial Public Class Form1
             Stock.Checked = True
           ElseIf x = "Slacker" Then
             Slacker.Checked = True
-          ElseIf x = "SureTypeT12" Then
+          ElseIf x = "SureType12" Then
             SuretypeT12.Checked = True
           ElseIf x = "SMime" Then
             SMime.Checked = True
@@ -154,7 +153,7 @@ Partial Public Class Form1
             MobileConf.Checked = True
           ElseIf x = "News" Then
             News.Checked = True
-          ElseIf x = "Podcasts" Then
+          ElseIf x = "PodCasts" Then
             Podcasts.Checked = True
           ElseIf x = "Plans" Then
             Plans.Checked = True
@@ -217,7 +216,7 @@ Partial Public Class Form1
             Russian.Checked = True
           ElseIf x = "Spanish" Then
             Spanish.Checked = True
-          ElseIf x = "" Then
+          ElseIf x = "Swedish" Then
             Swedish.Checked = True
           ElseIf x = "Thai" Then
             Thai.Checked = True

@@ -6,17 +6,6 @@ Partial Public Class Form1
 
     Private Delegate Sub delUpdate()
 
-    Private Shared Function QuoteArgument(ByVal value As String) As String
-        ' Pattern is zero or more backslashes then a quote. The backslashes are doubled and the
-        ' quote escaped, following the Windows command-line parsing rules. Example: a\"b becomes
-        ' a\\\"b. Nothing becomes an empty string, so the result is "".
-        Dim escaped As String = System.Text.RegularExpressions.Regex.Replace(If(value, ""), "(\\*)""", "$1$1\""")
-        ' Trailing backslashes are doubled so the closing quote added next is not read as escaped.
-        ' Example: C:\dir\ becomes "C:\dir\\".
-        escaped = System.Text.RegularExpressions.Regex.Replace(escaped, "(\\+)$", "$1$1")
-        Return """" & escaped & """"
-    End Function
-
     Private Sub ListPBApps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListPBApps.Click
         HideInfoBox.Visible = True
         ' The box now holds an app list, so only the app-read save is offered.

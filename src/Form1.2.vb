@@ -19,7 +19,6 @@ Partial Public Class Form1
     ''' path "C:\".
     ''' </summary>
     Dim SystemDrive As String = Environ("SystemDrive") & "\"
-    Private Delegate Sub delUpdate(ByVal t As String)
     Dim Installed As New delUpdate(AddressOf UpdateText)
     Dim APKInstalled As New delUpdate(AddressOf APKUpdateText)
     Dim Uninstalled As New delUpdate(AddressOf UnUpdateText)

@@ -903,4 +903,1003 @@ Partial Class Form1
         Me.UserPIN.AccessibleRole = System.Windows.Forms.AccessibleRole.None
     End Sub
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart8()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.UserPIN.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.UserPIN.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.UserPIN.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.UserPIN.Location = New System.Drawing.Point(76, 18)
+        Me.UserPIN.Name = "UserPIN"
+        Me.UserPIN.ReadOnly = True
+        Me.UserPIN.Size = New System.Drawing.Size(86, 13)
+        Me.UserPIN.TabIndex = 245
+        Me.UserPIN.Text = "Not Connected"
+        '
+        'CODFilesBox
+        '
+        Me.CODFilesBox.Controls.Add(Me.SaveAllCods)
+        Me.CODFilesBox.Controls.Add(Me.SaveCOD)
+        Me.CODFilesBox.Controls.Add(Me.RemoveCOD)
+        Me.CODFilesBox.Controls.Add(Me.InstallCOD)
+        Me.CODFilesBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.CODFilesBox.Location = New System.Drawing.Point(70, 104)
+        Me.CODFilesBox.Name = "CODFilesBox"
+        Me.CODFilesBox.Size = New System.Drawing.Size(207, 85)
+        Me.CODFilesBox.TabIndex = 301
+        Me.CODFilesBox.TabStop = False
+        Me.CODFilesBox.Text = ".COD Files:"
+        '
+        'InstallCOD
+        '
+        Me.InstallCOD.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.InstallCOD.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.InstallCOD.Location = New System.Drawing.Point(3, 18)
+        Me.InstallCOD.Name = "InstallCOD"
+        Me.InstallCOD.Size = New System.Drawing.Size(99, 29)
+        Me.InstallCOD.TabIndex = 302
+        Me.InstallCOD.Text = "Install"
+        Me.ToolTip1.SetToolTip(Me.InstallCOD, "Install .COD files on the connected device")
+        Me.InstallCOD.UseVisualStyleBackColor = True
+        '
+        'RemoveCOD
+        '
+        Me.RemoveCOD.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.RemoveCOD.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.RemoveCOD.Location = New System.Drawing.Point(103, 18)
+        Me.RemoveCOD.Name = "RemoveCOD"
+        Me.RemoveCOD.Size = New System.Drawing.Size(99, 29)
+        Me.RemoveCOD.TabIndex = 303
+        Me.RemoveCOD.Text = "Remove"
+        Me.ToolTip1.SetToolTip(Me.RemoveCOD, "Remove the selected .COD files from the connected device")
+        Me.RemoveCOD.UseVisualStyleBackColor = True
+        '
+        'SaveCOD
+        '
+        Me.SaveCOD.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SaveCOD.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.SaveCOD.Location = New System.Drawing.Point(3, 50)
+        Me.SaveCOD.Name = "SaveCOD"
+        Me.SaveCOD.Size = New System.Drawing.Size(99, 29)
+        Me.SaveCOD.TabIndex = 304
+        Me.SaveCOD.Text = "Save"
+        Me.ToolTip1.SetToolTip(Me.SaveCOD, "Save the selected .COD files from the connected device")
+        Me.SaveCOD.UseVisualStyleBackColor = True
+        '
+        'SaveAllCods
+        '
+        Me.SaveAllCods.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SaveAllCods.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.SaveAllCods.Location = New System.Drawing.Point(103, 50)
+        Me.SaveAllCods.Name = "SaveAllCods"
+        Me.SaveAllCods.Size = New System.Drawing.Size(99, 29)
+        Me.SaveAllCods.TabIndex = 305
+        Me.SaveAllCods.Text = "Save All"
+        Me.ToolTip1.SetToolTip(Me.SaveAllCods, "Save all .COD files from the connected device")
+        Me.SaveAllCods.UseVisualStyleBackColor = True
+        '
+        'FileSystemBox
+        '
+        Me.FileSystemBox.Controls.Add(Me.SaveRead)
+        Me.FileSystemBox.Controls.Add(Me.ReadFiles)
+        Me.FileSystemBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.FileSystemBox.Location = New System.Drawing.Point(70, 190)
+        Me.FileSystemBox.Name = "FileSystemBox"
+        Me.FileSystemBox.Size = New System.Drawing.Size(207, 52)
+        Me.FileSystemBox.TabIndex = 306
+        Me.FileSystemBox.TabStop = False
+        Me.FileSystemBox.Text = "File System:"
+        '
+        'ReadFiles
+        '
+        Me.ReadFiles.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ReadFiles.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.ReadFiles.Location = New System.Drawing.Point(3, 18)
+        Me.ReadFiles.Name = "ReadFiles"
+        Me.ReadFiles.Size = New System.Drawing.Size(99, 29)
+        Me.ReadFiles.TabIndex = 307
+        Me.ReadFiles.Text = "Read"
+        Me.ToolTip1.SetToolTip(Me.ReadFiles, "Read the .COD files on the connected device")
+        Me.ReadFiles.UseVisualStyleBackColor = True
+        '
+        'SaveRead
+        '
+        Me.SaveRead.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SaveRead.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.SaveRead.Location = New System.Drawing.Point(103, 18)
+        Me.SaveRead.Name = "SaveRead"
+        Me.SaveRead.Size = New System.Drawing.Size(99, 29)
+        Me.SaveRead.TabIndex = 308
+        Me.SaveRead.Text = "Save Read"
+        Me.ToolTip1.SetToolTip(Me.SaveRead, "Save the read of the connected device to a text file")
+        Me.SaveRead.UseVisualStyleBackColor = True
+        '
+        'EventLogBox
+        '
+        Me.EventLogBox.Controls.Add(Me.ClearEventLog)
+        Me.EventLogBox.Controls.Add(Me.SaveEventLog)
+        Me.EventLogBox.Controls.Add(Me.ReadEventLog)
+        Me.EventLogBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.EventLogBox.Location = New System.Drawing.Point(70, 297)
+        Me.EventLogBox.Name = "EventLogBox"
+        Me.EventLogBox.Size = New System.Drawing.Size(207, 75)
+        Me.EventLogBox.TabIndex = 309
+        Me.EventLogBox.TabStop = False
+        Me.EventLogBox.Text = "Event Log:"
+        '
+        'ReadEventLog
+        '
+        Me.ReadEventLog.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ReadEventLog.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.ReadEventLog.Location = New System.Drawing.Point(3, 18)
+        Me.ReadEventLog.Name = "ReadEventLog"
+        Me.ReadEventLog.Size = New System.Drawing.Size(99, 29)
+        Me.ReadEventLog.TabIndex = 310
+        Me.ReadEventLog.Text = "Read"
+        Me.ToolTip1.SetToolTip(Me.ReadEventLog, "Read the event log of the connected device")
+        Me.ReadEventLog.UseVisualStyleBackColor = True
+        '
+        'SaveEventLog
+        '
+        Me.SaveEventLog.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SaveEventLog.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.SaveEventLog.Location = New System.Drawing.Point(103, 18)
+        Me.SaveEventLog.Name = "SaveEventLog"
+        Me.SaveEventLog.Size = New System.Drawing.Size(99, 29)
+        Me.SaveEventLog.TabIndex = 311
+        Me.SaveEventLog.Text = "Save"
+        Me.ToolTip1.SetToolTip(Me.SaveEventLog, "Save the event log of the connected device to a text file")
+        Me.SaveEventLog.UseVisualStyleBackColor = True
+        '
+        'ClearEventLog
+        '
+        Me.ClearEventLog.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ClearEventLog.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.ClearEventLog.Location = New System.Drawing.Point(3, 48)
+        Me.ClearEventLog.Name = "ClearEventLog"
+        Me.ClearEventLog.Size = New System.Drawing.Size(199, 24)
+        Me.ClearEventLog.TabIndex = 312
+        Me.ClearEventLog.Text = "Clear"
+        Me.ToolTip1.SetToolTip(Me.ClearEventLog, "Clear the event log of the connected device")
+        Me.ClearEventLog.UseVisualStyleBackColor = True
+        '
+        'JavaLoaderBox
+        '
+        Me.JavaLoaderBox.AllowDrop = True
+        Me.JavaLoaderBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JavaLoaderBox.FormattingEnabled = True
+        Me.JavaLoaderBox.Location = New System.Drawing.Point(326, 8)
+        Me.JavaLoaderBox.Name = "JavaLoaderBox"
+        Me.JavaLoaderBox.SelectionMode = System.Windows.Forms.SelectionMode.MultiExtended
+        Me.JavaLoaderBox.Size = New System.Drawing.Size(466, 459)
+        Me.JavaLoaderBox.TabIndex = 313
+        '
+        'PlayBookTab
+        '
+        Me.PlayBookTab.BackColor = System.Drawing.SystemColors.Control
+        Me.PlayBookTab.Controls.Add(Me.FilesGroupBox)
+        Me.PlayBookTab.Controls.Add(Me.PBDeviceInfoBox)
+        Me.PlayBookTab.Controls.Add(Me.HideInfoBox)
+        Me.PlayBookTab.Controls.Add(Me.GroupBox7)
+        Me.PlayBookTab.Controls.Add(Me.GroupBox6)
+        Me.PlayBookTab.Controls.Add(Me.BarFolderBox)
+        Me.PlayBookTab.Controls.Add(Me.AddBar)
+        Me.PlayBookTab.Controls.Add(Me.ClearBars)
+        Me.PlayBookTab.Controls.Add(Me.InstallToPB)
+        Me.PlayBookTab.Controls.Add(Me.UninstallFromPB)
+        Me.PlayBookTab.Controls.Add(Me.ListPBApps)
+        Me.PlayBookTab.Controls.Add(Me.PBDeviceInfo)
+        Me.PlayBookTab.Controls.Add(Me.SavePBDeviceInfo)
+        Me.PlayBookTab.Controls.Add(Me.SaveAppRead)
+        Me.PlayBookTab.Controls.Add(Me.LaunchPBDrive)
+        Me.PlayBookTab.Controls.Add(Me.LaunchBarPackager)
+        Me.PlayBookTab.Controls.Add(Me.LaunchOnPB)
+        Me.PlayBookTab.Controls.Add(Me.LaunchBarAfterInstall)
+        Me.PlayBookTab.Controls.Add(Me.HideSystemApps)
+        Me.PlayBookTab.Controls.Add(Me.AutoAddBAR)
+        Me.PlayBookTab.Controls.Add(Me.InstallFileOnDrag)
+        Me.PlayBookTab.Controls.Add(Me.DisplayEventLog)
+        Me.PlayBookTab.Controls.Add(Me.PlayBookWarning)
+        Me.PlayBookTab.Controls.Add(Me.txtResults)
+        Me.PlayBookTab.Controls.Add(Me.PlayBookProgressBar)
+        Me.PlayBookTab.Controls.Add(Me.PlayBookHelp)
+        Me.PlayBookTab.Location = New System.Drawing.Point(4, 22)
+        Me.PlayBookTab.Name = "PlayBookTab"
+        Me.PlayBookTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.PlayBookTab.Size = New System.Drawing.Size(838, 534)
+        Me.PlayBookTab.TabIndex = 7
+        Me.PlayBookTab.Text = "PlayBook"
+        Me.ToolTip1.SetToolTip(Me.PlayBookTab, "Install and manage apps on your PlayBook")
+        '
+        'FilesGroupBox
+        '
+        Me.FilesGroupBox.Controls.Add(Me.DragDropBar)
+        Me.FilesGroupBox.Controls.Add(Me.PBBox)
+        Me.FilesGroupBox.Controls.Add(Me.CheckAllBarsApks)
+        Me.FilesGroupBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.FilesGroupBox.Location = New System.Drawing.Point(8, 6)
+        Me.FilesGroupBox.Name = "FilesGroupBox"
+        Me.FilesGroupBox.Size = New System.Drawing.Size(400, 330)
+        Me.FilesGroupBox.TabIndex = 314
+        Me.FilesGroupBox.TabStop = False
+        Me.FilesGroupBox.Text = "Files:"
+        '
+        'DragDropBar
+        '
+        Me.DragDropBar.AllowDrop = True
+        Me.DragDropBar.BackColor = System.Drawing.SystemColors.Window
+        Me.DragDropBar.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.DragDropBar.Location = New System.Drawing.Point(6, 19)
+        Me.DragDropBar.Name = "DragDropBar"
+        Me.DragDropBar.Size = New System.Drawing.Size(388, 289)
+        Me.DragDropBar.TabIndex = 315
+        Me.DragDropBar.Text = "Drag and drop your .BAR/.APK files here"
+        Me.DragDropBar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'PBBox
+        '
+        Me.PBBox.CheckOnClick = True
+        Me.PBBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PBBox.FormattingEnabled = True
+        Me.PBBox.HorizontalScrollbar = True
+        Me.PBBox.Location = New System.Drawing.Point(6, 19)
+        Me.PBBox.Name = "PBBox"
+        Me.PBBox.Size = New System.Drawing.Size(388, 289)
+        Me.PBBox.TabIndex = 316
+        '
+        'CheckAllBarsApks
+        '
+        Me.CheckAllBarsApks.AutoSize = True
+        Me.CheckAllBarsApks.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckAllBarsApks.Location = New System.Drawing.Point(6, 311)
+        Me.CheckAllBarsApks.Name = "CheckAllBarsApks"
+        Me.CheckAllBarsApks.Size = New System.Drawing.Size(58, 13)
+        Me.CheckAllBarsApks.TabIndex = 317
+        Me.CheckAllBarsApks.TabStop = True
+        Me.CheckAllBarsApks.Text = "Check All"
+        '
+        'PBDeviceInfoBox
+        '
+        Me.PBDeviceInfoBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PBDeviceInfoBox.Location = New System.Drawing.Point(8, 342)
+        Me.PBDeviceInfoBox.Name = "PBDeviceInfoBox"
+        Me.PBDeviceInfoBox.ReadOnly = True
+        Me.PBDeviceInfoBox.Size = New System.Drawing.Size(400, 134)
+        Me.PBDeviceInfoBox.TabIndex = 318
+        Me.PBDeviceInfoBox.Text = ""
+        Me.PBDeviceInfoBox.Visible = False
+        '
+        'HideInfoBox
+        '
+        Me.HideInfoBox.AutoSize = True
+        Me.HideInfoBox.Visible = False
+        Me.HideInfoBox.Location = New System.Drawing.Point(8, 480)
+        Me.HideInfoBox.Name = "HideInfoBox"
+        Me.HideInfoBox.Size = New System.Drawing.Size(58, 13)
+        Me.HideInfoBox.TabIndex = 319
+        Me.HideInfoBox.TabStop = True
+        Me.HideInfoBox.Text = "Hide Info"
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.RememberPlayBookPass)
+        Me.GroupBox7.Controls.Add(Me.SavePlayBookIP)
+        Me.GroupBox7.Controls.Add(Me.PBIPHelp)
+        Me.GroupBox7.Controls.Add(Me.Label7)
+        Me.GroupBox7.Controls.Add(Me.PlayBookPassword)
+        Me.GroupBox7.Controls.Add(Me.Label3)
+        Me.GroupBox7.Controls.Add(Me.PlayBookIP)
+        Me.GroupBox7.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.GroupBox7.Location = New System.Drawing.Point(420, 6)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(410, 75)
+        Me.GroupBox7.TabIndex = 320
+        Me.GroupBox7.TabStop = False
+        Me.GroupBox7.Text = "PlayBook:"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(6, 22)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(22, 13)
+        Me.Label3.TabIndex = 321
+        Me.Label3.Text = "IP:"
+        '
+        'PlayBookIP
+        '
+        Me.PlayBookIP.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PlayBookIP.Location = New System.Drawing.Point(80, 19)
+        Me.PlayBookIP.Name = "PlayBookIP"
+        Me.PlayBookIP.Size = New System.Drawing.Size(130, 20)
+        Me.PlayBookIP.TabIndex = 322
+        Me.PlayBookIP.Text = "192.168.0.1"
+        Me.ToolTip1.SetToolTip(Me.PlayBookIP, "Your PlayBook's IP address")
+        '
+        'PBIPHelp
+        '
+        Me.PBIPHelp.AutoSize = True
+        Me.PBIPHelp.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PBIPHelp.Location = New System.Drawing.Point(214, 22)
+        Me.PBIPHelp.Name = "PBIPHelp"
+        Me.PBIPHelp.Size = New System.Drawing.Size(10, 13)
+        Me.PBIPHelp.TabIndex = 323
+        Me.PBIPHelp.TabStop = True
+        Me.PBIPHelp.Text = "?"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.Location = New System.Drawing.Point(6, 48)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(58, 13)
+        Me.Label7.TabIndex = 324
+        Me.Label7.Text = "Password:"
+        '
+        'PlayBookPassword
+        '
+        Me.PlayBookPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.PlayBookPassword.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PlayBookPassword.Location = New System.Drawing.Point(80, 45)
+        Me.PlayBookPassword.Name = "PlayBookPassword"
+        Me.PlayBookPassword.Size = New System.Drawing.Size(130, 20)
+        Me.PlayBookPassword.TabIndex = 325
+        Me.PlayBookPassword.Text = ""
+        '
+        'SavePlayBookIP
+        '
+        Me.SavePlayBookIP.AutoSize = True
+        Me.SavePlayBookIP.Checked = Global.IxveRen.My.MySettings.Default.RememberIP
+        Me.SavePlayBookIP.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.IxveRen.My.MySettings.Default, "RememberIP", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.SavePlayBookIP.Location = New System.Drawing.Point(240, 20)
+        Me.SavePlayBookIP.Name = "SavePlayBookIP"
+        Me.SavePlayBookIP.Size = New System.Drawing.Size(110, 17)
+        Me.SavePlayBookIP.TabIndex = 326
+        Me.SavePlayBookIP.Text = "Remember IP"
+        Me.ToolTip1.SetToolTip(Me.SavePlayBookIP, "Remember your PlayBook's IP")
+        Me.SavePlayBookIP.UseVisualStyleBackColor = True
+        '
+        'RememberPlayBookPass
+        '
+        Me.RememberPlayBookPass.AutoSize = True
+        Me.RememberPlayBookPass.Checked = Global.IxveRen.My.MySettings.Default.RememberPass
+        Me.RememberPlayBookPass.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.IxveRen.My.MySettings.Default, "RememberPass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.RememberPlayBookPass.Location = New System.Drawing.Point(240, 46)
+        Me.RememberPlayBookPass.Name = "RememberPlayBookPass"
+        Me.RememberPlayBookPass.Size = New System.Drawing.Size(150, 17)
+        Me.RememberPlayBookPass.TabIndex = 327
+        Me.RememberPlayBookPass.Text = "Remember Password"
+        Me.ToolTip1.SetToolTip(Me.RememberPlayBookPass, "Remember your PlayBook's password")
+        Me.RememberPlayBookPass.UseVisualStyleBackColor = True
+        Me.SavePlayBookIP.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RememberPlayBookPass.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.RemoteBarStatus)
+        Me.GroupBox6.Controls.Add(Me.BarDownloadProgress)
+        Me.GroupBox6.Controls.Add(Me.RemoteBarLink)
+        Me.GroupBox6.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.GroupBox6.Location = New System.Drawing.Point(420, 86)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(410, 75)
+        Me.GroupBox6.TabIndex = 328
+        Me.GroupBox6.TabStop = False
+        Me.GroupBox6.Text = "Remote .BAR:"
+        '
+        'RemoteBarLink
+        '
+        Me.RemoteBarLink.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RemoteBarLink.Location = New System.Drawing.Point(6, 19)
+        Me.RemoteBarLink.Name = "RemoteBarLink"
+        Me.RemoteBarLink.Size = New System.Drawing.Size(398, 20)
+        Me.RemoteBarLink.TabIndex = 329
+        Me.RemoteBarLink.Text = "Enter a link to a .BAR file you would like to install"
+        '
+        'BarDownloadProgress
+        '
+        Me.BarDownloadProgress.Location = New System.Drawing.Point(6, 45)
+        Me.BarDownloadProgress.Name = "BarDownloadProgress"
+        Me.BarDownloadProgress.Size = New System.Drawing.Size(250, 20)
+        Me.BarDownloadProgress.TabIndex = 330
+        '
+        'RemoteBarStatus
+        '
+        Me.RemoteBarStatus.AutoSize = True
+        Me.RemoteBarStatus.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RemoteBarStatus.Location = New System.Drawing.Point(262, 48)
+        Me.RemoteBarStatus.Name = "RemoteBarStatus"
+        Me.RemoteBarStatus.Size = New System.Drawing.Size(4, 13)
+        Me.RemoteBarStatus.TabIndex = 331
+        Me.RemoteBarStatus.Text = ""
+        '
+        'BarFolderBox
+        '
+        Me.BarFolderBox.Controls.Add(Me.BrowseForBAR)
+        Me.BarFolderBox.Controls.Add(Me.BarFolder)
+        Me.BarFolderBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.BarFolderBox.Location = New System.Drawing.Point(420, 166)
+        Me.BarFolderBox.Name = "BarFolderBox"
+        Me.BarFolderBox.Size = New System.Drawing.Size(410, 50)
+        Me.BarFolderBox.TabIndex = 332
+        Me.BarFolderBox.TabStop = False
+        Me.BarFolderBox.Text = ".BAR Folder:"
+        Me.BarFolderBox.Visible = False
+        '
+        'BarFolder
+        '
+        Me.BarFolder.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarFolder.Location = New System.Drawing.Point(6, 21)
+        Me.BarFolder.Name = "BarFolder"
+        Me.BarFolder.Size = New System.Drawing.Size(310, 20)
+        Me.BarFolder.TabIndex = 333
+        Me.BarFolder.Text = ""
+        '
+        'BrowseForBAR
+        '
+        Me.BrowseForBAR.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BrowseForBAR.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.BrowseForBAR.Location = New System.Drawing.Point(320, 17)
+        Me.BrowseForBAR.Name = "BrowseForBAR"
+        Me.BrowseForBAR.Size = New System.Drawing.Size(84, 26)
+        Me.BrowseForBAR.TabIndex = 334
+        Me.BrowseForBAR.Text = "Browse"
+        Me.ToolTip1.SetToolTip(Me.BrowseForBAR, "Choose the folder of your .BAR files")
+        Me.BrowseForBAR.UseVisualStyleBackColor = True
+        '
+        'AddBar
+        '
+        Me.AddBar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.AddBar.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.AddBar.Location = New System.Drawing.Point(420, 222)
+        Me.AddBar.Name = "AddBar"
+        Me.AddBar.Size = New System.Drawing.Size(100, 30)
+        Me.AddBar.TabIndex = 335
+        Me.AddBar.Text = "Add Files"
+        Me.ToolTip1.SetToolTip(Me.AddBar, "Add .BAR/.APK files")
+        Me.AddBar.UseVisualStyleBackColor = True
+        '
+        'ClearBars
+        '
+        Me.ClearBars.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ClearBars.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.ClearBars.Location = New System.Drawing.Point(525, 222)
+        Me.ClearBars.Name = "ClearBars"
+        Me.ClearBars.Size = New System.Drawing.Size(100, 30)
+        Me.ClearBars.TabIndex = 336
+        Me.ClearBars.Text = "Clear"
+        Me.ToolTip1.SetToolTip(Me.ClearBars, "Clear the file list")
+        Me.ClearBars.UseVisualStyleBackColor = True
+        '
+        'InstallToPB
+        '
+        Me.InstallToPB.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.InstallToPB.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.InstallToPB.Location = New System.Drawing.Point(630, 222)
+        Me.InstallToPB.Name = "InstallToPB"
+        Me.InstallToPB.Size = New System.Drawing.Size(100, 30)
+        Me.InstallToPB.TabIndex = 337
+        Me.InstallToPB.Text = "Install"
+        Me.ToolTip1.SetToolTip(Me.InstallToPB, "Install the checked files on your PlayBook")
+        Me.InstallToPB.UseVisualStyleBackColor = True
+        '
+        'UninstallFromPB
+        '
+        Me.UninstallFromPB.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.UninstallFromPB.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.UninstallFromPB.Location = New System.Drawing.Point(735, 222)
+        Me.UninstallFromPB.Name = "UninstallFromPB"
+        Me.UninstallFromPB.Size = New System.Drawing.Size(95, 30)
+        Me.UninstallFromPB.TabIndex = 338
+        Me.UninstallFromPB.Text = "Uninstall"
+        Me.ToolTip1.SetToolTip(Me.UninstallFromPB, "Uninstall the checked .BARs from your PlayBook")
+        Me.UninstallFromPB.UseVisualStyleBackColor = True
+        '
+        'ListPBApps
+        '
+        Me.ListPBApps.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ListPBApps.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.ListPBApps.Location = New System.Drawing.Point(420, 256)
+        Me.ListPBApps.Name = "ListPBApps"
+        Me.ListPBApps.Size = New System.Drawing.Size(100, 30)
+        Me.ListPBApps.TabIndex = 339
+        Me.ListPBApps.Text = "List Apps"
+        Me.ToolTip1.SetToolTip(Me.ListPBApps, "List the apps on your PlayBook")
+        Me.ListPBApps.UseVisualStyleBackColor = True
+        '
+        'PBDeviceInfo
+        '
+        Me.PBDeviceInfo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PBDeviceInfo.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.PBDeviceInfo.Location = New System.Drawing.Point(525, 256)
+        Me.PBDeviceInfo.Name = "PBDeviceInfo"
+        Me.PBDeviceInfo.Size = New System.Drawing.Size(100, 30)
+        Me.PBDeviceInfo.TabIndex = 340
+        Me.PBDeviceInfo.Text = "Device Info"
+        Me.ToolTip1.SetToolTip(Me.PBDeviceInfo, "Read your PlayBook's device info")
+        Me.PBDeviceInfo.UseVisualStyleBackColor = True
+        '
+        'SavePBDeviceInfo
+        '
+        Me.SavePBDeviceInfo.Enabled = False
+        Me.SavePBDeviceInfo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SavePBDeviceInfo.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.SavePBDeviceInfo.Location = New System.Drawing.Point(630, 256)
+        Me.SavePBDeviceInfo.Name = "SavePBDeviceInfo"
+        Me.SavePBDeviceInfo.Size = New System.Drawing.Size(100, 30)
+        Me.SavePBDeviceInfo.TabIndex = 341
+        Me.SavePBDeviceInfo.Text = "Save Info"
+        Me.ToolTip1.SetToolTip(Me.SavePBDeviceInfo, "Save the device info to a text file")
+        Me.SavePBDeviceInfo.UseVisualStyleBackColor = True
+        '
+        'SaveAppRead
+        '
+        Me.SaveAppRead.Enabled = False
+        Me.SaveAppRead.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SaveAppRead.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.SaveAppRead.Location = New System.Drawing.Point(735, 256)
+        Me.SaveAppRead.Name = "SaveAppRead"
+        Me.SaveAppRead.Size = New System.Drawing.Size(95, 30)
+        Me.SaveAppRead.TabIndex = 342
+        Me.SaveAppRead.Text = "Save Apps"
+        Me.ToolTip1.SetToolTip(Me.SaveAppRead, "Save the app list to a text file")
+        Me.SaveAppRead.UseVisualStyleBackColor = True
+        '
+        'LaunchPBDrive
+        '
+        Me.LaunchPBDrive.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LaunchPBDrive.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.LaunchPBDrive.Location = New System.Drawing.Point(420, 290)
+        Me.LaunchPBDrive.Name = "LaunchPBDrive"
+        Me.LaunchPBDrive.Size = New System.Drawing.Size(100, 30)
+        Me.LaunchPBDrive.TabIndex = 343
+        Me.LaunchPBDrive.Text = "Open Drive"
+        Me.ToolTip1.SetToolTip(Me.LaunchPBDrive, "Open your PlayBook's drive")
+        Me.LaunchPBDrive.UseVisualStyleBackColor = True
+        '
+        'LaunchBarPackager
+        '
+        Me.LaunchBarPackager.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LaunchBarPackager.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.LaunchBarPackager.Location = New System.Drawing.Point(525, 290)
+        Me.LaunchBarPackager.Name = "LaunchBarPackager"
+        Me.LaunchBarPackager.Size = New System.Drawing.Size(100, 30)
+        Me.LaunchBarPackager.TabIndex = 344
+        Me.LaunchBarPackager.Text = "APK Files"
+        Me.ToolTip1.SetToolTip(Me.LaunchBarPackager, "Open the .APK file list")
+        Me.LaunchBarPackager.UseVisualStyleBackColor = True
+        '
+        'LaunchOnPB
+        '
+        Me.LaunchOnPB.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LaunchOnPB.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.LaunchOnPB.Location = New System.Drawing.Point(630, 290)
+        Me.LaunchOnPB.Name = "LaunchOnPB"
+        Me.LaunchOnPB.Size = New System.Drawing.Size(100, 30)
+        Me.LaunchOnPB.TabIndex = 345
+        Me.LaunchOnPB.Text = "Launch"
+        Me.ToolTip1.SetToolTip(Me.LaunchOnPB, "Launch an app on your PlayBook")
+        Me.LaunchOnPB.UseVisualStyleBackColor = True
+        '
+        'LaunchBarAfterInstall
+        '
+        Me.LaunchBarAfterInstall.AutoSize = True
+        Me.LaunchBarAfterInstall.Checked = Global.IxveRen.My.MySettings.Default.LaunchBarAfterInstall
+        Me.LaunchBarAfterInstall.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.IxveRen.My.MySettings.Default, "LaunchBarAfterInstall", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LaunchBarAfterInstall.Location = New System.Drawing.Point(420, 326)
+        Me.LaunchBarAfterInstall.Name = "LaunchBarAfterInstall"
+        Me.LaunchBarAfterInstall.Size = New System.Drawing.Size(170, 17)
+        Me.LaunchBarAfterInstall.TabIndex = 346
+        Me.LaunchBarAfterInstall.Text = "Launch after install"
+        Me.LaunchBarAfterInstall.UseVisualStyleBackColor = True
+        '
+        'HideSystemApps
+        '
+        Me.HideSystemApps.AutoSize = True
+        Me.HideSystemApps.Checked = Global.IxveRen.My.MySettings.Default.HideSystemApps
+        Me.HideSystemApps.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.IxveRen.My.MySettings.Default, "HideSystemApps", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.HideSystemApps.Location = New System.Drawing.Point(625, 326)
+        Me.HideSystemApps.Name = "HideSystemApps"
+        Me.HideSystemApps.Size = New System.Drawing.Size(150, 17)
+        Me.HideSystemApps.TabIndex = 347
+        Me.HideSystemApps.Text = "Hide system apps"
+        Me.HideSystemApps.UseVisualStyleBackColor = True
+        '
+        'AutoAddBAR
+        '
+        Me.AutoAddBAR.AutoSize = True
+        Me.AutoAddBAR.Checked = Global.IxveRen.My.MySettings.Default.AutoAddBarFiles
+        Me.AutoAddBAR.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.IxveRen.My.MySettings.Default, "AutoAddBarFiles", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.AutoAddBAR.Location = New System.Drawing.Point(420, 349)
+        Me.AutoAddBAR.Name = "AutoAddBAR"
+        Me.AutoAddBAR.Size = New System.Drawing.Size(190, 17)
+        Me.AutoAddBAR.TabIndex = 348
+        Me.AutoAddBAR.Text = "Auto add .BARs from folder"
+        Me.AutoAddBAR.UseVisualStyleBackColor = True
+        '
+        'InstallFileOnDrag
+        '
+        Me.InstallFileOnDrag.AutoSize = True
+        Me.InstallFileOnDrag.Checked = Global.IxveRen.My.MySettings.Default.InstallBarOnDrag
+        Me.InstallFileOnDrag.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.IxveRen.My.MySettings.Default, "InstallBarOnDrag", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InstallFileOnDrag.Location = New System.Drawing.Point(625, 349)
+        Me.InstallFileOnDrag.Name = "InstallFileOnDrag"
+        Me.InstallFileOnDrag.Size = New System.Drawing.Size(150, 17)
+        Me.InstallFileOnDrag.TabIndex = 349
+        Me.InstallFileOnDrag.Text = "Install on drag/drop"
+        Me.InstallFileOnDrag.UseVisualStyleBackColor = True
+        '
+        'DisplayEventLog
+        '
+        Me.DisplayEventLog.AutoSize = True
+        Me.DisplayEventLog.Location = New System.Drawing.Point(420, 372)
+        Me.DisplayEventLog.Name = "DisplayEventLog"
+        Me.DisplayEventLog.Size = New System.Drawing.Size(150, 17)
+        Me.DisplayEventLog.TabIndex = 350
+        Me.DisplayEventLog.Text = "Display event log"
+        Me.DisplayEventLog.UseVisualStyleBackColor = True
+        '
+        'PlayBookWarning
+        '
+        Me.PlayBookWarning.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.PlayBookWarning.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.PlayBookWarning.ForeColor = System.Drawing.Color.Red
+        Me.PlayBookWarning.Multiline = True
+        Me.PlayBookWarning.ReadOnly = True
+        Me.PlayBookWarning.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PlayBookWarning.Location = New System.Drawing.Point(420, 398)
+        Me.PlayBookWarning.Name = "PlayBookWarning"
+        Me.PlayBookWarning.Size = New System.Drawing.Size(410, 34)
+        Me.PlayBookWarning.TabIndex = 351
+        Me.PlayBookWarning.Text = "Your PlayBook must be in Development Mode. Click here for help."
+        '
+        'txtResults
+        '
+        Me.txtResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtResults.Location = New System.Drawing.Point(420, 436)
+        Me.txtResults.Name = "txtResults"
+        Me.txtResults.ReadOnly = True
+        Me.txtResults.Size = New System.Drawing.Size(410, 60)
+        Me.txtResults.TabIndex = 352
+        Me.txtResults.Text = ""
+        '
+        'PlayBookProgressBar
+        '
+        Me.PlayBookProgressBar.Location = New System.Drawing.Point(8, 502)
+        Me.PlayBookProgressBar.MarqueeAnimationSpeed = 0
+        Me.PlayBookProgressBar.Name = "PlayBookProgressBar"
+        Me.PlayBookProgressBar.Size = New System.Drawing.Size(780, 20)
+        Me.PlayBookProgressBar.Style = System.Windows.Forms.ProgressBarStyle.Marquee
+        Me.PlayBookProgressBar.TabIndex = 353
+        '
+        'PlayBookHelp
+        '
+        Me.PlayBookHelp.AutoSize = True
+        Me.PlayBookHelp.Location = New System.Drawing.Point(797, 519)
+        Me.PlayBookHelp.Name = "PlayBookHelp"
+        Me.PlayBookHelp.Size = New System.Drawing.Size(28, 13)
+        Me.PlayBookHelp.TabIndex = 354
+        Me.PlayBookHelp.TabStop = True
+        Me.PlayBookHelp.Text = "Help"
+        '
+        'OtherTab
+        '
+        Me.OtherTab.BackColor = System.Drawing.SystemColors.Control
+        Me.OtherTab.Controls.Add(Me.LaunchAppsBox)
+        Me.OtherTab.Controls.Add(Me.LatestTweetsBox)
+        Me.OtherTab.Controls.Add(Me.URLShortenBox)
+        Me.OtherTab.Controls.Add(Me.OtherHelp)
+        Me.OtherTab.Location = New System.Drawing.Point(4, 22)
+        Me.OtherTab.Name = "OtherTab"
+        Me.OtherTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.OtherTab.Size = New System.Drawing.Size(838, 534)
+        Me.OtherTab.TabIndex = 8
+        Me.OtherTab.Text = "Other"
+        Me.ToolTip1.SetToolTip(Me.OtherTab, "Tweets, links and BlackBerry programs")
+        '
+        'LaunchAppsBox
+        '
+        Me.LaunchAppsBox.Controls.Add(Me.FindLatestHybrid)
+        Me.LaunchAppsBox.Controls.Add(Me.Loader)
+        Me.LaunchAppsBox.Controls.Add(Me.BBMCP)
+        Me.LaunchAppsBox.Controls.Add(Me.BBSAK)
+        Me.LaunchAppsBox.Controls.Add(Me.BBDM)
+        Me.LaunchAppsBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.LaunchAppsBox.Location = New System.Drawing.Point(8, 6)
+        Me.LaunchAppsBox.Name = "LaunchAppsBox"
+        Me.LaunchAppsBox.Size = New System.Drawing.Size(820, 60)
+        Me.LaunchAppsBox.TabIndex = 355
+        Me.LaunchAppsBox.TabStop = False
+        Me.LaunchAppsBox.Text = "Launch:"
+        '
+        'BBDM
+        '
+        Me.BBDM.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BBDM.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.BBDM.Location = New System.Drawing.Point(6, 21)
+        Me.BBDM.Name = "BBDM"
+        Me.BBDM.Size = New System.Drawing.Size(155, 30)
+        Me.BBDM.TabIndex = 356
+        Me.BBDM.Text = "Desktop Manager"
+        Me.ToolTip1.SetToolTip(Me.BBDM, "Launch BlackBerry Desktop Manager")
+        Me.BBDM.UseVisualStyleBackColor = True
+        '
+        'BBSAK
+        '
+        Me.BBSAK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BBSAK.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.BBSAK.Location = New System.Drawing.Point(166, 21)
+        Me.BBSAK.Name = "BBSAK"
+        Me.BBSAK.Size = New System.Drawing.Size(155, 30)
+        Me.BBSAK.TabIndex = 357
+        Me.BBSAK.Text = "BBSAK"
+        Me.ToolTip1.SetToolTip(Me.BBSAK, "Launch BBSAK")
+        Me.BBSAK.UseVisualStyleBackColor = True
+        '
+        'BBMCP
+        '
+        Me.BBMCP.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BBMCP.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.BBMCP.Location = New System.Drawing.Point(326, 21)
+        Me.BBMCP.Name = "BBMCP"
+        Me.BBMCP.Size = New System.Drawing.Size(155, 30)
+        Me.BBMCP.TabIndex = 358
+        Me.BBMCP.Text = "BBMCP"
+        Me.ToolTip1.SetToolTip(Me.BBMCP, "Launch BBMCP")
+        Me.BBMCP.UseVisualStyleBackColor = True
+        '
+        'Loader
+        '
+        Me.Loader.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Loader.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.Loader.Location = New System.Drawing.Point(486, 21)
+        Me.Loader.Name = "Loader"
+        Me.Loader.Size = New System.Drawing.Size(155, 30)
+        Me.Loader.TabIndex = 359
+        Me.Loader.Text = "App Loader"
+        Me.ToolTip1.SetToolTip(Me.Loader, "Launch the Application Loader")
+        Me.Loader.UseVisualStyleBackColor = True
+        '
+        'FindLatestHybrid
+        '
+        Me.FindLatestHybrid.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FindLatestHybrid.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.FindLatestHybrid.Location = New System.Drawing.Point(646, 21)
+        Me.FindLatestHybrid.Name = "FindLatestHybrid"
+        Me.FindLatestHybrid.Size = New System.Drawing.Size(165, 30)
+        Me.FindLatestHybrid.TabIndex = 360
+        Me.FindLatestHybrid.Text = "Latest Hybrid"
+        Me.ToolTip1.SetToolTip(Me.FindLatestHybrid, "Find the latest hybrid for your device")
+        Me.FindLatestHybrid.UseVisualStyleBackColor = True
+        '
+        'LatestTweetsBox
+        '
+        Me.LatestTweetsBox.Controls.Add(Me.TweetBox)
+        Me.LatestTweetsBox.Controls.Add(Me.ShowTweets)
+        Me.LatestTweetsBox.Controls.Add(Me.OtherUser)
+        Me.LatestTweetsBox.Controls.Add(Me.bbhplustwitter)
+        Me.LatestTweetsBox.Controls.Add(Me.BBTweaks)
+        Me.LatestTweetsBox.Controls.Add(Me.BerryReview)
+        Me.LatestTweetsBox.Controls.Add(Me.Crackberry)
+        Me.LatestTweetsBox.Controls.Add(Me.Driphter_Com)
+        Me.LatestTweetsBox.Controls.Add(Me.mattyg)
+        Me.LatestTweetsBox.Controls.Add(Me.n4_bb)
+        Me.LatestTweetsBox.Controls.Add(Me.OpenSourceBB)
+        Me.LatestTweetsBox.Controls.Add(Me.theiexplorers)
+        Me.LatestTweetsBox.Controls.Add(Me.sellevik)
+        Me.LatestTweetsBox.Controls.Add(Me.oblevio)
+        Me.LatestTweetsBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.LatestTweetsBox.Location = New System.Drawing.Point(8, 72)
+        Me.LatestTweetsBox.Name = "LatestTweetsBox"
+        Me.LatestTweetsBox.Size = New System.Drawing.Size(820, 330)
+        Me.LatestTweetsBox.TabIndex = 361
+        Me.LatestTweetsBox.TabStop = False
+        Me.LatestTweetsBox.Text = "Latest Tweets:"
+        '
+        'bbhplustwitter
+        '
+        Me.bbhplustwitter.AutoSize = True
+        Me.bbhplustwitter.Location = New System.Drawing.Point(6, 19)
+        Me.bbhplustwitter.Name = "bbhplustwitter"
+        Me.bbhplustwitter.Size = New System.Drawing.Size(125, 17)
+        Me.bbhplustwitter.TabIndex = 362
+        Me.bbhplustwitter.Text = "@DORNEZAPlus"
+        Me.bbhplustwitter.UseVisualStyleBackColor = True
+        Me.bbhplustwitter.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'BBTweaks
+        '
+        Me.BBTweaks.AutoSize = True
+        Me.BBTweaks.Location = New System.Drawing.Point(136, 19)
+        Me.BBTweaks.Name = "BBTweaks"
+        Me.BBTweaks.Size = New System.Drawing.Size(125, 17)
+        Me.BBTweaks.TabIndex = 363
+        Me.BBTweaks.Text = "@BBTweaks"
+        Me.BBTweaks.UseVisualStyleBackColor = True
+        Me.BBTweaks.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'BerryReview
+        '
+        Me.BerryReview.AutoSize = True
+        Me.BerryReview.Location = New System.Drawing.Point(266, 19)
+        Me.BerryReview.Name = "BerryReview"
+        Me.BerryReview.Size = New System.Drawing.Size(125, 17)
+        Me.BerryReview.TabIndex = 364
+        Me.BerryReview.Text = "@BerryReview"
+        Me.BerryReview.UseVisualStyleBackColor = True
+        Me.BerryReview.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'Crackberry
+        '
+        Me.Crackberry.AutoSize = True
+        Me.Crackberry.Location = New System.Drawing.Point(396, 19)
+        Me.Crackberry.Name = "Crackberry"
+        Me.Crackberry.Size = New System.Drawing.Size(125, 17)
+        Me.Crackberry.TabIndex = 365
+        Me.Crackberry.Text = "@CrackBerry"
+        Me.Crackberry.UseVisualStyleBackColor = True
+        Me.Crackberry.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'Driphter_Com
+        '
+        Me.Driphter_Com.AutoSize = True
+        Me.Driphter_Com.Location = New System.Drawing.Point(526, 19)
+        Me.Driphter_Com.Name = "Driphter_Com"
+        Me.Driphter_Com.Size = New System.Drawing.Size(125, 17)
+        Me.Driphter_Com.TabIndex = 366
+        Me.Driphter_Com.Text = "@Driphter_Com"
+        Me.Driphter_Com.UseVisualStyleBackColor = True
+        Me.Driphter_Com.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'mattyg
+        '
+        Me.mattyg.AutoSize = True
+        Me.mattyg.Location = New System.Drawing.Point(656, 19)
+        Me.mattyg.Name = "mattyg"
+        Me.mattyg.Size = New System.Drawing.Size(125, 17)
+        Me.mattyg.TabIndex = 367
+        Me.mattyg.Text = "@ExampleFan"
+        Me.mattyg.UseVisualStyleBackColor = True
+        Me.mattyg.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'n4_bb
+        '
+        Me.n4_bb.AutoSize = True
+        Me.n4_bb.Location = New System.Drawing.Point(6, 42)
+        Me.n4_bb.Name = "n4_bb"
+        Me.n4_bb.Size = New System.Drawing.Size(125, 17)
+        Me.n4_bb.TabIndex = 368
+        Me.n4_bb.Text = "@ExampleModder"
+        Me.n4_bb.UseVisualStyleBackColor = True
+        Me.n4_bb.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'OpenSourceBB
+        '
+        Me.OpenSourceBB.AutoSize = True
+        Me.OpenSourceBB.Location = New System.Drawing.Point(136, 42)
+        Me.OpenSourceBB.Name = "OpenSourceBB"
+        Me.OpenSourceBB.Size = New System.Drawing.Size(125, 17)
+        Me.OpenSourceBB.TabIndex = 369
+        Me.OpenSourceBB.Text = "@OpenSourceBB"
+        Me.OpenSourceBB.UseVisualStyleBackColor = True
+        Me.OpenSourceBB.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'theiexplorers
+        '
+        Me.theiexplorers.AutoSize = True
+        Me.theiexplorers.Location = New System.Drawing.Point(266, 42)
+        Me.theiexplorers.Name = "theiexplorers"
+        Me.theiexplorers.Size = New System.Drawing.Size(125, 17)
+        Me.theiexplorers.TabIndex = 370
+        Me.theiexplorers.Text = "@theiexplorers"
+        Me.theiexplorers.UseVisualStyleBackColor = True
+        Me.theiexplorers.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'sellevik
+        '
+        Me.sellevik.AutoSize = True
+        Me.sellevik.Location = New System.Drawing.Point(396, 42)
+        Me.sellevik.Name = "sellevik"
+        Me.sellevik.Size = New System.Drawing.Size(125, 17)
+        Me.sellevik.TabIndex = 371
+        Me.sellevik.Text = "@sellevik"
+        Me.sellevik.UseVisualStyleBackColor = True
+        Me.sellevik.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'oblevio
+        '
+        Me.oblevio.AutoSize = True
+        Me.oblevio.Location = New System.Drawing.Point(526, 42)
+        Me.oblevio.Name = "oblevio"
+        Me.oblevio.Size = New System.Drawing.Size(125, 17)
+        Me.oblevio.TabIndex = 372
+        Me.oblevio.Text = "@oblevio"
+        Me.oblevio.UseVisualStyleBackColor = True
+        Me.oblevio.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'OtherUser
+        '
+        Me.OtherUser.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OtherUser.Location = New System.Drawing.Point(6, 68)
+        Me.OtherUser.Name = "OtherUser"
+        Me.OtherUser.Size = New System.Drawing.Size(150, 20)
+        Me.OtherUser.TabIndex = 373
+        Me.OtherUser.Text = "Other User..."
+        '
+        'ShowTweets
+        '
+        Me.ShowTweets.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ShowTweets.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.ShowTweets.Location = New System.Drawing.Point(162, 65)
+        Me.ShowTweets.Name = "ShowTweets"
+        Me.ShowTweets.Size = New System.Drawing.Size(150, 26)
+        Me.ShowTweets.TabIndex = 374
+        Me.ShowTweets.Text = "Show Tweets"
+        Me.ToolTip1.SetToolTip(Me.ShowTweets, "Show the latest tweets")
+        Me.ShowTweets.UseVisualStyleBackColor = True
+        '
+        'TweetBox
+        '
+        Me.TweetBox.DetectUrls = True
+        Me.TweetBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TweetBox.Location = New System.Drawing.Point(6, 96)
+        Me.TweetBox.Name = "TweetBox"
+        Me.TweetBox.ReadOnly = True
+        Me.TweetBox.Size = New System.Drawing.Size(808, 226)
+        Me.TweetBox.TabIndex = 375
+        Me.TweetBox.Text = ""
+        '
+        'URLShortenBox
+        '
+        Me.URLShortenBox.Controls.Add(Me.AutoTweetLink)
+        Me.URLShortenBox.Controls.Add(Me.TweetLink)
+        Me.URLShortenBox.Controls.Add(Me.ShrunkUrl)
+        Me.URLShortenBox.Controls.Add(Me.Autocopy)
+        Me.URLShortenBox.Controls.Add(Me.UrlShrinkText)
+        Me.URLShortenBox.Controls.Add(Me.CustomURL)
+        Me.URLShortenBox.Controls.Add(Me.ShrinkLink)
+        Me.URLShortenBox.Controls.Add(Me.Shortener)
+        Me.URLShortenBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.URLShortenBox.Location = New System.Drawing.Point(8, 408)
+        Me.URLShortenBox.Name = "URLShortenBox"
+        Me.URLShortenBox.Size = New System.Drawing.Size(620, 100)
+        Me.URLShortenBox.TabIndex = 376
+        Me.URLShortenBox.TabStop = False
+        Me.URLShortenBox.Text = "Shorten a Link:"
+        '
+        'OtherHelp
+        '
+        Me.OtherHelp.AutoSize = True
+        Me.OtherHelp.Location = New System.Drawing.Point(797, 519)
+        Me.OtherHelp.Name = "OtherHelp"
+        Me.OtherHelp.Size = New System.Drawing.Size(28, 13)
+        Me.OtherHelp.TabIndex = 377
+        Me.OtherHelp.TabStop = True
+        Me.OtherHelp.Text = "Help"
+        '
+        'FindLatestOS
+        '
+        Me.FindLatestOS.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FindLatestOS.Location = New System.Drawing.Point(760, 29)
+        Me.FindLatestOS.Name = "FindLatestOS"
+        Me.FindLatestOS.Size = New System.Drawing.Size(70, 23)
+        Me.FindLatestOS.TabIndex = 190
+        Me.FindLatestOS.Text = "Latest OS"
+        Me.ToolTip1.SetToolTip(Me.FindLatestOS, "Find the latest OS for your device")
+        Me.FindLatestOS.UseVisualStyleBackColor = True
+        Me.Controls.Add(Me.FindLatestOS)
+        '
+        'AutoTweetLink
+        '
+        Me.AutoTweetLink.AutoSize = True
+        Me.AutoTweetLink.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.AutoTweetLink.Location = New System.Drawing.Point(6, 76)
+    End Sub
+
+
 End Class

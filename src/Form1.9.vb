@@ -134,7 +134,6 @@ Partial Public Class Form1
     If Me.TTY.Checked = True Then
     WriteFile.WriteLine("TTY")
     End If
-    ' Written as "SureType12"; the control is SuretypeT12.
     If Me.SuretypeT12.Checked = True Then
     WriteFile.WriteLine("SureType12")
     End If
@@ -191,7 +190,6 @@ Partial Public Class Form1
     WriteFile.WriteLine("News")
     End If
     If Me.Podcasts.Checked = True Then
-    ' Written as "PodCasts", with a capital C, for the Podcasts box.
     WriteFile.WriteLine("PodCasts")
     End If
     If Me.Plans.Checked = True Then

@@ -5,6 +5,966 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.AIM = New System.Windows.Forms.CheckBox()
+        Me.ATTHotSpot = New System.Windows.Forms.CheckBox()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AccessOptions = New System.Windows.Forms.CheckBox()
+        Me.AddBar = New System.Windows.Forms.Button()
+        Me.AddCODsToList = New System.Windows.Forms.CheckBox()
+        Me.AddHybridFileWorker = New System.ComponentModel.BackgroundWorker()
+        Me.Advanced = New System.Windows.Forms.GroupBox()
+        Me.Afrikaans = New System.Windows.Forms.CheckBox()
+        Me.After = New System.Windows.Forms.Label()
+        Me.AfterCAJGroupBox = New System.Windows.Forms.GroupBox()
+        Me.AfterFiles = New System.Windows.Forms.TextBox()
+        Me.AlwaysOnTopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Alx2Jadbox = New System.Windows.Forms.ListBox()
+        Me.Amazon = New System.Windows.Forms.CheckBox()
+        Me.AppCenter = New System.Windows.Forms.CheckBox()
+        Me.AppGroupBox = New System.Windows.Forms.GroupBox()
+        Me.AppManager = New System.Windows.Forms.ComboBox()
+        Me.AppMgr = New System.Windows.Forms.TextBox()
+        Me.AppMgrBox = New System.Windows.Forms.GroupBox()
+        Me.AppMgrtitle = New System.Windows.Forms.TextBox()
+        Me.AppName = New System.Windows.Forms.Label()
+        Me.AppText = New System.Windows.Forms.TextBox()
+        Me.AppWorld = New System.Windows.Forms.CheckBox()
+        Me.Arabic = New System.Windows.Forms.CheckBox()
+        Me.ArabicFont = New System.Windows.Forms.CheckBox()
+        Me.Arial = New System.Windows.Forms.CheckBox()
+        Me.AutoAddBAR = New System.Windows.Forms.CheckBox()
+        Me.AutoTweetLink = New System.Windows.Forms.CheckBox()
+        Me.AutoTweetToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Autocopy = New System.Windows.Forms.CheckBox()
+        Me.BBBox1 = New System.Windows.Forms.GroupBox()
+        Me.BBDM = New System.Windows.Forms.Button()
+        Me.BBHybridsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BBM = New System.Windows.Forms.CheckBox()
+        Me.BBMCP = New System.Windows.Forms.Button()
+        Me.BBMMusic = New System.Windows.Forms.CheckBox()
+        Me.BBProtect = New System.Windows.Forms.CheckBox()
+        Me.BBRadio = New System.Windows.Forms.CheckBox()
+        Me.BBSAK = New System.Windows.Forms.Button()
+        Me.BBTweaks = New System.Windows.Forms.CheckBox()
+        Me.BTBox = New System.Windows.Forms.GroupBox()
+        Me.BaHBreakdown = New System.Windows.Forms.GroupBox()
+        Me.BaHHelp = New System.Windows.Forms.LinkLabel()
+        Me.BaHInstallList = New System.Windows.Forms.ListBox()
+        Me.BaHProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.BaHTab = New System.Windows.Forms.TabPage()
+        Me.BaHWorker = New System.ComponentModel.BackgroundWorker()
+        Me.BackgroundToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Backgrounds = New System.Windows.Forms.CheckBox()
+        Me.Backup = New System.Windows.Forms.CheckBox()
+        Me.BarDownloadProgress = New System.Windows.Forms.ProgressBar()
+        Me.BarFolder = New System.Windows.Forms.TextBox()
+        Me.BarFolderBox = New System.Windows.Forms.GroupBox()
+        Me.Basque = New System.Windows.Forms.CheckBox()
+        Me.Before = New System.Windows.Forms.Label()
+        Me.BeforeFiles = New System.Windows.Forms.TextBox()
+        Me.Bejeweled = New System.Windows.Forms.CheckBox()
+        Me.BerryAddictedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BerryReview = New System.Windows.Forms.CheckBox()
+        Me.BlackBerryOSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BlackPinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BlackWhiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BlockBreaker = New System.Windows.Forms.CheckBox()
+        Me.Bluetooth = New System.Windows.Forms.ComboBox()
+        Me.BluetoothText = New System.Windows.Forms.TextBox()
+        Me.BluetoothTitle = New System.Windows.Forms.TextBox()
+        Me.Brickbreaker = New System.Windows.Forms.CheckBox()
+        Me.Browse = New System.Windows.Forms.Button()
+        Me.Browse1 = New System.Windows.Forms.Button()
+        Me.BrowseForBAR = New System.Windows.Forms.Button()
+        Me.Browser = New System.Windows.Forms.ComboBox()
+        Me.BrowserBox = New System.Windows.Forms.GroupBox()
+        Me.BrowserTxt = New System.Windows.Forms.TextBox()
+        Me.BuildAHybridToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuildHybrid = New System.Windows.Forms.Button()
+        Me.CAJHelp = New System.Windows.Forms.LinkLabel()
+        Me.CODFilesBox = New System.Windows.Forms.GroupBox()
+        Me.CODFilesGBox = New System.Windows.Forms.GroupBox()
+        Me.CaJBrowse = New System.Windows.Forms.Button()
+        Me.CaJSaveTo = New System.Windows.Forms.Label()
+        Me.CaJTab = New System.Windows.Forms.TabPage()
+        Me.CaJVersion = New System.Windows.Forms.Label()
+        Me.CamBox = New System.Windows.Forms.GroupBox()
+        Me.Camera = New System.Windows.Forms.ComboBox()
+        Me.CameraText = New System.Windows.Forms.TextBox()
+        Me.Catalan = New System.Windows.Forms.CheckBox()
+        Me.ChangeLogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChatBoxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CheckAllBarsApks = New System.Windows.Forms.LinkLabel()
+        Me.CheckAtStartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
+        Me.CheckForUpdates = New System.ComponentModel.BackgroundWorker()
+        Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Chinese = New System.Windows.Forms.CheckBox()
+        Me.ChineseDictionary = New System.Windows.Forms.CheckBox()
+        Me.CityID = New System.Windows.Forms.CheckBox()
+        Me.Clear = New System.Windows.Forms.Button()
+        Me.ClearAll = New System.Windows.Forms.Button()
+        Me.ClearBars = New System.Windows.Forms.Button()
+        Me.ClearEventLog = New System.Windows.Forms.Button()
+        Me.ClearGroupBox = New System.Windows.Forms.GroupBox()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ComboBox8330 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox8520 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox8900 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9000 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9500 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9520 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9530 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9550 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9630 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox9700 = New System.Windows.Forms.ComboBox()
+        Me.ConnectPhone = New System.Windows.Forms.Button()
+        Me.Convert2Alx = New System.Windows.Forms.CheckBox()
+        Me.Courier = New System.Windows.Forms.CheckBox()
+        Me.CrackBerryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Crackberry = New System.Windows.Forms.CheckBox()
+        Me.Create = New System.Windows.Forms.Button()
+        Me.CreateAJADToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreateShortcut = New System.Windows.Forms.Button()
+        Me.CreateSuccessful = New System.Windows.Forms.CheckBox()
+        Me.Croatian = New System.Windows.Forms.CheckBox()
+        Me.CustomGroupBox = New System.Windows.Forms.GroupBox()
+        Me.CustomShrink = New System.Windows.Forms.Button()
+        Me.CustomShrinkBox = New System.Windows.Forms.RichTextBox()
+        Me.CustomShrinkOK = New System.Windows.Forms.Button()
+        Me.CustomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CustomURL = New System.Windows.Forms.TextBox()
+        Me.Czech = New System.Windows.Forms.CheckBox()
+        Me.DORNEZALogoButton = New System.Windows.Forms.PictureBox()
+        Me.Danish = New System.Windows.Forms.CheckBox()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DefFontsBox = New System.Windows.Forms.GroupBox()
+        Me.DefaultDMTree = New System.Windows.Forms.CheckBox()
+        Me.DefaultToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DefaultsBox = New System.Windows.Forms.GroupBox()
+        Me.DeleteVendor = New System.Windows.Forms.Button()
+        Me.DescBox = New System.Windows.Forms.CheckBox()
+        Me.DescText = New System.Windows.Forms.Label()
+        Me.Description = New System.Windows.Forms.TextBox()
+        Me.DeviceAnalyzer = New System.Windows.Forms.CheckBox()
+        Me.DeviceComboBox = New System.Windows.Forms.ComboBox()
+        Me.DevicePass = New System.Windows.Forms.MaskedTextBox()
+        Me.DevicePass2 = New System.Windows.Forms.MaskedTextBox()
+        Me.DeviceText = New System.Windows.Forms.TextBox()
+        Me.DeviceUnlocksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DisplayEventLog = New System.Windows.Forms.CheckBox()
+        Me.DoDCerts = New System.Windows.Forms.CheckBox()
+        Me.Donation = New System.Windows.Forms.PictureBox()
+        Me.DownloadOTA = New System.Windows.Forms.Button()
+        Me.DownloadsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DragCOD = New System.Windows.Forms.Label()
+        Me.DragDropBar = New System.Windows.Forms.Label()
+        Me.Driphter_Com = New System.Windows.Forms.CheckBox()
+        Me.Dutch = New System.Windows.Forms.CheckBox()
+        Me.Emoji = New System.Windows.Forms.CheckBox()
+        Me.EngGroupBox = New System.Windows.Forms.GroupBox()
+        Me.European = New System.Windows.Forms.CheckBox()
+        Me.EventLogBox = New System.Windows.Forms.GroupBox()
+        Me.Facebook = New System.Windows.Forms.CheckBox()
+        Me.FactoryReset = New System.Windows.Forms.Button()
+        Me.Feeds = New System.Windows.Forms.CheckBox()
+        Me.Fetion = New System.Windows.Forms.CheckBox()
+        Me.FileBox = New System.Windows.Forms.ListBox()
+        Me.FileCount = New System.Windows.Forms.Label()
+        Me.FileName = New System.Windows.Forms.Label()
+        Me.FileNameClear = New System.Windows.Forms.CheckBox()
+        Me.FilePathBox = New System.Windows.Forms.ListBox()
+        Me.FileSystemBox = New System.Windows.Forms.GroupBox()
+        Me.FileText = New System.Windows.Forms.TextBox()
+        Me.FileType = New System.Windows.Forms.ComboBox()
+        Me.FilesBox = New System.Windows.Forms.CheckBox()
+        Me.FilesGroupBox = New System.Windows.Forms.GroupBox()
+        Me.Financial = New System.Windows.Forms.CheckBox()
+        Me.FindLatestHybrid = New System.Windows.Forms.Button()
+        Me.FindLatestOS = New System.Windows.Forms.Button()
+        Me.Flickr = New System.Windows.Forms.CheckBox()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
+        Me.FontText = New System.Windows.Forms.TextBox()
+        Me.Fonts = New System.Windows.Forms.ComboBox()
+        Me.FontsBox = New System.Windows.Forms.GroupBox()
+        Me.ForegroundTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ForumTopicsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ForumsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.French = New System.Windows.Forms.CheckBox()
+        Me.G3eWalk = New System.Windows.Forms.CheckBox()
+        Me.GPS = New System.Windows.Forms.ComboBox()
+        Me.GPSBox = New System.Windows.Forms.GroupBox()
+        Me.GPSText = New System.Windows.Forms.TextBox()
+        Me.Galician = New System.Windows.Forms.CheckBox()
+        Me.GamesGroupBox = New System.Windows.Forms.GroupBox()
+        Me.Georgia = New System.Windows.Forms.CheckBox()
+        Me.German = New System.Windows.Forms.CheckBox()
+        Me.GlobalFont = New System.Windows.Forms.CheckBox()
+        Me.Gmail = New System.Windows.Forms.CheckBox()
+        Me.GoToWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Google = New System.Windows.Forms.CheckBox()
+        Me.Greek = New System.Windows.Forms.CheckBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.Hebrew = New System.Windows.Forms.CheckBox()
+        Me.HelpCenterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpFiles = New System.Windows.Forms.CheckBox()
+        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HideInfoBox = New System.Windows.Forms.LinkLabel()
+        Me.HideSystemApps = New System.Windows.Forms.CheckBox()
+        Me.Hindi = New System.Windows.Forms.CheckBox()
+        Me.HomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HowToToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Hungarian = New System.Windows.Forms.CheckBox()
+        Me.ICQ = New System.Windows.Forms.CheckBox()
+        Me.IMGroupBox = New System.Windows.Forms.GroupBox()
+        Me.ITPolicyViewer = New System.Windows.Forms.CheckBox()
+        Me.IaHConnect = New System.Windows.Forms.Button()
+        Me.IaHHelp = New System.Windows.Forms.LinkLabel()
+        Me.IaHInstallList = New System.Windows.Forms.ListBox()
+        Me.IaHPhoneInfoBox = New System.Windows.Forms.GroupBox()
+        Me.IaHTab = New System.Windows.Forms.TabPage()
+        Me.Indic = New System.Windows.Forms.CheckBox()
+        Me.Indonesian = New System.Windows.Forms.CheckBox()
+        Me.InstallAHybridToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InstallBuiltHybrid = New System.Windows.Forms.Button()
+        Me.InstallCOD = New System.Windows.Forms.Button()
+        Me.InstallCODonDrag = New System.Windows.Forms.CheckBox()
+        Me.InstallFileOnDrag = New System.Windows.Forms.CheckBox()
+        Me.InstallIt = New System.Windows.Forms.CheckBox()
+        Me.InstallTheHybrid = New System.Windows.Forms.Button()
+        Me.InstallToPB = New System.Windows.Forms.Button()
+        Me.InstallToPBWorker = New System.ComponentModel.BackgroundWorker()
+        Me.Italian = New System.Windows.Forms.CheckBox()
+        Me.Japanese = New System.Windows.Forms.CheckBox()
+        Me.JapaneseFont = New System.Windows.Forms.CheckBox()
+        Me.JavaBox = New System.Windows.Forms.CheckBox()
+        Me.JavaLoaderBox = New System.Windows.Forms.ListBox()
+        Me.JavaLoaderProgress = New System.Windows.Forms.ProgressBar()
+        Me.JavaSize = New System.Windows.Forms.TextBox()
+        Me.JavaSizeShrunk = New System.Windows.Forms.TextBox()
+        Me.Keyboard = New System.Windows.Forms.ComboBox()
+        Me.KeyboardBox = New System.Windows.Forms.GroupBox()
+        Me.KeyboardText = New System.Windows.Forms.TextBox()
+        Me.KeyboardTitle = New System.Windows.Forms.TextBox()
+        Me.Klondike = New System.Windows.Forms.CheckBox()
+        Me.Korean = New System.Windows.Forms.CheckBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.LangGroupBox = New System.Windows.Forms.GroupBox()
+        Me.LatestTweetsBox = New System.Windows.Forms.GroupBox()
+        Me.Latin = New System.Windows.Forms.CheckBox()
+        Me.LaunchAppsBox = New System.Windows.Forms.GroupBox()
+        Me.LaunchBarAfterInstall = New System.Windows.Forms.CheckBox()
+        Me.LaunchBarPackager = New System.Windows.Forms.Button()
+        Me.LaunchLoaderAfterShrinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LaunchLoaderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LaunchOnPB = New System.Windows.Forms.Button()
+        Me.LaunchPBDrive = New System.Windows.Forms.Button()
+        Me.Legal = New System.Windows.Forms.CheckBox()
+        Me.ListPBApps = New System.Windows.Forms.Button()
+        Me.LiveShrink = New System.Windows.Forms.Button()
+        Me.LiveShrinkInfo = New System.Windows.Forms.Button()
+        Me.LiveShrinkWorker = New System.ComponentModel.BackgroundWorker()
+        Me.LoadAllSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadShrink = New System.Windows.Forms.Button()
+        Me.Loader = New System.Windows.Forms.Button()
+        Me.Loader1 = New System.Windows.Forms.Button()
+        Me.LunarCalendar = New System.Windows.Forms.CheckBox()
+        Me.MSN = New System.Windows.Forms.CheckBox()
+        Me.Maps = New System.Windows.Forms.CheckBox()
+        Me.MaskedTextBox1 = New System.Windows.Forms.MaskedTextBox()
+        Me.MaskedTextBox2 = New System.Windows.Forms.MaskedTextBox()
+        Me.MaskedTextBox3 = New System.Windows.Forms.MaskedTextBox()
+        Me.Media = New System.Windows.Forms.ComboBox()
+        Me.MediaBox = New System.Windows.Forms.GroupBox()
+        Me.MediaTxt = New System.Windows.Forms.TextBox()
+        Me.Medical = New System.Windows.Forms.CheckBox()
+        Me.MemoPad = New System.Windows.Forms.CheckBox()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.Misc = New System.Windows.Forms.CheckBox()
+        Me.MobileBackup = New System.Windows.Forms.CheckBox()
+        Me.MobileConf = New System.Windows.Forms.CheckBox()
+        Me.MobileMarket = New System.Windows.Forms.CheckBox()
+        Me.MobileReader = New System.Windows.Forms.CheckBox()
+        Me.Monoply = New System.Windows.Forms.CheckBox()
+        Me.Monotype = New System.Windows.Forms.CheckBox()
+        Me.MoveToDir = New System.Windows.Forms.CheckBox()
+        Me.Movitalk = New System.Windows.Forms.CheckBox()
+        Me.Music = New System.Windows.Forms.CheckBox()
+        Me.MusicCN = New System.Windows.Forms.CheckBox()
+        Me.MyFaves = New System.Windows.Forms.CheckBox()
+        Me.MySpace = New System.Windows.Forms.CheckBox()
+        Me.NameBox = New System.Windows.Forms.CheckBox()
+        Me.News = New System.Windows.Forms.CheckBox()
+        Me.Norwegian = New System.Windows.Forms.CheckBox()
+        Me.OSFolder = New System.Windows.Forms.TextBox()
+        Me.OSFolderBox = New System.Windows.Forms.ComboBox()
+        Me.OTABrowse = New System.Windows.Forms.Button()
+        Me.OTADesc = New System.Windows.Forms.RichTextBox()
+        Me.OTADescTitle = New System.Windows.Forms.TextBox()
+        Me.OTADevice = New System.Windows.Forms.TextBox()
+        Me.OTADownloader = New System.Windows.Forms.TabPage()
+        Me.OTADownloaderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OTAFiles = New System.Windows.Forms.ListBox()
+        Me.OTAHelp = New System.Windows.Forms.LinkLabel()
+        Me.OTAInfoBox = New System.Windows.Forms.GroupBox()
+        Me.OTALink = New System.Windows.Forms.TextBox()
+        Me.OTAName = New System.Windows.Forms.TextBox()
+        Me.OTANameTitle = New System.Windows.Forms.TextBox()
+        Me.OTAOS = New System.Windows.Forms.TextBox()
+        Me.OTAProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.OTASave = New System.Windows.Forms.TextBox()
+        Me.OTAUpgrade = New System.Windows.Forms.CheckBox()
+        Me.OTAVendor = New System.Windows.Forms.TextBox()
+        Me.OTAVendorTitle = New System.Windows.Forms.TextBox()
+        Me.OTAVersion = New System.Windows.Forms.TextBox()
+        Me.OTAVersionTitle = New System.Windows.Forms.TextBox()
+        Me.OTAWorker = New System.ComponentModel.BackgroundWorker()
+        Me.OTTBluetooth = New System.Windows.Forms.CheckBox()
+        Me.OTTCamera = New System.Windows.Forms.CheckBox()
+        Me.OTTVideoCamera = New System.Windows.Forms.CheckBox()
+        Me.OfflineMode = New System.Windows.Forms.CheckBox()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.OpenOTAFolder = New System.Windows.Forms.CheckBox()
+        Me.OpenSourceBB = New System.Windows.Forms.CheckBox()
+        Me.OptionsGroupBox = New System.Windows.Forms.GroupBox()
+        Me.OtherBox = New System.Windows.Forms.GroupBox()
+        Me.OtherHelp = New System.Windows.Forms.LinkLabel()
+        Me.OtherTab = New System.Windows.Forms.TabPage()
+        Me.OtherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OtherUser = New System.Windows.Forms.TextBox()
+        Me.PBBox = New System.Windows.Forms.CheckedListBox()
+        Me.PBDeviceInfo = New System.Windows.Forms.Button()
+        Me.PBDeviceInfoBox = New System.Windows.Forms.RichTextBox()
+        Me.PBFileBox = New System.Windows.Forms.ListBox()
+        Me.PBIPHelp = New System.Windows.Forms.LinkLabel()
+        Me.PDFToGo = New System.Windows.Forms.CheckBox()
+        Me.PIMClient = New System.Windows.Forms.CheckBox()
+        Me.PIN = New System.Windows.Forms.TextBox()
+        Me.PIN2 = New System.Windows.Forms.TextBox()
+        Me.PLBox = New System.Windows.Forms.GroupBox()
+        Me.PLauncher = New System.Windows.Forms.ComboBox()
+        Me.PassApps = New System.Windows.Forms.CheckBox()
+        Me.PassBox = New System.Windows.Forms.TextBox()
+        Me.PassBox2 = New System.Windows.Forms.TextBox()
+        Me.Peggle = New System.Windows.Forms.CheckBox()
+        Me.PhoneHelp = New System.Windows.Forms.LinkLabel()
+        Me.PhoneInfoBox = New System.Windows.Forms.GroupBox()
+        Me.PhoneToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Plans = New System.Windows.Forms.CheckBox()
+        Me.PlayBookHelp = New System.Windows.Forms.LinkLabel()
+        Me.PlayBookIP = New System.Windows.Forms.TextBox()
+        Me.PlayBookPassword = New System.Windows.Forms.MaskedTextBox()
+        Me.PlayBookProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.PlayBookTab = New System.Windows.Forms.TabPage()
+        Me.PlayBookToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlayBookWarning = New System.Windows.Forms.TextBox()
+        Me.Plazmic = New System.Windows.Forms.ComboBox()
+        Me.PlazmicBox = New System.Windows.Forms.GroupBox()
+        Me.PlazmicText = New System.Windows.Forms.TextBox()
+        Me.Podcasts = New System.Windows.Forms.CheckBox()
+        Me.Polish = New System.Windows.Forms.CheckBox()
+        Me.Portuguese = New System.Windows.Forms.CheckBox()
+        Me.ProcessLauncher = New System.Windows.Forms.TextBox()
+        Me.PullTweetWorker = New System.ComponentModel.BackgroundWorker()
+        Me.Putitback = New System.Windows.Forms.Button()
+        Me.Radio = New System.Windows.Forms.TextBox()
+        Me.RadioSwapBox = New System.Windows.Forms.GroupBox()
+        Me.ReadCount = New System.Windows.Forms.Label()
+        Me.ReadEventLog = New System.Windows.Forms.Button()
+        Me.ReadFiles = New System.Windows.Forms.Button()
+        Me.ReadLogWorker = New System.ComponentModel.BackgroundWorker()
+        Me.RecoverMemoryAmount = New System.Windows.Forms.NumericUpDown()
+        Me.RecoveryMem = New System.Windows.Forms.Button()
+        Me.RefreshFolders = New System.Windows.Forms.Button()
+        Me.RememberPlayBookPass = New System.Windows.Forms.CheckBox()
+        Me.RemoteBarLink = New System.Windows.Forms.TextBox()
+        Me.RemoteBarStatus = New System.Windows.Forms.Label()
+        Me.RemoveAllApps = New System.Windows.Forms.CheckBox()
+        Me.RemoveCOD = New System.Windows.Forms.Button()
+        Me.RemoveDocsToGo = New System.Windows.Forms.CheckBox()
+        Me.RemoveFilesWorker = New System.ComponentModel.BackgroundWorker()
+        Me.RemoveFonts = New System.Windows.Forms.CheckBox()
+        Me.RemoveGames = New System.Windows.Forms.CheckBox()
+        Me.RemoveIM = New System.Windows.Forms.CheckBox()
+        Me.RemoveLangs = New System.Windows.Forms.CheckBox()
+        Me.RemoveMedia = New System.Windows.Forms.CheckBox()
+        Me.ReportABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreApps = New System.Windows.Forms.Button()
+        Me.RestoreAppsWorker = New System.ComponentModel.BackgroundWorker()
+        Me.RestoreJava = New System.Windows.Forms.Button()
+        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
+        Me.Ringtones = New System.Windows.Forms.CheckBox()
+        Me.Romanian = New System.Windows.Forms.CheckBox()
+        Me.Russian = New System.Windows.Forms.CheckBox()
+        Me.SMime = New System.Windows.Forms.CheckBox()
+        Me.Save2Shrink = New System.Windows.Forms.CheckBox()
+        Me.SaveAllCods = New System.Windows.Forms.Button()
+        Me.SaveAllSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAllWorker = New System.ComponentModel.BackgroundWorker()
+        Me.SaveAppRead = New System.Windows.Forms.Button()
+        Me.SaveApps = New System.Windows.Forms.Button()
+        Me.SaveAppsWorker = New System.ComponentModel.BackgroundWorker()
+        Me.SaveCOD = New System.Windows.Forms.Button()
+        Me.SaveEventLog = New System.Windows.Forms.Button()
+        Me.SaveFilesWorker = New System.ComponentModel.BackgroundWorker()
+        Me.SaveLogWorker = New System.ComponentModel.BackgroundWorker()
+        Me.SavePBDeviceInfo = New System.Windows.Forms.Button()
+        Me.SavePlayBookIP = New System.Windows.Forms.CheckBox()
+        Me.SaveRead = New System.Windows.Forms.Button()
+        Me.SaveReadWorker = New System.ComponentModel.BackgroundWorker()
+        Me.SaveSettingsOnShrinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveShrink = New System.Windows.Forms.Button()
+        Me.SaveTo = New System.Windows.Forms.TextBox()
+        Me.SaveToGroupBox = New System.Windows.Forms.GroupBox()
+        Me.Screenshot = New System.Windows.Forms.Button()
+        Me.SelectAll = New System.Windows.Forms.Button()
+        Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SelectBox = New System.Windows.Forms.GroupBox()
+        Me.SelectNone = New System.Windows.Forms.Button()
+        Me.SelectNoneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SelectOSText = New System.Windows.Forms.TextBox()
+        Me.SettingsBox = New System.Windows.Forms.GroupBox()
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SetupWiz = New System.Windows.Forms.CheckBox()
+        Me.SheetToGo = New System.Windows.Forms.CheckBox()
+        Me.Shortener = New System.Windows.Forms.ComboBox()
+        Me.ShowAdvancedShrinkOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowTweets = New System.Windows.Forms.Button()
+        Me.Shrink = New System.Windows.Forms.Button()
+        Me.ShrinkAOSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShrinkAOSToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShrinkEventLog = New System.Windows.Forms.CheckBox()
+        Me.ShrinkHelp = New System.Windows.Forms.LinkLabel()
+        Me.ShrinkInfoBox = New System.Windows.Forms.GroupBox()
+        Me.ShrinkLink = New System.Windows.Forms.Button()
+        Me.ShrinkMyOSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShrinkOSWorker = New System.ComponentModel.BackgroundWorker()
+        Me.ShrinkProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.ShrinkTab = New System.Windows.Forms.TabPage()
+        Me.ShrinkTotal = New System.Windows.Forms.TextBox()
+        Me.ShrunkUrl = New System.Windows.Forms.TextBox()
+        Me.SignUpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SizeBox = New System.Windows.Forms.ListBox()
+        Me.SkinsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Slacker = New System.Windows.Forms.CheckBox()
+        Me.SlideshowsToGo = New System.Windows.Forms.CheckBox()
+        Me.Spanish = New System.Windows.Forms.CheckBox()
+        Me.StartBaH = New System.Windows.Forms.Button()
+        Me.StartCAJ = New System.Windows.Forms.Button()
+        Me.StartIaH = New System.Windows.Forms.Button()
+        Me.StartOTA = New System.Windows.Forms.Button()
+        Me.StartOther = New System.Windows.Forms.Button()
+        Me.StartPlayBook = New System.Windows.Forms.Button()
+        Me.StartShrink = New System.Windows.Forms.Button()
+        Me.StartTab = New System.Windows.Forms.TabPage()
+        Me.StartTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StartTools = New System.Windows.Forms.Button()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
+        Me.Stock = New System.Windows.Forms.CheckBox()
+        Me.StoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Sudoku = New System.Windows.Forms.CheckBox()
+        Me.SuretypeT12 = New System.Windows.Forms.CheckBox()
+        Me.Swap = New System.Windows.Forms.Button()
+        Me.SwapList = New System.Windows.Forms.Button()
+        Me.SwapWorker = New System.ComponentModel.BackgroundWorker()
+        Me.Swedish = New System.Windows.Forms.CheckBox()
+        Me.SyncTime = New System.Windows.Forms.Button()
+        Me.TMONameID = New System.Windows.Forms.CheckBox()
+        Me.TTY = New System.Windows.Forms.CheckBox()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.Tahoma = New System.Windows.Forms.CheckBox()
+        Me.Tasks = New System.Windows.Forms.CheckBox()
+        Me.TeleNav = New System.Windows.Forms.CheckBox()
+        Me.Tetris = New System.Windows.Forms.CheckBox()
+        Me.Texas = New System.Windows.Forms.CheckBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.TextBox13 = New System.Windows.Forms.TextBox()
+        Me.TextBox14 = New System.Windows.Forms.TextBox()
+        Me.TextBox15 = New System.Windows.Forms.TextBox()
+        Me.TextBox16 = New System.Windows.Forms.TextBox()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.TextBox19 = New System.Windows.Forms.TextBox()
+        Me.TextBox20 = New System.Windows.Forms.TextBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.Thai = New System.Windows.Forms.CheckBox()
+        Me.ThaiFont = New System.Windows.Forms.CheckBox()
+        Me.TheMobiZoneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TheSims = New System.Windows.Forms.CheckBox()
+        Me.Themes = New System.Windows.Forms.CheckBox()
+        Me.ThirdPartyAppsBox = New System.Windows.Forms.GroupBox()
+        Me.Times = New System.Windows.Forms.CheckBox()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ToolsTab = New System.Windows.Forms.TabPage()
+        Me.Trebuchet = New System.Windows.Forms.CheckBox()
+        Me.Turkish = New System.Windows.Forms.CheckBox()
+        Me.TweetBox = New System.Windows.Forms.RichTextBox()
+        Me.TweetLink = New System.Windows.Forms.Button()
+        Me.TweetOTA = New System.Windows.Forms.CheckBox()
+        Me.TweetShrink = New System.Windows.Forms.Button()
+        Me.Twitter = New System.Windows.Forms.CheckBox()
+        Me.TwitterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UKEnglish = New System.Windows.Forms.CheckBox()
+        Me.URL2OTAGroupBox = New System.Windows.Forms.GroupBox()
+        Me.URLShortenBox = New System.Windows.Forms.GroupBox()
+        Me.URLShortenWorker = New System.ComponentModel.BackgroundWorker()
+        Me.UninstallFromPB = New System.Windows.Forms.Button()
+        Me.UploadIt = New System.Windows.Forms.CheckBox()
+        Me.UrlShrinkText = New System.Windows.Forms.TextBox()
+        Me.UserPIN = New System.Windows.Forms.TextBox()
+        Me.UserPin2 = New System.Windows.Forms.TextBox()
+        Me.VAD = New System.Windows.Forms.CheckBox()
+        Me.VIPOnly = New System.Windows.Forms.TextBox()
+        Me.VNR = New System.Windows.Forms.CheckBox()
+        Me.VVM = New System.Windows.Forms.CheckBox()
+        Me.VZNav = New System.Windows.Forms.CheckBox()
+        Me.VZWNameID = New System.Windows.Forms.CheckBox()
+        Me.VZWPTT = New System.Windows.Forms.CheckBox()
+        Me.Vcast = New System.Windows.Forms.CheckBox()
+        Me.VcastMusic = New System.Windows.Forms.CheckBox()
+        Me.Vendor = New System.Windows.Forms.Label()
+        Me.VendorBox = New System.Windows.Forms.CheckBox()
+        Me.VendorText = New System.Windows.Forms.TextBox()
+        Me.Verdana = New System.Windows.Forms.CheckBox()
+        Me.Version = New System.Windows.Forms.Label()
+        Me.VersionBox = New System.Windows.Forms.CheckBox()
+        Me.VersionText = New System.Windows.Forms.TextBox()
+        Me.VidBox = New System.Windows.Forms.GroupBox()
+        Me.VideoCamera = New System.Windows.Forms.ComboBox()
+        Me.VideoRecorderText = New System.Windows.Forms.TextBox()
+        Me.Videos = New System.Windows.Forms.CheckBox()
+        Me.Vietnamese = New System.Windows.Forms.CheckBox()
+        Me.Vodafone = New System.Windows.Forms.CheckBox()
+        Me.Voice = New System.Windows.Forms.TextBox()
+        Me.WWYLTD = New System.Windows.Forms.GroupBox()
+        Me.WelsaZaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WelsaZaVIPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Wikitude = New System.Windows.Forms.CheckBox()
+        Me.WipeDevice = New System.Windows.Forms.Button()
+        Me.WordMole = New System.Windows.Forms.CheckBox()
+        Me.WordToGo = New System.Windows.Forms.CheckBox()
+        Me.Yahoo = New System.Windows.Forms.CheckBox()
+        Me.YouTube = New System.Windows.Forms.CheckBox()
+        Me.ZipIt = New System.Windows.Forms.CheckBox()
+        Me.bbhplustwitter = New System.Windows.Forms.CheckBox()
+        Me.eScreen = New System.Windows.Forms.CheckBox()
+        Me.mattyg = New System.Windows.Forms.CheckBox()
+        Me.n4_bb = New System.Windows.Forms.CheckBox()
+        Me.oblevio = New System.Windows.Forms.CheckBox()
+        Me.sellevik = New System.Windows.Forms.CheckBox()
+        Me.theiexplorers = New System.Windows.Forms.CheckBox()
+        Me.txtResults = New System.Windows.Forms.RichTextBox()
+        Me.MenuStrip1.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.StartTab.SuspendLayout()
+        Me.WWYLTD.SuspendLayout()
+        Me.ShrinkTab.SuspendLayout()
+        Me.CustomGroupBox.SuspendLayout()
+        Me.DefaultsBox.SuspendLayout()
+        Me.BBBox1.SuspendLayout()
+        Me.SelectBox.SuspendLayout()
+        Me.SettingsBox.SuspendLayout()
+        Me.DefFontsBox.SuspendLayout()
+        Me.Advanced.SuspendLayout()
+        Me.EngGroupBox.SuspendLayout()
+        Me.AppGroupBox.SuspendLayout()
+        Me.IMGroupBox.SuspendLayout()
+        Me.LangGroupBox.SuspendLayout()
+        Me.GamesGroupBox.SuspendLayout()
+        Me.ShrinkInfoBox.SuspendLayout()
+        Me.CaJTab.SuspendLayout()
+        Me.CODFilesGBox.SuspendLayout()
+        Me.ClearGroupBox.SuspendLayout()
+        Me.OptionsGroupBox.SuspendLayout()
+        Me.AfterCAJGroupBox.SuspendLayout()
+        Me.OTADownloader.SuspendLayout()
+        Me.GroupBox8.SuspendLayout()
+        Me.SaveToGroupBox.SuspendLayout()
+        Me.URL2OTAGroupBox.SuspendLayout()
+        Me.OTAInfoBox.SuspendLayout()
+        Me.BaHTab.SuspendLayout()
+        Me.RadioSwapBox.SuspendLayout()
+        Me.BaHBreakdown.SuspendLayout()
+        Me.MediaBox.SuspendLayout()
+        Me.BrowserBox.SuspendLayout()
+        Me.PlazmicBox.SuspendLayout()
+        Me.PLBox.SuspendLayout()
+        Me.KeyboardBox.SuspendLayout()
+        Me.FontsBox.SuspendLayout()
+        Me.AppMgrBox.SuspendLayout()
+        Me.GPSBox.SuspendLayout()
+        Me.VidBox.SuspendLayout()
+        Me.CamBox.SuspendLayout()
+        Me.BTBox.SuspendLayout()
+        Me.IaHTab.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.IaHPhoneInfoBox.SuspendLayout()
+        Me.ToolsTab.SuspendLayout()
+        Me.ThirdPartyAppsBox.SuspendLayout()
+        Me.OtherBox.SuspendLayout()
+        Me.PhoneInfoBox.SuspendLayout()
+        Me.CODFilesBox.SuspendLayout()
+        Me.FileSystemBox.SuspendLayout()
+        Me.EventLogBox.SuspendLayout()
+        Me.PlayBookTab.SuspendLayout()
+        Me.FilesGroupBox.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.BarFolderBox.SuspendLayout()
+        Me.OtherTab.SuspendLayout()
+        Me.LaunchAppsBox.SuspendLayout()
+        Me.LatestTweetsBox.SuspendLayout()
+        Me.URLShortenBox.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
+        CType(Me.Donation, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DORNEZALogoButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RecoverMemoryAmount, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        Me.InitializeComponentPart1()
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+        Me.InitializeComponentPart8()
+        Me.InitializeComponentPart9()
+    End Sub
+
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart1()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShrinkAOSToolStripMenuItem1, Me.SettingsToolStripMenuItem, Me.WelsaZaToolStripMenuItem, Me.HelpToolStripMenuItem1})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(834, 24)
+        Me.MenuStrip1.TabIndex = 191
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'ShrinkAOSToolStripMenuItem1
+        '
+        Me.ShrinkAOSToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectAllToolStripMenuItem, Me.SelectNoneToolStripMenuItem, Me.ShrinkMyOSToolStripMenuItem, Me.LaunchLoaderToolStripMenuItem, Me.ToolStripSeparator1, Me.ShowAdvancedShrinkOptionsToolStripMenuItem, Me.AutoTweetToolStripMenuItem1, Me.LaunchLoaderAfterShrinkToolStripMenuItem, Me.SaveSettingsOnShrinkToolStripMenuItem})
+        Me.ShrinkAOSToolStripMenuItem1.Name = "ShrinkAOSToolStripMenuItem1"
+        Me.ShrinkAOSToolStripMenuItem1.Size = New System.Drawing.Size(89, 20)
+        Me.ShrinkAOSToolStripMenuItem1.Text = "Shrink-A-OS"
+        '
+        'SelectAllToolStripMenuItem
+        '
+        Me.SelectAllToolStripMenuItem.Name = "SelectAllToolStripMenuItem"
+        Me.SelectAllToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.SelectAllToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.SelectAllToolStripMenuItem.Text = "Select All"
+        '
+        'SelectNoneToolStripMenuItem
+        '
+        Me.SelectNoneToolStripMenuItem.Name = "SelectNoneToolStripMenuItem"
+        Me.SelectNoneToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Delete), System.Windows.Forms.Keys)
+        Me.SelectNoneToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.SelectNoneToolStripMenuItem.Text = "Select None"
+        '
+        'ShrinkMyOSToolStripMenuItem
+        '
+        Me.ShrinkMyOSToolStripMenuItem.Name = "ShrinkMyOSToolStripMenuItem"
+        Me.ShrinkMyOSToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.ShrinkMyOSToolStripMenuItem.Text = "Shrink My OS!"
+        '
+        'LaunchLoaderToolStripMenuItem
+        '
+        Me.LaunchLoaderToolStripMenuItem.Name = "LaunchLoaderToolStripMenuItem"
+        Me.LaunchLoaderToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.LaunchLoaderToolStripMenuItem.Text = "Launch Loader"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(247, 6)
+        '
+        'ShowAdvancedShrinkOptionsToolStripMenuItem
+        '
+        Me.ShowAdvancedShrinkOptionsToolStripMenuItem.Name = "ShowAdvancedShrinkOptionsToolStripMenuItem"
+        Me.ShowAdvancedShrinkOptionsToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.ShowAdvancedShrinkOptionsToolStripMenuItem.Text = "Show Advanced Shrink Options"
+        '
+        'AutoTweetToolStripMenuItem1
+        '
+        Me.AutoTweetToolStripMenuItem1.Name = "AutoTweetToolStripMenuItem1"
+        Me.AutoTweetToolStripMenuItem1.Size = New System.Drawing.Size(250, 22)
+        Me.AutoTweetToolStripMenuItem1.Text = "Auto Tweet"
+        '
+        'LaunchLoaderAfterShrinkToolStripMenuItem
+        '
+        Me.LaunchLoaderAfterShrinkToolStripMenuItem.Name = "LaunchLoaderAfterShrinkToolStripMenuItem"
+        Me.LaunchLoaderAfterShrinkToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.LaunchLoaderAfterShrinkToolStripMenuItem.Text = "Launch Loader After Shrink"
+        '
+        'SaveSettingsOnShrinkToolStripMenuItem
+        '
+        Me.SaveSettingsOnShrinkToolStripMenuItem.Name = "SaveSettingsOnShrinkToolStripMenuItem"
+        Me.SaveSettingsOnShrinkToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.SaveSettingsOnShrinkToolStripMenuItem.Text = "Save Settings On Shrink"
+        '
+        'SettingsToolStripMenuItem
+        '
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AlwaysOnTopToolStripMenuItem, Me.StartTabToolStripMenuItem, Me.SkinsToolStripMenuItem, Me.SaveAllSettingsToolStripMenuItem, Me.LoadAllSettingsToolStripMenuItem})
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(68, 20)
+        Me.SettingsToolStripMenuItem.Text = "Settings"
+        '
+        'AlwaysOnTopToolStripMenuItem
+        '
+        Me.AlwaysOnTopToolStripMenuItem.Name = "AlwaysOnTopToolStripMenuItem"
+        Me.AlwaysOnTopToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.AlwaysOnTopToolStripMenuItem.Text = "Always On Top"
+        '
+        'StartTabToolStripMenuItem
+        '
+        Me.StartTabToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShrinkAOSToolStripMenuItem, Me.CreateAJADToolStripMenuItem, Me.OTADownloaderToolStripMenuItem, Me.BuildAHybridToolStripMenuItem, Me.InstallAHybridToolStripMenuItem, Me.PhoneToolsToolStripMenuItem, Me.PlayBookToolStripMenuItem, Me.OtherToolStripMenuItem})
+        Me.StartTabToolStripMenuItem.Name = "StartTabToolStripMenuItem"
+        Me.StartTabToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.StartTabToolStripMenuItem.Text = "Start Tab"
+        '
+        'ShrinkAOSToolStripMenuItem
+        '
+        Me.ShrinkAOSToolStripMenuItem.Name = "ShrinkAOSToolStripMenuItem"
+        Me.ShrinkAOSToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.ShrinkAOSToolStripMenuItem.Text = "Shrink-A-OS"
+        '
+        'CreateAJADToolStripMenuItem
+        '
+        Me.CreateAJADToolStripMenuItem.Name = "CreateAJADToolStripMenuItem"
+        Me.CreateAJADToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.CreateAJADToolStripMenuItem.Text = "Create-A-JAD"
+        '
+        'OTADownloaderToolStripMenuItem
+        '
+        Me.OTADownloaderToolStripMenuItem.Name = "OTADownloaderToolStripMenuItem"
+        Me.OTADownloaderToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.OTADownloaderToolStripMenuItem.Text = "OTA Downloader"
+        '
+        'BuildAHybridToolStripMenuItem
+        '
+        Me.BuildAHybridToolStripMenuItem.Name = "BuildAHybridToolStripMenuItem"
+        Me.BuildAHybridToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.BuildAHybridToolStripMenuItem.Text = "Build-A-Hybrid"
+        '
+        'InstallAHybridToolStripMenuItem
+        '
+        Me.InstallAHybridToolStripMenuItem.Name = "InstallAHybridToolStripMenuItem"
+        Me.InstallAHybridToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.InstallAHybridToolStripMenuItem.Text = "Install-A-Hybrid"
+        '
+        'PhoneToolsToolStripMenuItem
+        '
+        Me.PhoneToolsToolStripMenuItem.Name = "PhoneToolsToolStripMenuItem"
+        Me.PhoneToolsToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.PhoneToolsToolStripMenuItem.Text = "Phone Tools"
+        '
+        'PlayBookToolStripMenuItem
+        '
+        Me.PlayBookToolStripMenuItem.Name = "PlayBookToolStripMenuItem"
+        Me.PlayBookToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.PlayBookToolStripMenuItem.Text = "PlayBook"
+        '
+        'OtherToolStripMenuItem
+        '
+        Me.OtherToolStripMenuItem.Name = "OtherToolStripMenuItem"
+        Me.OtherToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.OtherToolStripMenuItem.Text = "Other"
+        '
+        'SkinsToolStripMenuItem
+        '
+        Me.SkinsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DefaultToolStripMenuItem, Me.BlackWhiteToolStripMenuItem, Me.BlackPinkToolStripMenuItem, Me.CustomToolStripMenuItem})
+        Me.SkinsToolStripMenuItem.Name = "SkinsToolStripMenuItem"
+        Me.SkinsToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.SkinsToolStripMenuItem.Text = "Skins"
+        '
+        'DefaultToolStripMenuItem
+        '
+        Me.DefaultToolStripMenuItem.Name = "DefaultToolStripMenuItem"
+        Me.DefaultToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.DefaultToolStripMenuItem.Text = "Default"
+        '
+        'BlackWhiteToolStripMenuItem
+        '
+        Me.BlackWhiteToolStripMenuItem.Name = "BlackWhiteToolStripMenuItem"
+        Me.BlackWhiteToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.BlackWhiteToolStripMenuItem.Text = "Black/White"
+        '
+        'BlackPinkToolStripMenuItem
+        '
+        Me.BlackPinkToolStripMenuItem.Name = "BlackPinkToolStripMenuItem"
+        Me.BlackPinkToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.BlackPinkToolStripMenuItem.Text = "Black/Pink"
+        '
+        'CustomToolStripMenuItem
+        '
+        Me.CustomToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackgroundToolStripMenuItem, Me.ForegroundTextToolStripMenuItem})
+        Me.CustomToolStripMenuItem.Name = "CustomToolStripMenuItem"
+        Me.CustomToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.CustomToolStripMenuItem.Text = "Custom"
+        '
+        'BackgroundToolStripMenuItem
+        '
+        Me.BackgroundToolStripMenuItem.Name = "BackgroundToolStripMenuItem"
+        Me.BackgroundToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
+        Me.BackgroundToolStripMenuItem.Text = "Background"
+        '
+        'ForegroundTextToolStripMenuItem
+        '
+        Me.ForegroundTextToolStripMenuItem.Name = "ForegroundTextToolStripMenuItem"
+        Me.ForegroundTextToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
+        Me.ForegroundTextToolStripMenuItem.Text = "Foreground Text"
+        '
+        'SaveAllSettingsToolStripMenuItem
+        '
+        Me.SaveAllSettingsToolStripMenuItem.Name = "SaveAllSettingsToolStripMenuItem"
+        Me.SaveAllSettingsToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.SaveAllSettingsToolStripMenuItem.Text = "Save All Settings"
+        '
+        'LoadAllSettingsToolStripMenuItem
+        '
+        Me.LoadAllSettingsToolStripMenuItem.Name = "LoadAllSettingsToolStripMenuItem"
+        Me.LoadAllSettingsToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.LoadAllSettingsToolStripMenuItem.Text = "Load All Settings"
+        '
+        'WelsaZaToolStripMenuItem
+        '
+        Me.WelsaZaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HomeToolStripMenuItem, Me.ForumsToolStripMenuItem, Me.DownloadsToolStripMenuItem, Me.StoreToolStripMenuItem, Me.HelpCenterToolStripMenuItem, Me.DeviceUnlocksToolStripMenuItem, Me.ChatBoxToolStripMenuItem, Me.WelsaZaVIPToolStripMenuItem})
+        Me.WelsaZaToolStripMenuItem.Name = "WelsaZaToolStripMenuItem"
+        Me.WelsaZaToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
+        Me.WelsaZaToolStripMenuItem.Text = "WelsaZa"
+        '
+        'HomeToolStripMenuItem
+        '
+        Me.HomeToolStripMenuItem.Name = "HomeToolStripMenuItem"
+        Me.HomeToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.HomeToolStripMenuItem.Text = "Home"
+        '
+        'ForumsToolStripMenuItem
+        '
+        Me.ForumsToolStripMenuItem.Name = "ForumsToolStripMenuItem"
+        Me.ForumsToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.ForumsToolStripMenuItem.Text = "Forums"
+        '
+        'DownloadsToolStripMenuItem
+        '
+        Me.DownloadsToolStripMenuItem.Name = "DownloadsToolStripMenuItem"
+        Me.DownloadsToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.DownloadsToolStripMenuItem.Text = "Downloads"
+        '
+        'StoreToolStripMenuItem
+        '
+        Me.StoreToolStripMenuItem.Name = "StoreToolStripMenuItem"
+        Me.StoreToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.StoreToolStripMenuItem.Text = "Store"
+        '
+        'HelpCenterToolStripMenuItem
+        '
+        Me.HelpCenterToolStripMenuItem.Name = "HelpCenterToolStripMenuItem"
+        Me.HelpCenterToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.HelpCenterToolStripMenuItem.Text = "Help Center"
+        '
+        'DeviceUnlocksToolStripMenuItem
+        '
+        Me.DeviceUnlocksToolStripMenuItem.Name = "DeviceUnlocksToolStripMenuItem"
+        Me.DeviceUnlocksToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.DeviceUnlocksToolStripMenuItem.Text = "Device Unlocks"
+        '
+        'ChatBoxToolStripMenuItem
+        '
+        Me.ChatBoxToolStripMenuItem.Name = "ChatBoxToolStripMenuItem"
+        Me.ChatBoxToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.ChatBoxToolStripMenuItem.Text = "Chat Box"
+        '
+        'WelsaZaVIPToolStripMenuItem
+        '
+        Me.WelsaZaVIPToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SignUpToolStripMenuItem, Me.GoToWebsiteToolStripMenuItem})
+        Me.WelsaZaVIPToolStripMenuItem.Name = "WelsaZaVIPToolStripMenuItem"
+        Me.WelsaZaVIPToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.WelsaZaVIPToolStripMenuItem.Text = "WelsaZa VIP"
+        '
+        'SignUpToolStripMenuItem
+        '
+        Me.SignUpToolStripMenuItem.Name = "SignUpToolStripMenuItem"
+        Me.SignUpToolStripMenuItem.Size = New System.Drawing.Size(148, 22)
+        Me.SignUpToolStripMenuItem.Text = "Sign Up"
+        '
+        'GoToWebsiteToolStripMenuItem
+        '
+        Me.GoToWebsiteToolStripMenuItem.Name = "GoToWebsiteToolStripMenuItem"
+        Me.GoToWebsiteToolStripMenuItem.Size = New System.Drawing.Size(148, 22)
+        Me.GoToWebsiteToolStripMenuItem.Text = "Go To Website"
+        '
+        'HelpToolStripMenuItem1
+        '
+        Me.HelpToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowToToolStripMenuItem1, Me.CheckForUpdatesToolStripMenuItem, Me.CheckAtStartToolStripMenuItem, Me.ChangeLogToolStripMenuItem, Me.ForumTopicsToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.ReportABugToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
+        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(40, 20)
+        Me.HelpToolStripMenuItem1.Text = "Help"
+        '
+        'HowToToolStripMenuItem1
+        '
+        Me.HowToToolStripMenuItem1.Name = "HowToToolStripMenuItem1"
+        Me.HowToToolStripMenuItem1.Size = New System.Drawing.Size(177, 22)
+        Me.HowToToolStripMenuItem1.Text = "How To..."
+        '
+        'CheckForUpdatesToolStripMenuItem
+        '
+        Me.CheckForUpdatesToolStripMenuItem.Name = "CheckForUpdatesToolStripMenuItem"
+        Me.CheckForUpdatesToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.CheckForUpdatesToolStripMenuItem.Text = "Check For Updates"
+        '
+        'CheckAtStartToolStripMenuItem
+        '
+        Me.CheckAtStartToolStripMenuItem.Name = "CheckAtStartToolStripMenuItem"
+        Me.CheckAtStartToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.CheckAtStartToolStripMenuItem.Text = "Check At Start"
+        '
+        'ChangeLogToolStripMenuItem
+        '
+        Me.ChangeLogToolStripMenuItem.Name = "ChangeLogToolStripMenuItem"
+        Me.ChangeLogToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.ChangeLogToolStripMenuItem.Text = "Change Log"
+        '
+        'ForumTopicsToolStripMenuItem
+        '
+    End Sub
+
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.ForumTopicsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BBHybridsToolStripMenuItem, Me.BlackBerryOSToolStripMenuItem, Me.BerryAddictedToolStripMenuItem, Me.CrackBerryToolStripMenuItem, Me.TheMobiZoneToolStripMenuItem})
