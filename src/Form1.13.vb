@@ -932,10 +932,10 @@ Partial Public Class Form1
                 ' Lines also returns blank lines and any trailing empty line. The file check below
                 ' filters these out.
                 For Each CustomShrinkItem As String In CustomShrinkBox.Lines
-                    ' Each line must name an existing file in the Java folder under InputFolder,
+                    ' Each line must name an existing file in the Java folder under InstallDir,
                     ' so blank lines and names that don't match a file are skipped. A line that
                     ' passes is handed to MovingFiles exactly as typed.
-                    If My.Computer.FileSystem.FileExists(My.Settings.InputFolder & "\Java\" & CustomShrinkItem) Then
+                    If My.Computer.FileSystem.FileExists(My.Settings.InstallDir & "\Java\" & CustomShrinkItem) Then
                         MovingFiles(CustomShrinkItem, "LiveShrink")
                     End If
 

@@ -66,11 +66,12 @@ Partial Public Class Form1
 
 #Region "JavaLoader"
     ''' <summary>
-    ''' Runs JavaLoader on the USB phone with the password of PassBox and returns what it printed.
+    ''' Runs JavaLoader on the USB phone with the given password and returns what it printed.
     ''' A non-zero exit code throws with the loader's own words.
     ''' </summary>
-    Function RunJavaLoader(ByVal Password As String, ByVal Arguments As String) As String
+    Function RunJavaLoader(ByVal Password As String, ByVal Arguments As String, Optional ByVal WorkFolder As String = Nothing) As String
         Dim Info As New ProcessStartInfo("JavaLoader.exe", "-u " & QuoteArgument("-w" & Password) & " " & Arguments)
+        If WorkFolder IsNot Nothing Then Info.WorkingDirectory = WorkFolder
         Info.UseShellExecute = False
         Info.CreateNoWindow = True
         Info.RedirectStandardOutput = True

@@ -1057,7 +1057,7 @@ Partial Class Form1
         'ClearEventLog
         '
         Me.ClearEventLog.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ClearEventLog.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.ClearEventLog.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearEventLog.Location = New System.Drawing.Point(3, 48)
         Me.ClearEventLog.Name = "ClearEventLog"
         Me.ClearEventLog.Size = New System.Drawing.Size(199, 24)
@@ -1715,7 +1715,7 @@ Partial Class Form1
         'BBTweaks
         '
         Me.BBTweaks.AutoSize = True
-        Me.BBTweaks.Location = New System.Drawing.Point(136, 19)
+        Me.BBTweaks.Location = New System.Drawing.Point(140, 19)
         Me.BBTweaks.Name = "BBTweaks"
         Me.BBTweaks.Size = New System.Drawing.Size(125, 17)
         Me.BBTweaks.TabIndex = 363
@@ -1726,7 +1726,7 @@ Partial Class Form1
         'BerryReview
         '
         Me.BerryReview.AutoSize = True
-        Me.BerryReview.Location = New System.Drawing.Point(266, 19)
+        Me.BerryReview.Location = New System.Drawing.Point(274, 19)
         Me.BerryReview.Name = "BerryReview"
         Me.BerryReview.Size = New System.Drawing.Size(125, 17)
         Me.BerryReview.TabIndex = 364
@@ -1737,7 +1737,7 @@ Partial Class Form1
         'Crackberry
         '
         Me.Crackberry.AutoSize = True
-        Me.Crackberry.Location = New System.Drawing.Point(396, 19)
+        Me.Crackberry.Location = New System.Drawing.Point(408, 19)
         Me.Crackberry.Name = "Crackberry"
         Me.Crackberry.Size = New System.Drawing.Size(125, 17)
         Me.Crackberry.TabIndex = 365
@@ -1748,7 +1748,7 @@ Partial Class Form1
         'Driphter_Com
         '
         Me.Driphter_Com.AutoSize = True
-        Me.Driphter_Com.Location = New System.Drawing.Point(526, 19)
+        Me.Driphter_Com.Location = New System.Drawing.Point(542, 19)
         Me.Driphter_Com.Name = "Driphter_Com"
         Me.Driphter_Com.Size = New System.Drawing.Size(125, 17)
         Me.Driphter_Com.TabIndex = 366
@@ -1759,7 +1759,7 @@ Partial Class Form1
         'mattyg
         '
         Me.mattyg.AutoSize = True
-        Me.mattyg.Location = New System.Drawing.Point(656, 19)
+        Me.mattyg.Location = New System.Drawing.Point(676, 19)
         Me.mattyg.Name = "mattyg"
         Me.mattyg.Size = New System.Drawing.Size(125, 17)
         Me.mattyg.TabIndex = 367
@@ -1781,7 +1781,7 @@ Partial Class Form1
         'OpenSourceBB
         '
         Me.OpenSourceBB.AutoSize = True
-        Me.OpenSourceBB.Location = New System.Drawing.Point(136, 42)
+        Me.OpenSourceBB.Location = New System.Drawing.Point(140, 42)
         Me.OpenSourceBB.Name = "OpenSourceBB"
         Me.OpenSourceBB.Size = New System.Drawing.Size(125, 17)
         Me.OpenSourceBB.TabIndex = 369
@@ -1792,7 +1792,7 @@ Partial Class Form1
         'theiexplorers
         '
         Me.theiexplorers.AutoSize = True
-        Me.theiexplorers.Location = New System.Drawing.Point(266, 42)
+        Me.theiexplorers.Location = New System.Drawing.Point(274, 42)
         Me.theiexplorers.Name = "theiexplorers"
         Me.theiexplorers.Size = New System.Drawing.Size(125, 17)
         Me.theiexplorers.TabIndex = 370
@@ -1803,7 +1803,7 @@ Partial Class Form1
         'sellevik
         '
         Me.sellevik.AutoSize = True
-        Me.sellevik.Location = New System.Drawing.Point(396, 42)
+        Me.sellevik.Location = New System.Drawing.Point(408, 42)
         Me.sellevik.Name = "sellevik"
         Me.sellevik.Size = New System.Drawing.Size(125, 17)
         Me.sellevik.TabIndex = 371
@@ -1814,7 +1814,7 @@ Partial Class Form1
         'oblevio
         '
         Me.oblevio.AutoSize = True
-        Me.oblevio.Location = New System.Drawing.Point(526, 42)
+        Me.oblevio.Location = New System.Drawing.Point(542, 42)
         Me.oblevio.Name = "oblevio"
         Me.oblevio.Size = New System.Drawing.Size(125, 17)
         Me.oblevio.TabIndex = 372

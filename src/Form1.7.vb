@@ -782,9 +782,9 @@ Partial Public Class Form1
                         ' FileExists tests a literal path, so a line holding * or ? never passes
                         ' and wildcards typed here are not expanded. A blank line points at the
                         ' Java folder itself, which is a directory, so it is skipped as well. The
-                        ' test looks under My.Settings.InputFolder\Java\ and only names found
+                        ' test looks under My.Settings.InstallDir\Java\, where MovingFiles moves from, and only names found
                         ' there are passed on.
-                        If My.Computer.FileSystem.FileExists(My.Settings.InputFolder & "\Java\" & line) Then
+                        If My.Computer.FileSystem.FileExists(My.Settings.InstallDir & "\Java\" & line) Then
                             MovingFiles(line, "Shrink")
                         End If
 

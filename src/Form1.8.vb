@@ -18,16 +18,16 @@ Partial Public Class Form1
         If DeviceComboBox.SelectedItem Is "9330 (Curve 3G)" Then GrabLatest(9330, "LatestOS.txt")
         If DeviceComboBox.SelectedItem Is "9300 (Curve 3G)" Then GrabLatest(9300, "LatestOS.txt")
         ' This entry covers two models, and only 9105 is passed.
-        If DeviceComboBox.SelectedItem Is "9105/9100 (Pearl 3G)" Then GrabLatest(9105, "LatestOS.txt")
+        If DeviceComboBox.SelectedItem Is "9100/9105 (Pearl 3G)" Then GrabLatest(9105, "LatestOS.txt")
         If DeviceComboBox.SelectedItem Is "9000 (Bold)" Then GrabLatest(9000, "LatestOS.txt")
         If DeviceComboBox.SelectedItem Is "8900 (Curve)" Then GrabLatest(8900, "LatestOS.txt")
-        If DeviceComboBox.SelectedItem Is "8530 (Curve)" Then GrabLatest(8530, "LatestOS.txt")
-        If DeviceComboBox.SelectedItem Is "8520 (Curve)" Then GrabLatest(8520, "LatestOS.txt")
+        If DeviceComboBox.SelectedItem Is "8530 (Gemini)" Then GrabLatest(8530, "LatestOS.txt")
+        If DeviceComboBox.SelectedItem Is "8520 (Gemini)" Then GrabLatest(8520, "LatestOS.txt")
         If DeviceComboBox.SelectedItem Is "8330 (Curve)" Then GrabLatest(8330, "LatestOS.txt")
     End Sub
 
     ''' <summary>
-    ''' Makes Enter press the action button of the current tab. On tab 0, or any index above 3,
+    ''' Makes Enter press the action button of the current tab. On tab 0, or any index above 4,
     ''' AcceptButton keeps whatever it was last set to.
     ''' </summary>
     Public Sub M_OnKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
@@ -36,6 +36,8 @@ Partial Public Class Form1
         ElseIf TabControl1.SelectedIndex = 2 Then
             AcceptButton = Create
         ElseIf TabControl1.SelectedIndex = 3 Then
+            AcceptButton = DownloadOTA
+        ElseIf TabControl1.SelectedIndex = 4 Then
             AcceptButton = BuildHybrid
         End If
     End Sub
