@@ -68,3 +68,70 @@ Friend Module Helpers
         Return Folder
     End Function
 End Module
+
+''' <summary>
+''' A test's own world: a temporary folder as the current folder, a Windows drive (SystemDrive) in
+''' it, the phone's and the tablet's state folders and the stand-ins' launch log, and fresh settings.
+''' </summary>
+Friend Class World
+    Public ReadOnly Root As String = NewFolder()
+    Public ReadOnly Drive As String = Path.Combine(Root, "drive")
+    Public ReadOnly Phone As String = Path.Combine(Root, "phone")
+    Public ReadOnly Tablet As String = Path.Combine(Root, "tablet")
+    Public ReadOnly LaunchLog As String = Path.Combine(Root, "launches.log")
+    Public Const Rim As String = "Program Files/Common Files/Research In Motion/"
+
+    Sub New()
+        Directory.CreateDirectory(Path.Combine(Phone, "modules"))
+        Directory.CreateDirectory(Path.Combine(Drive, Rim, "Shared/Loader Files"))
+        Environment.CurrentDirectory = Root
+        Environment.SetEnvironmentVariable("SystemDrive", Drive)
+        Environment.SetEnvironmentVariable("JAVALOADER_STATE", Phone)
+        Environment.SetEnvironmentVariable("PLAYBOOK_STATE", Tablet)
+        Environment.SetEnvironmentVariable("STANDIN_LOG", LaunchLog)
+        IxveRen.My.MySettings.Default.Reset()
+    End Sub
+
+    ''' <summary>Writes a file under the world, making its folders.</summary>
+    Function Put(ByVal RelativePath As String, Optional ByVal Content As String = "x") As String
+        Dim FullName As String = Path.Combine(Root, RelativePath)
+        Directory.CreateDirectory(Path.GetDirectoryName(FullName))
+        File.WriteAllText(FullName, Content)
+        Return FullName
+    End Function
+
+    ''' <summary>Places the launch-recording stand-in at a path of the world.</summary>
+    Sub PlaceProgram(ByVal RelativePath As String)
+        Dim Explorer As String = Environment.GetEnvironmentVariable("PATH").Split(":"c).Select(Function(d) Path.Combine(d, "explorer")).First(Function(f) File.Exists(f))
+        Dim Target As String = Put(RelativePath, File.ReadAllText(Explorer).Replace("""explorer""", """" & Path.GetFileName(RelativePath) & """"))
+        Process.Start("chmod", "+x """ & Target & """").WaitForExit()
+    End Sub
+
+    Function Launches() As String
+        Return If(File.Exists(LaunchLog), File.ReadAllText(LaunchLog), "")
+    End Function
+End Class
+
+''' <summary>
+''' The web stand-in, started once for the whole run with http_proxy pointing at it; each test
+''' writes the files it needs under Data.
+''' </summary>
+Friend Module WebStandIn
+    Public ReadOnly Data As String = StartWeb()
+
+    Private Function StartWeb() As String
+        Dim Folder As String = NewFolder()
+        Dim Port As Integer = 20000 + New Random().Next(20000)
+        Dim Server As Process = Process.Start(New ProcessStartInfo("web", Port & " """ & Folder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Server.StandardOutput.ReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Server.Kill()
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
+        Return Folder
+    End Function
+
+    Sub Serve(ByVal HostAndPath As String, ByVal Content As String)
+        Dim FullName As String = Path.Combine(Data, HostAndPath)
+        Directory.CreateDirectory(Path.GetDirectoryName(FullName))
+        File.WriteAllText(FullName, Content)
+    End Sub
+End Module
