@@ -11,7 +11,7 @@ Module Program
             Case "adb" : Return Adb.Run(Args)
             Case "cmd" : Return Cmd.Run()
             Case "web" : Return Web.Run(Args)
-            Case Else : Return Launched.Run(Name, Args)
+            Case Else : Return Launched.Run(AllArgs(0), Args)
         End Select
     End Function
 
