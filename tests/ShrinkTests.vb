@@ -18,8 +18,7 @@ Public Class ShrinkTests
     End Function
 
     Private Sub ShrinkAndWait(ByVal Main As IxveRen.Form1)
-        Main.Shrink.PerformClick()
-        WaitFor(Function() Not Main.ShrinkOSWorker.IsBusy AndAlso Main.Shrink.Enabled)
+        Completes(Main.ShrinkOSWorker, AddressOf Main.Shrink.PerformClick)
     End Sub
 
     <Fact>

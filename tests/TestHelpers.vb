@@ -2,34 +2,55 @@
 
 ''' <summary>
 ''' Answers the modal message boxes and file dialogs that a handler opens: it records each message
-''' box's text and presses the answer queued for it (OK when none is queued). An answer may first
-''' fill in the dialog object, as a user would pick a file.
+''' box's text and presses the answer queued for it (OK when none is queued). A file or folder
+''' dialog is answered as a user would: PickFiles types the names and presses Open, PressOK presses OK.
 ''' </summary>
 Friend Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
-    Private ReadOnly Answers As New Queue(Of Func(Of DialogResult))
+    Private ReadOnly Answers As New Queue(Of Func(Of Form, DialogResult))
     Private WithEvents Ticker As New Timer With {.Interval = 30}
+    Private ReadOnly Answered As New HashSet(Of Form)
 
     Sub New(ParamArray Results As DialogResult())
         For Each Result As DialogResult In Results
             Dim R As DialogResult = Result
-            Answers.Enqueue(Function() R)
+            Answers.Enqueue(Function(f) R)
         Next
         Ticker.Start()
     End Sub
 
-    Sub Enqueue(ByVal Answer As Func(Of DialogResult))
+    Sub Enqueue(ByVal Answer As Func(Of Form, DialogResult))
         Answers.Enqueue(Answer)
     End Sub
 
+    Shared Function PressOK(ByVal Dialog As Form) As DialogResult
+        Press(Dialog, "OK")
+        Return DialogResult.None
+    End Function
+
+    Shared Function PickFiles(ByVal ParamArray Files As String()) As Func(Of Form, DialogResult)
+        Return Function(Dialog)
+                   Dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = String.Join(" ", Files.Select(Function(f) """" & f & """"))
+                   Press(Dialog, "Open")
+                   Return DialogResult.None
+               End Function
+    End Function
+
+    Private Shared Sub Press(ByVal Dialog As Form, ByVal Caption As String)
+        Dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = Caption).PerformClick()
+    End Sub
+
     Private Sub Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
-        For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not Dialog.Modal OrElse Dialog.DialogResult <> DialogResult.None Then Continue For
+        Dim Open As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+        Answered.RemoveWhere(Function(f) Not Open.Contains(f))
+        For Each Dialog As Form In Open
+            If Not Answered.Add(Dialog) Then Continue For
             Dim TextField = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             If TextField IsNot Nothing Then Texts.Add(CStr(TextField.GetValue(Dialog)))
-            Dialog.DialogResult = If(Answers.Count > 0, Answers.Dequeue()(), DialogResult.OK)
+            Dim Result As DialogResult = If(Answers.Count > 0, Answers.Dequeue()(Dialog), DialogResult.OK)
+            If Result <> DialogResult.None Then Dialog.DialogResult = Result
         Next
     End Sub
 
@@ -59,6 +80,16 @@ Friend Module Helpers
         End While
         Application.DoEvents()
         Assert.True(Done(), "timed out")
+    End Sub
+
+    ''' <summary>Runs Action and waits until Worker's RunWorkerCompleted has run.</summary>
+    Sub Completes(ByVal Worker As ComponentModel.BackgroundWorker, ByVal Action As Action)
+        Dim Done As Boolean = False
+        Dim Handler As ComponentModel.RunWorkerCompletedEventHandler = Sub(s, e) Done = True
+        AddHandler Worker.RunWorkerCompleted, Handler
+        Action()
+        WaitFor(Function() Done)
+        RemoveHandler Worker.RunWorkerCompleted, Handler
     End Sub
 
     ''' <summary>A new empty folder under the temporary folder.</summary>
