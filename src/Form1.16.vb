@@ -11,6 +11,7 @@ Partial Public Class Form1
         End Get
     End Property
     Dim TweetLinkStart As String = "http://twitter.com/home?status="
+    Dim FileShareLink As String = "http://fileshare.example/upload"
     ReadOnly Property ProgramFolders As String()
         Get
             Return {SystemDrive & "Program Files (x86)\", SystemDrive & "Program Files\"}
