@@ -193,8 +193,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Backs up the install's files that match SearchString into Java\ChangedFiles. It then
-    ''' overwrites them with matching files from the selected loader folder. The backup pass must
-    ''' run first, or the originals are lost. Repeated runs add duplicate names to IaHInstallList.
+    ''' overwrites them with matching files from the selected loader folder. A file already backed
+    ''' up keeps its first backup, so the original survives later builds. Repeated runs add duplicate names to IaHInstallList.
     ''' </summary>
     Sub BuildAHybrid(ByVal SearchString As String, ByVal Selection As ComboBox)
         Dim RimDir As String = My.Settings.InstallDir
@@ -204,9 +204,12 @@ Partial Public Class Form1
         FileIO.SearchOption.SearchTopLevelOnly, _
         SearchString)
             Dim fromFile As New System.IO.FileInfo(fileLine)
+            ' The first backup is the original; a later build must not replace it.
+            If Not My.Computer.FileSystem.FileExists(RimDir & "\Java\ChangedFiles\" & fromFile.Name) Then
             My.Computer.FileSystem.CopyFile(fileLine, _
         RimDir & "\Java\ChangedFiles\" & fromFile.Name, _
         True)
+            End If
         Next fileLine
         ' Search loader folder for files to transfer.
         For Each fileLine As String In My.Computer.FileSystem.GetFiles( _
