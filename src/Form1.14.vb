@@ -71,8 +71,8 @@ Partial Public Class Form1
                 End If
             Next
             RemoteBarStatus.Text = "Downloading " & BAR & "..."
-            WC.DownloadFileAsync(New Uri(RemoteBarLink.Text), BAR)
             My.Settings.CodList = BAR
+            WC.DownloadFileAsync(New Uri(RemoteBarLink.Text), BAR)
         ElseIf RemoteBarLink.Text.EndsWith(".apk") Then
             UseWaitCursor = True
             PlayBookProgressBar.MarqueeAnimationSpeed = 20
@@ -82,8 +82,8 @@ Partial Public Class Form1
                 End If
             Next
             RemoteBarStatus.Text = "Downloading " & APK & "..."
-            WC.DownloadFileAsync(New Uri(RemoteBarLink.Text), APK)
             My.Settings.CodList = APK
+            WC.DownloadFileAsync(New Uri(RemoteBarLink.Text), APK)
         ElseIf PBBox.CheckedItems.Count = 0 Then
             MsgBox("No files selected to be installed.")
             Exit Sub
@@ -161,8 +161,8 @@ Partial Public Class Form1
         BarInstallInfo.RedirectStandardOutput = True
         BarInstall.StartInfo = BarInstallInfo
         BarInstall.EnableRaisingEvents = True
-        BarInstall.Start()
         AddHandler BarInstall.Exited, AddressOf AltInstallBarProcessExited
+        BarInstall.Start()
     End Sub
 
     Private Shared Function QuoteArgument(ByVal value As String) As String
@@ -189,16 +189,9 @@ Partial Public Class Form1
     End Function
 
     Private Sub AltInstallBarProcessExited(ByVal sender As Object, ByVal e As System.EventArgs)
-        UseWaitCursor = False
-        PlayBookProgressBar.MarqueeAnimationSpeed = 0
-        If LaunchBarAfterInstall.Checked = True Then
-            ToolStripStatusLabel1.Text = "Selected .BAR(s) have been installed/launched on the connected device. Enjoy!"
-            MsgBox("Selected .BARs(s) have been installed/launched on the connected PlayBook. Enjoy!")
-        Else
-            ToolStripStatusLabel1.Text = "Selected .BAR(s) have been installed to the connected device. Enjoy!"
-            MsgBox("Selected .BARs(s) have been installed to the connected PlayBook. Enjoy!")
-        End If
-
+        ' The tool's answer decides the message, as for the other installs.
+        Results = CType(sender, Process).StandardOutput.ReadToEnd()
+        Invoke(Installed)
     End Sub
 #End Region
 
@@ -222,7 +215,8 @@ Partial Public Class Form1
         InstallPlayBookAPKStream.WriteLine("adb connect " & Chr(34) & PlayBookIP.Text & ":5555" & Chr(34))
         InstallPlayBookAPKStream.WriteLine("adb root")
         Dim PBBoxAPK As String
-        For Each PBBoxAPK In PBBox.CheckedItems
+        ' A downloaded .apk (APKFile, in the current folder) is installed with the ticked ones.
+        For Each PBBoxAPK In PBBox.CheckedItems.Cast(Of String)().Concat(If(APKFile Is Nothing, {}, {My.Computer.FileSystem.CurrentDirectory & "\" & APKFile}))
             If PBBoxAPK.Contains(".apk") Then
                 InstallPlayBookAPKStream.WriteLine("set apkfile=" & Chr(34) & PBBoxAPK & Chr(34))
                 InstallPlayBookAPKStream.WriteLine("adb install %apkfile%")

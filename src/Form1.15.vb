@@ -214,7 +214,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SavePBRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavePBDeviceInfo.Click
-        ToolStripStatusLabel1.Text = "Saving PlayBook read to PlayBookDeviceInfo.txt.txt..."
+        ToolStripStatusLabel1.Text = "Saving PlayBook read to PlayBookDeviceInfo.txt..."
         If My.Computer.FileSystem.FileExists("PlayBookDeviceInfo.txt") Then
             My.Computer.FileSystem.DeleteFile("PlayBookDeviceInfo.txt")
         End If

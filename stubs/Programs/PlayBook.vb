@@ -171,7 +171,7 @@ Module Cmd
                 Case "exit"
                     Exit Do
                 Case "cd"
-                    Dim Folder As String = String.Join(" ", Words.Skip(1))
+                    Dim Folder As String = Line.Substring(2).Trim().Trim(""""c)
                     If Folder <> "" AndAlso Directory.Exists(Folder) Then Environment.CurrentDirectory = Folder
                 Case "set"
                     Dim Pair As String = Line.Substring(4)
