@@ -55,8 +55,9 @@ Partial Public Class Form1
 
     Sub PullTweets(ByVal User As String)
         Dim request2 As WebRequest = WebRequest.Create("http://api.twitter.com/1/statuses/user_timeline/" & User & ".xml")
-        Dim response2 As WebResponse = request2.GetResponse()
         Try
+            ' An account with no timeline answers 404; it is skipped like an empty one.
+            Dim response2 As WebResponse = request2.GetResponse()
             Using reader As StreamReader = New StreamReader(response2.GetResponseStream())
                 ' There is no exit test here. At end of stream ReadLine returns Nothing, Contains
                 ' then throws, and the empty Catch ends the loop.
