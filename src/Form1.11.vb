@@ -129,30 +129,7 @@ Partial Public Class Form1
                         ToolStripStatusLabel1.Text = "Creating .alx file for your Desktop Install..."
                         ' The .alx is written into the same folder as the downloaded .cod files.
                         Dim writer As New System.IO.StreamWriter(My.Settings.OTADir & "\" & name & FileText.Text & ".alx")
-                        writer.WriteLine("<loader version=""1.0"">")
-                        writer.WriteLine(vbTab & "<application id=""" & AppText.Text & """>")
-                        writer.WriteLine(vbTab & vbTab & "<name>" & AppText.Text & "</name>")
-                        writer.WriteLine(vbTab & vbTab & "<description>" & Description.Text & "</description>")
-                        writer.WriteLine(vbTab & vbTab & "<version>" & VersionText.Text & "</version>")
-                        writer.WriteLine(vbTab & vbTab & "<vendor>" & VendorText.Text & "</vendor>")
-                        writer.WriteLine(vbTab & vbTab & "<fileset Java=""1.0"">")
-                        ' JavaBox decides whether the loader installs into the Java directory or
-                        ' leaves the directory element empty.
-                        If JavaBox.Checked Then
-                            writer.WriteLine(vbTab & vbTab & vbTab & "<directory>Java</directory>")
-                        Else
-                            writer.WriteLine(vbTab & vbTab & vbTab & "<directory></directory>")
-                        End If
-                        writer.WriteLine(vbTab & vbTab & vbTab & "<files>")
-                        For Each item As String In OTAFiles.Items
-                            If item.Contains(".cod") Then
-                                writer.WriteLine(vbTab & vbTab & vbTab & vbTab & " " & item)
-                            End If
-                        Next
-                        writer.WriteLine(vbTab & vbTab & vbTab & "</files>")
-                        writer.WriteLine(vbTab & vbTab & "</fileset>")
-                        writer.WriteLine(vbTab & "</application>")
-                        writer.WriteLine("</loader>")
+                        WriteAlx(writer, OTAFiles.Items.Cast(Of String)().Where(Function(item) item.Contains(".cod")).ToList())
                         writer.Close()
                         FileBox.Items.Add(FileText.Text & ".alx")
                         ' This is added together with FileBox so that both lists keep matching

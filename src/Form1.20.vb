@@ -62,7 +62,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The desktop loader file, in the layout OTAWorker writes.
+    ''' The desktop loader file (.alx) that Create and OTAWorker write.
     ''' </summary>
     Sub WriteAlx(ByVal writer As StreamWriter, ByVal Cods As List(Of String))
         writer.WriteLine("<loader version=""1.0"">")
