@@ -110,6 +110,8 @@ Friend Class World
     Public ReadOnly Phone As String = Path.Combine(Root, "phone")
     Public ReadOnly Tablet As String = Path.Combine(Root, "tablet")
     Public ReadOnly LaunchLog As String = Path.Combine(Root, "launches.log")
+    ''' <summary>The web stand-in's data folder; reading it starts the stand-in before any request.</summary>
+    Public ReadOnly WebData As String = WebStandIn.Data
     Public Const Rim As String = "Program Files/Common Files/Research In Motion/"
 
     Sub New()
