@@ -64,6 +64,21 @@ Public Class CreateAJadTests
     End Sub
 
     <Fact>
+    Public Sub TheZipIsUploadedAndItsLinkTweeted()
+        Using Main As IxveRen.Form1 = Filled(), Answers As New Dialogs()
+            Main.FileType.SelectedIndex = 1
+            Main.UploadIt.Checked = True
+            Main.GetType().GetMethod("UploadIt_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main.UploadIt, EventArgs.Empty})
+            Assert.True(Main.ZipIt.Checked)
+            Main.TweetOTA.Checked = True
+            Main.Create.PerformClick()
+            Assert.Equal("Your files have been uploaded: http://fileshare.example/uploads/App.zip", Answers.Texts.Single())
+            Assert.Equal(File.ReadAllBytes(Path.Combine(Output, "App.zip")), File.ReadAllBytes(Path.Combine(W.WebData, "fileshare.example/uploads/App.zip")))
+            WaitFor(Function() W.Launches().Contains("twitter.com/home?status=Download%20App%20here"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClearResetsOnlyTheTickedFields()
         Using Main As IxveRen.Form1 = Filled()
             Main.NameBox.Checked = True
