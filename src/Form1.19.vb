@@ -70,13 +70,17 @@ Partial Public Class Form1
     ''' </summary>
     Sub InstallCodFiles(ByVal Files As IEnumerable(Of String))
         Try
-            RunJavaLoader(DevicePass.Text, "load " & String.Join(" ", Files.Select(Function(f) QuoteArgument(f))))
+            LoadCods(DevicePass.Text, Files)
             ToolStripStatusLabel1.Text = Files.Count() & " .COD file(s) installed."
             ReadDeviceFiles()
         Catch ex As Exception
             ReportPhoneError(ex)
         End Try
     End Sub
+
+    Function LoadCods(ByVal Password As String, ByVal Files As IEnumerable(Of String)) As String
+        Return RunJavaLoader(Password, "load " & String.Join(" ", Files.Select(Function(f) QuoteArgument(f))))
+    End Function
 
     Sub StartPhoneJob(ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal Job As Func(Of String))
         If Worker.IsBusy Then Exit Sub
@@ -156,12 +160,21 @@ Partial Public Class Form1
     End Sub
 
     Private Sub InstallCOD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstallCOD.Click
+        Dim Files As String() = ChooseCodFiles()
+        If Files.Length > 0 Then InstallCodFiles(Files)
+    End Sub
+
+    ''' <summary>
+    ''' Lets the user pick .cod files; none when the dialog is cancelled.
+    ''' </summary>
+    Function ChooseCodFiles() As String()
         OpenFileDialog1.Filter = "BlackBerry Files (*.cod)|*.cod"
         OpenFileDialog1.FilterIndex = 1
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Multiselect = True
-        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then InstallCodFiles(OpenFileDialog1.FileNames)
-    End Sub
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then Return OpenFileDialog1.FileNames
+        Return New String() {}
+    End Function
 
     Private Sub DataGridView1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DataGridView1.DragEnter
         JavaLoaderBoxDragEnter(sender, e)
@@ -246,7 +259,7 @@ Partial Public Class Form1
         If Folder Is Nothing Then Return
         Dim Files As String() = Directory.GetFiles(Folder, "*.cod")
         StartPhoneJob(RestoreAppsWorker, Function()
-                                             RunJavaLoader(DevicePass.Text, "load " & String.Join(" ", Files.Select(Function(f) QuoteArgument(f))))
+                                             LoadCods(DevicePass.Text, Files)
                                              Return Files.Length & " third party app file(s) restored."
                                          End Function)
     End Sub

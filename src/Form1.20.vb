@@ -157,13 +157,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CaJBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaJBrowse.Click
-        OpenFileDialog1.Filter = "BlackBerry Files (*.cod)|*.cod"
-        OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.FileName = ""
-        OpenFileDialog1.Multiselect = True
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
+        Dim Files As String() = ChooseCodFiles()
+        If Files.Length = 0 Then Return
         DragCOD.Hide()
-        For Each FullName As String In OpenFileDialog1.FileNames
+        For Each FullName As String In Files
             FilePathBox.Items.Add(FullName)
             FileBox.Items.Add(Path.GetFileName(FullName))
             SizeBox.Items.Add(New FileInfo(FullName).Length)

@@ -145,22 +145,19 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SwapList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwapList.Click
-        OpenFileDialog1.Filter = "BlackBerry Files (*.cod)|*.cod"
-        OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.FileName = ""
-        OpenFileDialog1.Multiselect = True
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
+        Dim Files As String() = ChooseCodFiles()
+        If Files.Length = 0 Then Return
         Dim JavaFolder As String = My.Settings.InstallDir & "\Java\"
         Dim Before As List(Of String) = JavaFiles()
         Directory.CreateDirectory(ChangedFolder)
-        For Each Source As String In OpenFileDialog1.FileNames
+        For Each Source As String In Files
             Dim Name As String = Path.GetFileName(Source)
             If File.Exists(JavaFolder & Name) AndAlso Not File.Exists(ChangedFolder & Name) Then File.Copy(JavaFolder & Name, ChangedFolder & Name)
             File.Copy(Source, JavaFolder & Name, True)
             IaHInstallList.Items.Add(Name)
         Next
         RecordAdded(Before)
-        ToolStripStatusLabel1.Text = OpenFileDialog1.FileNames.Length & " file(s) swapped in."
+        ToolStripStatusLabel1.Text = Files.Length & " file(s) swapped in."
     End Sub
 
     Dim FullVersionLists As New Dictionary(Of ComboBox, Object())
@@ -197,7 +194,7 @@ Partial Public Class Form1
         End If
         Dim JavaFolder As String = My.Settings.InstallDir & "\Java\"
         Try
-            Dim Answer As String = RunJavaLoader(DevicePass2.Text, "load " & String.Join(" ", IaHInstallList.Items.Cast(Of String)().Distinct().Select(Function(n) QuoteArgument(JavaFolder & n))))
+            Dim Answer As String = LoadCods(DevicePass2.Text, IaHInstallList.Items.Cast(Of String)().Distinct().Select(Function(n) JavaFolder & n))
             ToolStripStatusLabel1.Text = "Your hybrid has been installed."
             MsgBox("Your hybrid has been installed." & vbNewLine & Answer.Trim())
         Catch ex As Exception
