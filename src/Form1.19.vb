@@ -176,10 +176,6 @@ Partial Public Class Form1
         Return New String() {}
     End Function
 
-    Private Sub DataGridView1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DataGridView1.DragEnter
-        JavaLoaderBoxDragEnter(sender, e)
-    End Sub
-
     Private Sub CodFiles_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles JavaLoaderBox.DragDrop, DataGridView1.DragDrop
         Dim Dropped As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
         If Dropped.Any(Function(f) Not f.EndsWith(".cod", StringComparison.OrdinalIgnoreCase)) Then

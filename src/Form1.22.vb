@@ -2,10 +2,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "PlayBook drag and drop"
-    Private Sub DragDropBar_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DragDropBar.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.All
-    End Sub
-
     Private Sub DragDropBar_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DragDropBar.DragDrop
         Dim Dropped As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
         If Dropped.Any(Function(f) Not (f.EndsWith(".bar") Or f.EndsWith(".apk"))) Then

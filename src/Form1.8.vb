@@ -639,9 +639,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Lets files be dragged over JavaLoaderBox. Other data leaves Effect at None.
+    ''' Lets files be dragged over JavaLoaderBox, DataGridView1 and the PlayBook's DragDropBar. Other
+    ''' data leaves Effect at None.
     ''' </summary>
-    Public Sub JavaLoaderBoxDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles JavaLoaderBox.DragEnter
+    Public Sub JavaLoaderBoxDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles JavaLoaderBox.DragEnter, DataGridView1.DragEnter, DragDropBar.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.All
         End If
