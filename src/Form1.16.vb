@@ -128,9 +128,14 @@ Partial Public Class Form1
 #Region "Shrink helpers"
     ''' <summary>
     ''' Counts the files of the OS's Java folder (RemovedFiles and ChangedFiles, its subfolders,
-    ''' left out) and shows their size before (False) or after (True) a shrink.
+    ''' left out) and shows their size before (False) or after (True) a shrink. Safe to call from a
+    ''' worker thread.
     ''' </summary>
     Sub GetFolderSize(ByVal FolderPath As String, ByVal After As Boolean)
+        If InvokeRequired Then
+            Invoke(New Action(Of String, Boolean)(AddressOf GetFolderSize), FolderPath, After)
+            Return
+        End If
         Dim Total As Long = 0
         Dim Count As Integer = 0
         If Directory.Exists(FolderPath) Then
@@ -161,8 +166,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Deletes vendor.xml from the Application Loader's folder so that the loader accepts any OS.
+    ''' Safe to call from a worker thread.
     ''' </summary>
     Sub DeleteVendorXml()
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf DeleteVendorXml))
+            Return
+        End If
         Dim Deleted As Boolean = False
         For Each Folder As String In ProgramFolders
             If File.Exists(Folder & AppLoaderFolder & "vendor.xml") Then
