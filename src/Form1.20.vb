@@ -23,9 +23,42 @@ Partial Public Class Form1
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' The size each FileBox entry was listed with, in list order; Nothing for a name read from a
+    ''' dropped .alx, which comes without one.
+    ''' </summary>
+    Dim CodSizes As New List(Of Object)
+    Dim SizesRecorded As Integer
+
+    ''' <summary>
+    ''' Pairs the names and sizes listed since the last call: a dropped .cod or .jad and Add .COD
+    ''' Files list one size a name, a dropped .alx lists names alone. Runs after every drop.
+    ''' </summary>
+    Sub RecordCodSizes()
+        Dim NewNames As Integer = FileBox.Items.Count - CodSizes.Count
+        Dim NewSizes As Integer = SizeBox.Items.Count - SizesRecorded
+        For i As Integer = 0 To NewNames - 1
+            CodSizes.Add(If(NewSizes = NewNames, SizeBox.Items(SizesRecorded + i), Nothing))
+        Next
+        SizesRecorded = SizeBox.Items.Count
+    End Sub
+
+    ''' <summary>
+    ''' A listed .cod's size: the one it was listed with, else its file's length, else Nothing.
+    ''' </summary>
+    Function CodSize(ByVal CodName As String) As Object
+        For i As Integer = 0 To FileBox.Items.Count - 1
+            If FileBox.Items(i).ToString() = CodName AndAlso CodSizes(i) IsNot Nothing Then Return CodSizes(i)
+        Next
+        Dim FullName As String = CodPath(CodName)
+        Return If(FullName Is Nothing, Nothing, CObj(New FileInfo(FullName).Length))
+    End Function
+
     Private Sub Create_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Create.Click
         Dim Folder As String = If(Save2Shrink.Checked, OSFolder.Text, SaveTo.Text)
-        Dim Cods As List(Of String) = FileBox.Items.Cast(Of Object)().Select(Function(i) i.ToString()).Where(Function(i) i.EndsWith(".cod")).ToList()
+        Dim Cods As List(Of String) = FileBox.Items.Cast(Of Object)().Select(Function(i) i.ToString()).Where(Function(i) i.EndsWith(".cod")).Distinct().ToList()
+        RecordCodSizes()
+        Dim Unsized As List(Of String) = Cods.Where(Function(c) CodSize(c) Is Nothing).ToList()
         If FileType.SelectedIndex <= 0 Then
             Refuse("You must choose a file type to create.")
         ElseIf Folder = "" OrElse Folder = "Browse for Save To folder..." OrElse Not Directory.Exists(Folder) Then
@@ -34,6 +67,8 @@ Partial Public Class Form1
             Refuse("You must add the .cod files of your application.")
         ElseIf FileText.Text = "" OrElse FileText.Text = "File Name" Then
             Refuse("You must enter a file name.")
+        ElseIf {1, 3, 5}.Contains(FileType.SelectedIndex) AndAlso Unsized.Count > 0 Then
+            Refuse("You must add " & String.Join(", ", Unsized) & " with Add .COD Files: the .jad needs the size of each .cod file.")
         Else
             Folder = Folder.TrimEnd("\"c, "/"c) & "\"
             My.Settings.CaJDir = Folder
@@ -47,15 +82,20 @@ Partial Public Class Form1
                     Return
                 End If
             Next
-            For Each Extension As String In Extensions
-                Using writer As New StreamWriter(Folder & FileText.Text & Extension)
-                    If Extension = ".alx" Then WriteAlx(writer, Cods)
-                    If Extension = ".jad" Then WriteJad(writer, Cods)
-                    If Extension = ".bat" Then writer.WriteLine("JavaLoader.exe -u load " & String.Join(" ", Cods))
-                End Using
-            Next
             Dim Written As List(Of String) = Extensions.Select(Function(x) FileText.Text & x).ToList()
-            AfterCreate(Folder, Cods, Written)
+            Try
+                For Each Extension As String In Extensions
+                    Using writer As New StreamWriter(Folder & FileText.Text & Extension)
+                        If Extension = ".alx" Then WriteAlx(writer, Cods)
+                        If Extension = ".jad" Then WriteJad(writer, Cods)
+                        If Extension = ".bat" Then writer.WriteLine("JavaLoader.exe -u load " & String.Join(" ", Cods))
+                    End Using
+                Next
+                AfterCreate(Folder, Cods, Written)
+            Catch ex As Exception
+                Refuse("Your files could not be created: " & ex.Message)
+                Return
+            End Try
             CreateSuccessful.Checked = True
             ToolStripStatusLabel1.Text = String.Join(", ", Written) & " created in " & Folder
         End If
@@ -88,7 +128,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The OTA descriptor: the MIDlet lines, then each .cod's URL and size in list order.
+    ''' The OTA descriptor: the MIDlet lines, then each .cod's URL and own size in list order.
     ''' </summary>
     Sub WriteJad(ByVal writer As StreamWriter, ByVal Cods As List(Of String))
         writer.WriteLine("MIDlet-Name: " & AppText.Text)
@@ -97,10 +137,8 @@ Partial Public Class Form1
         writer.WriteLine("MIDlet-Vendor: " & VendorText.Text)
         For i As Integer = 0 To Cods.Count - 1
             Dim Suffix As String = If(i = 0, "", "-" & i)
-            Dim Index As Integer = FileBox.Items.IndexOf(Cods(i))
-            Dim Size As String = If(Index < SizeBox.Items.Count, SizeBox.Items(Index).ToString(), New FileInfo(CodPath(Cods(i))).Length.ToString())
             writer.WriteLine("RIM-COD-URL" & Suffix & ": " & Cods(i))
-            writer.WriteLine("RIM-COD-Size" & Suffix & ": " & Size)
+            writer.WriteLine("RIM-COD-Size" & Suffix & ": " & CodSize(Cods(i)).ToString())
         Next
     End Sub
 
@@ -160,6 +198,7 @@ Partial Public Class Form1
         Dim Files As String() = ChooseCodFiles()
         If Files.Length = 0 Then Return
         DragCOD.Hide()
+        RecordCodSizes()
         For Each FullName As String In Files
             FilePathBox.Items.Add(FullName)
             FileBox.Items.Add(Path.GetFileName(FullName))
@@ -180,6 +219,8 @@ Partial Public Class Form1
             SizeBox.Items.Clear()
             FilePathBox.Items.Clear()
             Alx2Jadbox.Items.Clear()
+            CodSizes.Clear()
+            SizesRecorded = 0
             DragCOD.Show()
             FileCount.Text = ""
         End If

@@ -104,6 +104,30 @@ Public Class CreateAJadTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AJadAfterADroppedAlxWaitsForItsCodFilesAndGivesEachItsOwnSize()
+        Dim Alx As String = W.Put("golf/Golf.alx", "<loader><application><name>Golf</name><description>Putt</description><version>1.0</version><vendor>Club</vendor><fileset><files>" & vbLf & " golf.cod" & vbLf & " golf-1.cod" & vbLf & "</files></fileset></application></loader>")
+        Dim Golf As String() = {W.Put("golf/golf.cod", "1234567"), W.Put("golf/golf-1.cod", "12")}
+        Directory.CreateDirectory(Output)
+        Using Main As IxveRen.Form1 = StartForm(), Answers As New Dialogs()
+            Main.TabControl1.SelectedTab = Main.CaJTab
+            Main.AddCODsToList.Checked = True
+            Main.DragCOD_DragDrop(Main.DragCOD, Drop({Alx}))
+            Answers.Enqueue(Dialogs.PickFiles(W.Put("Foxtrot.cod", "12345")))
+            Main.CaJBrowse.PerformClick()
+            Main.FileText.Text = "GolfOut"
+            Main.SaveTo.Text = Output
+            Main.FileType.SelectedIndex = 1
+            Main.Create.PerformClick()
+            Assert.Equal("You must add golf.cod, golf-1.cod with Add .COD Files: the .jad needs the size of each .cod file.", Answers.Texts.Single())
+            Assert.Empty(Directory.GetFiles(Output))
+            Answers.Enqueue(Dialogs.PickFiles(Golf))
+            Main.CaJBrowse.PerformClick()
+            Main.Create.PerformClick()
+            Assert.Equal({"RIM-COD-URL: golf.cod", "RIM-COD-Size: 7", "RIM-COD-URL-1: golf-1.cod", "RIM-COD-Size-1: 2", "RIM-COD-URL-2: Foxtrot.cod", "RIM-COD-Size-2: 5"}, File.ReadAllLines(Path.Combine(Output, "GolfOut.jad")).Skip(4))
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(0, True, "You must choose a file type to create.")>
     <InlineData(1, False, "You must choose a folder to save your files to.")>
