@@ -196,7 +196,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Install APK"
-    Private Sub APKInstall(ByVal APKFile As String)
+    Friend Sub APKInstall(ByVal APKFile As String, Optional ByVal APKFiles As IEnumerable(Of String) = Nothing, Optional ByVal IP As String = Nothing)
         Dim InstallPlayBookAPK As Process = New Process
         Dim ChildPlayBookAPKStream As StreamReader
         Dim APKProcInfo As ProcessStartInfo = New ProcessStartInfo
@@ -212,11 +212,12 @@ Partial Public Class Form1
         ChildPlayBookAPKStream = InstallPlayBookAPK.StandardOutput
         Dim InstallPlayBookAPKStream As StreamWriter = InstallPlayBookAPK.StandardInput
         InstallPlayBookAPKStream.WriteLine("cd " & Chr(34) & My.Computer.FileSystem.CurrentDirectory & "\lib\" & Chr(34))
-        InstallPlayBookAPKStream.WriteLine("adb connect " & Chr(34) & PlayBookIP.Text & ":5555" & Chr(34))
+        InstallPlayBookAPKStream.WriteLine("adb connect " & Chr(34) & If(IP, PlayBookIP.Text) & ":5555" & Chr(34))
         InstallPlayBookAPKStream.WriteLine("adb root")
         Dim PBBoxAPK As String
-        ' A downloaded .apk (APKFile, in the current folder) is installed with the ticked ones.
-        For Each PBBoxAPK In PBBox.CheckedItems.Cast(Of String)().Concat(If(APKFile Is Nothing, {}, {My.Computer.FileSystem.CurrentDirectory & "\" & APKFile}))
+        ' A downloaded .apk (APKFile, in the current folder) is installed with the ticked ones; the
+        ' APK window hands in its own list (APKFiles) and IP instead.
+        For Each PBBoxAPK In If(APKFiles, PBBox.CheckedItems.Cast(Of String)().Concat(If(APKFile Is Nothing, {}, {My.Computer.FileSystem.CurrentDirectory & "\" & APKFile})))
             If PBBoxAPK.Contains(".apk") Then
                 InstallPlayBookAPKStream.WriteLine("set apkfile=" & Chr(34) & PBBoxAPK & Chr(34))
                 InstallPlayBookAPKStream.WriteLine("adb install %apkfile%")

@@ -120,6 +120,24 @@ Public Class PlayBookTests
     End Sub
 
     <Fact>
+    Public Sub TheApkWindowInstallsItsApksAtTheHandedIPAndRefusesOtherFiles()
+        Using Main As IxveRen.Form1 = OnTab()
+            Answers.Enqueue(Dialogs.PickFiles(W.Put("one.apk", "package one"), W.Put("two.apk", "package two")))
+            Main.AddBar.PerformClick()
+            Main.PlayBookIP.Text = ""
+            Using Converter As IxveRen.APKConverter = Application.OpenForms.OfType(Of IxveRen.APKConverter)().Single()
+                Converter.InstallAPKs.PerformClick()
+                Assert.Equal({"one", "two"}, TabletApps())
+                Assert.StartsWith("Selected .APK(s) have been installed", Converter.ToolStripStatusLabel1.Text)
+                Dim Drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {W.Put("notes.txt")}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
+                Converter.GetType().GetMethod("APKFiles_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Converter, {Converter.FileBox, Drop})
+                Assert.Equal("Only .APK files can be added.", Answers.Texts.Last())
+                Assert.Equal(2, Converter.FileBox.Items.Count)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ARemoteBarIsDownloadedAndInstalled()
         Serve("bars.example/apps/remote.bar", "remote package")
         Using Main As IxveRen.Form1 = OnTab()

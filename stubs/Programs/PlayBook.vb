@@ -14,9 +14,14 @@ Module PlayBook
         Return Folder
     End Function
 
-    ''' <summary>Records an installed app under its name; Source says where it came from.</summary>
+    ''' <summary>
+    ''' Records an installed app under its name, with the vendor and version its manifest gives;
+    ''' Source says where it came from.
+    ''' </summary>
     Sub AddApp(ByVal Name As String, ByVal FileName As String, ByVal Source As String)
-        File.WriteAllText(Path.Combine(AppsFolder(), Name), "name::" & Name & ",vendor::" & Name & ",version::1.0.0,size::" & New FileInfo(FileName).Length & ",source::" & Source)
+        Dim Vendor As String = If(ManifestValue(FileName, "Package-Author"), Name)
+        Dim Version As String = If(ManifestValue(FileName, "Package-Version"), "1.0.0")
+        File.WriteAllText(Path.Combine(AppsFolder(), Name), "name::" & Name & ",vendor::" & Vendor & ",version::" & Version & ",size::" & New FileInfo(FileName).Length & ",source::" & Source)
     End Sub
 
     Function Run(ByVal Args As String()) As Integer
@@ -105,20 +110,25 @@ Module PlayBook
 
     ''' <summary>The app name of a .bar: its manifest's Package-Name, else its file name.</summary>
     Function BarName(ByVal BarFile As String) As String
+        Return If(ManifestValue(BarFile, "Package-Name"), Path.GetFileNameWithoutExtension(BarFile))
+    End Function
+
+    ''' <summary>A value of the package's META-INF/MANIFEST.MF, or Nothing.</summary>
+    Function ManifestValue(ByVal BarFile As String, ByVal Key As String) As String
         Try
             Using Archive As IO.Compression.ZipArchive = IO.Compression.ZipFile.OpenRead(BarFile)
                 Dim Manifest = Archive.GetEntry("META-INF/MANIFEST.MF")
                 If Manifest IsNot Nothing Then
                     Using Reader As New StreamReader(Manifest.Open())
                         For Each Line As String In Reader.ReadToEnd().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-                            If Line.StartsWith("Package-Name:") Then Return Line.Substring(13).Trim()
+                            If Line.StartsWith(Key & ":") Then Return Line.Substring(Key.Length + 1).Trim()
                         Next
                     End Using
                 End If
             End Using
         Catch ex As Exception
         End Try
-        Return Path.GetFileNameWithoutExtension(BarFile)
+        Return Nothing
     End Function
 End Module
 
