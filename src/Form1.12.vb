@@ -36,6 +36,12 @@ Partial Public Class Form1
         If theiexplorers.Checked = True Then
             PullTweets("theiexplorers")
         End If
+        If sellevik.Checked = True Then
+            PullTweets("sellevik")
+        End If
+        If oblevio.Checked = True Then
+            PullTweets("oblevio")
+        End If
         ' The placeholder text means no account was typed, so nothing extra is fetched.
         If OtherUser.Text = "Other User..." Then
             'Nothing

@@ -43,6 +43,7 @@ Partial Public Class Form1
         End If
         My.Settings.InstallDir = OSFolder.Text
         My.Settings.OSFolderBox = OSFolderBox.SelectedItem.ToString()
+        If OfflineMode.Checked Then OfflineMode_CheckedChanged(OfflineMode, EventArgs.Empty)
     End Sub
 #End Region
 

@@ -145,9 +145,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SwapList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwapList.Click
+        Dim JavaFolder As String = My.Settings.InstallDir & "\Java\"
+        If Not Directory.Exists(JavaFolder) Then
+            Refuse("Your OS folder has no Java folder to swap files into: " & My.Settings.InstallDir)
+            Return
+        End If
         Dim Files As String() = ChooseCodFiles()
         If Files.Length = 0 Then Return
-        Dim JavaFolder As String = My.Settings.InstallDir & "\Java\"
         Dim Before As List(Of String) = JavaFiles()
         Directory.CreateDirectory(ChangedFolder)
         For Each Source As String In Files
@@ -164,7 +168,8 @@ Partial Public Class Form1
 
     Private Sub OfflineMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OfflineMode.CheckedChanged
         Dim Local As String() = {}
-        If Directory.Exists(My.Settings.LoaderDir) Then Local = New DirectoryInfo(My.Settings.LoaderDir).GetDirectories().Select(Function(d) d.Name).ToArray()
+        ' The OS folder being built is no donor of itself.
+        If Directory.Exists(My.Settings.LoaderDir) Then Local = New DirectoryInfo(My.Settings.LoaderDir).GetDirectories().Select(Function(d) d.Name).Where(Function(n) My.Settings.LoaderDir & n <> My.Settings.InstallDir).ToArray()
         For Each Group As ComboBox In HybridGroups().Select(Function(g) g.Item1)
             If Not FullVersionLists.ContainsKey(Group) Then FullVersionLists(Group) = Group.Items.Cast(Of Object)().ToArray()
             Group.Items.Clear()

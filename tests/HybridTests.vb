@@ -37,7 +37,7 @@ Public Class HybridTests
     <Fact>
     Public Sub BuildSwapsTheChosenGroupsAndKeepsBackups()
         Using Main As IxveRen.Form1 = OnOS(), Answers As New Dialogs()
-            Assert.Equal({"5.0.0.681", "5.0.0.700", "5.0.0.701", "5.0.0.800", OSName}, Main.Camera.Items.Cast(Of String)().OrderBy(Function(n) n).ToArray())
+            Assert.Equal({"5.0.0.681", "5.0.0.700", "5.0.0.701", "5.0.0.800"}, Main.Camera.Items.Cast(Of String)().OrderBy(Function(n) n).ToArray())
             Build(Main, "5.0.0.700", "5.0.0.800")
             Assert.Equal("cam-700", File.ReadAllText(Path.Combine(Java, "net_rim_bb_camera.cod")))
             Assert.Equal("extra-700", File.ReadAllText(Path.Combine(Java, "net_rim_bb_camera_extra.cod")))
@@ -75,6 +75,15 @@ Public Class HybridTests
             Assert.Equal("radio-681", File.ReadAllText(Path.Combine(Java, "radio.sfi")))
             Assert.Equal("radio-old", File.ReadAllText(Path.Combine(Java, "ChangedFiles/radio.sfi")))
             Assert.Equal("5.0.0.681", Main.Radio.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheFileSwapperNeedsAJavaFolder()
+        Using Main As IxveRen.Form1 = StartForm(), Answers As New Dialogs()
+            Main.TabControl1.SelectedTab = Main.BaHTab
+            Main.SwapList.PerformClick()
+            Assert.Equal("Your OS folder has no Java folder to swap files into: " & Application.StartupPath, Answers.Texts.Single())
         End Using
     End Sub
 

@@ -5,13 +5,15 @@ Public Class OtherTests
     Public Sub TweetsOfTheTickedAccountsAndTheOtherUserAreShown()
         Serve("tweets/BBTweaks.txt", "Hello & welcome")
         Serve("tweets/someone.txt", "First" & vbLf & "Say ""hi""")
+        Serve("tweets/oblevio.txt", "Hybrid out")
         Using Main As IxveRen.Form1 = StartForm()
             Main.TabControl1.SelectedTab = Main.OtherTab
             Main.BBTweaks.Checked = True
             Main.Crackberry.Checked = True
+            Main.oblevio.Checked = True
             Main.OtherUser.Text = "@someone"
             Completes(Main.PullTweetWorker, AddressOf Main.ShowTweets.PerformClick)
-            Assert.Equal({"@BBTweaks: Hello & welcome", "@someone: First", "@someone: Say ""hi""", ""}, Main.TweetBox.Lines)
+            Assert.Equal({"@BBTweaks: Hello & welcome", "@oblevio: Hybrid out", "@someone: First", "@someone: Say ""hi""", ""}, Main.TweetBox.Lines)
             Assert.Equal("Welcome to DORNEZA Tool by teltetro / @sellevik", Main.ToolStripStatusLabel1.Text)
         End Using
     End Sub
