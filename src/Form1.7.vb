@@ -18,7 +18,7 @@ Partial Public Class Form1
             'if the last character in the OS Folder textbox is "\", the code will do nothing
         Else
             'if not the code will add a "\" to the end
-            OSFolder.Text = OSFolder.Text + "\"
+            Invoke(Sub() OSFolder.Text = OSFolder.Text + "\")
         End If
         ' InstallDir is joined with a leading backslash. For example, C:\Tool gives
         ' C:\Tool\Java\RemovedFiles\.
@@ -35,10 +35,10 @@ Partial Public Class Form1
         GetFolderSize(OSFolder.Text + "/Java/", False)
 
         'Here it says that the tool is shrinking your OS (in the message not Messagebox)
-        ToolStripStatusLabel1.Text = "Shrinking your OS..."
+        Invoke(Sub() ToolStripStatusLabel1.Text = "Shrinking your OS...")
         ' MarqueeAnimationSpeed is the delay in milliseconds between marquee steps, so 80 moves
         ' the bar about twelve times a second.
-        ShrinkProgressBar.MarqueeAnimationSpeed = 80
+        Invoke(Sub() ShrinkProgressBar.MarqueeAnimationSpeed = 80)
         '-------------------------------------------------------------------------------
         '-------------------------------------------------------------------------------
         'The following Sections are for Font Packs (as they can effect the "Remove" or "Shrink" option the user wants
@@ -776,7 +776,7 @@ Partial Public Class Form1
             Else
                 If CustomShrinkBox.Text = "net_rim_bb_*" Then
                 Else
-                    ToolStripStatusLabel1.Text = "Shrinking your Custom Shrink files..."
+                    Invoke(Sub() ToolStripStatusLabel1.Text = "Shrinking your Custom Shrink files...")
                     'This part of the code is used for removing files in the OS Folder. Enter one filename per line.
                     For Each line As String In Me.CustomShrinkBox.Lines
                         ' FileExists tests a literal path, so a line holding * or ? never passes

@@ -37,10 +37,11 @@ Public Class ShrinkTests
         Using Main As IxveRen.Form1 = OpenOnOS(StartForm()), Answers As New Dialogs()
             Main.Arial.Checked = True
             Main.Maps.Checked = True
-            ' The worker hands the shrink info and the vendor.xml status to the window's thread.
+            ' The worker hands the shrink info, the OS folder and the status line to the window's thread.
             Dim OffThread As New List(Of String)
             AddHandler Main.JavaSize.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("JavaSize")
-            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired AndAlso Main.ToolStripStatusLabel1.Text.Contains("vendor.xml") Then OffThread.Add("status")
+            AddHandler Main.OSFolder.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("OSFolder")
+            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
             ShrinkAndWait(Main)
             Assert.Empty(OffThread)
             Assert.Equal({"keep.cod", "net_rim_bb_camera.cod"}, Directory.GetFiles(Path.Combine(OS, "Java")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
