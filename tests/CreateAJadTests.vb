@@ -17,10 +17,6 @@ Public Class CreateAJadTests
         Return Main
     End Function
 
-    Private Shared Function Drop(ByVal Files As String()) As DragEventArgs
-        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, Files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
-    End Function
-
     <Theory>
     <InlineData(1, "App.jad")>
     <InlineData(2, "App.alx")>

@@ -96,8 +96,7 @@ Public Class PhoneToolsTests
     Public Sub ADroppedFileThatIsNoCodIsRefused()
         Using Main As IxveRen.Form1 = Connected("secret"), Answers As New Dialogs()
             Main.InstallCODonDrag.Checked = True
-            Dim Drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {W.Put("notes.txt")}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
-            Main.GetType().GetMethod("CodFiles_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main.JavaLoaderBox, Drop})
+            Main.GetType().GetMethod("CodFiles_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main.JavaLoaderBox, Drop({W.Put("notes.txt")})})
             Assert.Equal("Only .cod files can be installed on your BlackBerry.", Answers.Texts.Single())
             Assert.Equal(3, PhoneModules().Length)
         End Using

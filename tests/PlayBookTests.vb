@@ -18,8 +18,7 @@ Public Class PlayBookTests
 
     Private Sub DropFiles(ByVal Main As IxveRen.Form1, ParamArray Names As String())
         Dim Files As String() = Names.Select(Function(n) W.Put(n, "package " & n)).ToArray()
-        Dim Drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, Files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
-        Main.GetType().GetMethod("DragDropBar_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main.DragDropBar, Drop})
+        Main.GetType().GetMethod("DragDropBar_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main.DragDropBar, Drop(Files)})
     End Sub
 
     Private Function Said(ByVal Start As String) As String
@@ -129,8 +128,7 @@ Public Class PlayBookTests
                 Converter.InstallAPKs.PerformClick()
                 Assert.Equal({"one", "two"}, TabletApps())
                 Assert.StartsWith("Selected .APK(s) have been installed", Converter.ToolStripStatusLabel1.Text)
-                Dim Drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {W.Put("notes.txt")}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
-                Converter.GetType().GetMethod("APKFiles_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Converter, {Converter.FileBox, Drop})
+                Converter.GetType().GetMethod("APKFiles_DragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Converter, {Converter.FileBox, Drop({W.Put("notes.txt")})})
                 Assert.Equal("Only .APK files can be added.", Answers.Texts.Last())
                 Assert.Equal(2, Converter.FileBox.Items.Count)
             End Using

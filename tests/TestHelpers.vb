@@ -98,6 +98,11 @@ Friend Module Helpers
         Directory.CreateDirectory(Folder)
         Return Folder
     End Function
+
+    ''' <summary>The event a drop of Files on a control raises.</summary>
+    Function Drop(ByVal Files As String()) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, Files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
+    End Function
 End Module
 
 ''' <summary>
