@@ -17,18 +17,17 @@ Partial Public Class Form1
         ' This check uses Contains, so ".jad" anywhere in the URL passes, not only at the end.
         If OTALink.Text.Contains(".jad") Then
             If OTASave.Text = "" Then
-                MsgBox("You must choose a folder to save your OTA to.")
+                Invoke(Sub() MsgBox("You must choose a folder to save your OTA to."))
             Else
-                ToolStripStatusLabel1.Text = "Downloading OTA..."
-                OTAFiles.Items.Clear()
+                Invoke(Sub() ToolStripStatusLabel1.Text = "Downloading OTA...")
+                Invoke(Sub() OTAFiles.Items.Clear())
 
                 Dim WebReq As System.Net.WebRequest = System.Net.WebRequest.Create(OTALink.Text)
-                ' The descriptor text is read from this response. The same URL is downloaded again
-                ' below to keep a local copy.
-                Dim WebResp As System.Net.WebResponse = WebReq.GetResponse()
-
-                Dim HttpWReq As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(OTALink.Text), System.Net.HttpWebRequest)
+                Dim HttpWReq As System.Net.HttpWebRequest = DirectCast(WebReq, System.Net.HttpWebRequest)
                 HttpWReq.UserAgent = "BlackBerry" & OTADevice.Text & "/" & OTAOS.Text & "5.0.0.1041_Profile/MIDP-2.1_Configuration/CLDC-1.1_VendorID/105"
+                ' The descriptor text is read from this response, asked for as the chosen device.
+                ' The same URL is downloaded again below to keep a local copy.
+                Dim WebResp As System.Net.WebResponse = WebReq.GetResponse()
 
                 For Each s As String In OTALink.Text.Split("/"c)
                     If s.Contains(".jad") Then
@@ -38,13 +37,13 @@ Partial Public Class Form1
                                 ' Each line is checked against one key only, and the first match
                                 ' wins. Removing the key leaves just the value.
                                 If finalLine.Contains("MIDlet-Name: ") Then
-                                    OTAName.Text = finalLine.Replace("MIDlet-Name: ", "")
+                                    Invoke(Sub() OTAName.Text = finalLine.Replace("MIDlet-Name: ", ""))
                                 ElseIf finalLine.Contains("MIDlet-Version: ") Then
-                                    OTAVersion.Text = finalLine.Replace("MIDlet-Version: ", "")
+                                    Invoke(Sub() OTAVersion.Text = finalLine.Replace("MIDlet-Version: ", ""))
                                 ElseIf finalLine.Contains("MIDlet-Vendor: ") Then
-                                    OTAVendor.Text = finalLine.Replace("MIDlet-Vendor: ", "")
+                                    Invoke(Sub() OTAVendor.Text = finalLine.Replace("MIDlet-Vendor: ", ""))
                                 ElseIf finalLine.Contains("MIDlet-Description: ") Then
-                                    OTADesc.Text = finalLine.Replace("MIDlet-Description: ", "")
+                                    Invoke(Sub() OTADesc.Text = finalLine.Replace("MIDlet-Description: ", ""))
                                 End If
                             Loop While Not sr.EndOfStream
                             sr.Close()
@@ -53,9 +52,9 @@ Partial Public Class Form1
                         ' component. The early exit skips the end of the Sub, so the button is
                         ' re-enabled here.
                         If Not IsPlainFileName(OTAName.Text) Then
-                            ToolStripStatusLabel1.Text = "The OTA name is not a valid folder name."
-                            MsgBox("The OTA name """ & OTAName.Text & """ is not a valid folder name.")
-                            DownloadOTA.Enabled = True
+                            Invoke(Sub() ToolStripStatusLabel1.Text = "The OTA name is not a valid folder name.")
+                            Invoke(Sub() MsgBox("The OTA name """ & OTAName.Text & """ is not a valid folder name."))
+                            Invoke(Sub() DownloadOTA.Enabled = True)
                             Exit Sub
                         End If
                         'DOWNLOAD STUFF
@@ -89,25 +88,25 @@ Partial Public Class Form1
                                     ' written outside the OTA folder. A .cod listed twice is added
                                     ' twice.
                                     If field.Contains(".cod") AndAlso IsPlainFileName(field) Then
-                                        OTAFiles.Items.Add(field)
+                                        Invoke(Sub() OTAFiles.Items.Add(field))
                                     End If
                                 Next
                             End While
                             MyReader.Close()
                         End Using
                         ' The bar's range follows the number of listed .cod files.
-                        OTAProgressBar.Minimum = 1
-                        OTAProgressBar.Maximum = OTAFiles.Items.Count
-                        OTAProgressBar.Value = 1
-                        OTAProgressBar.Step = 1
+                        Invoke(Sub() OTAProgressBar.Minimum = 1)
+                        Invoke(Sub() OTAProgressBar.Maximum = Math.Max(1, OTAFiles.Items.Count))
+                        Invoke(Sub() OTAProgressBar.Value = 1)
+                        Invoke(Sub() OTAProgressBar.Step = 1)
                         For Each fileLine In OTAFiles.Items
                             If My.Computer.FileSystem.FileExists(LoaderDir & name & fileLine) Then
                                 My.Computer.FileSystem.DeleteFile(LoaderDir & name & fileLine)
                                 My.Computer.Network.DownloadFile(FileLessLink & fileLine, (LoaderDir & name & fileLine))
-                                OTAProgressBar.PerformStep()
+                                Invoke(Sub() OTAProgressBar.PerformStep())
                             Else
                                 My.Computer.Network.DownloadFile(FileLessLink & fileLine, (LoaderDir & name & fileLine))
-                                OTAProgressBar.PerformStep()
+                                Invoke(Sub() OTAProgressBar.PerformStep())
                             End If
                         Next
                     End If
@@ -115,46 +114,46 @@ Partial Public Class Form1
 
                 If Convert2Alx.Checked Then
                     name = OTAName.Text & "\"
-                    AppText.Text = OTAName.Text
-                    Description.Text = OTADesc.Text
-                    VersionText.Text = OTAVersion.Text
-                    VendorText.Text = OTAVendor.Text
-                    FileText.Text = OTAName.Text
+                    Invoke(Sub() AppText.Text = OTAName.Text)
+                    Invoke(Sub() Description.Text = OTADesc.Text)
+                    Invoke(Sub() VersionText.Text = OTAVersion.Text)
+                    Invoke(Sub() VendorText.Text = OTAVendor.Text)
+                    Invoke(Sub() FileText.Text = OTAName.Text)
                     ' An existing .alx is never overwritten, but the files above have already been
                     ' downloaded by this point.
                     If My.Computer.FileSystem.FileExists(My.Settings.OTADir & "\" & name & FileText.Text & ".alx") Then
-                        ToolStripStatusLabel1.Text = FileText.Text & ".alx already exists, delete or rename it..."
-                        MsgBox(FileText.Text & ".alx already exists, delete or rename it!")
+                        Invoke(Sub() ToolStripStatusLabel1.Text = FileText.Text & ".alx already exists, delete or rename it...")
+                        Invoke(Sub() MsgBox(FileText.Text & ".alx already exists, delete or rename it!"))
                     Else
-                        ToolStripStatusLabel1.Text = "Creating .alx file for your Desktop Install..."
+                        Invoke(Sub() ToolStripStatusLabel1.Text = "Creating .alx file for your Desktop Install...")
                         ' The .alx is written into the same folder as the downloaded .cod files.
                         Dim writer As New System.IO.StreamWriter(My.Settings.OTADir & "\" & name & FileText.Text & ".alx")
                         WriteAlx(writer, OTAFiles.Items.Cast(Of String)().Where(Function(item) item.Contains(".cod")).ToList())
                         writer.Close()
-                        FileBox.Items.Add(FileText.Text & ".alx")
+                        Invoke(Sub() FileBox.Items.Add(FileText.Text & ".alx"))
                         ' This is added together with FileBox so that both lists keep matching
                         ' indices.
-                        FilePathBox.Items.Add(My.Settings.CaJDir & FileText.Text & ".alx")
-                        ToolStripStatusLabel1.Text = ".alx file created for your Desktop Install..."
-                        ToolStripStatusLabel1.Text = "Your " & OTAName.Text & " has been downloaded " & FileText.Text & ".alx has been created!"
+                        Invoke(Sub() FilePathBox.Items.Add(My.Settings.OTADir & "\" & name & FileText.Text & ".alx"))
+                        Invoke(Sub() ToolStripStatusLabel1.Text = ".alx file created for your Desktop Install...")
+                        Invoke(Sub() ToolStripStatusLabel1.Text = "Your " & OTAName.Text & " has been downloaded " & FileText.Text & ".alx has been created!")
                         If OpenOTAFolder.Checked Then
                             ' The path is quoted so that folders with spaces open correctly.
                             Shell("explorer """ & LoaderDir & name & """", AppWinStyle.MinimizedFocus)
                         End If
-                        MsgBox("Your " & OTAName.Text & " has been downloaded " & FileText.Text & ".alx has been created!")
+                        Invoke(Sub() MsgBox("Your " & OTAName.Text & " has been downloaded " & FileText.Text & ".alx has been created!"))
                     End If
                 Else
-                    ToolStripStatusLabel1.Text = "Your " & OTAName.Text & " OTA has been downloaded!"
+                    Invoke(Sub() ToolStripStatusLabel1.Text = "Your " & OTAName.Text & " OTA has been downloaded!")
                     If OpenOTAFolder.Checked Then
                         Shell("explorer """ & LoaderDir & name & """", AppWinStyle.MinimizedFocus)
                     End If
-                    MsgBox("Your " & OTAName.Text & " OTA has been downloaded!")
+                    Invoke(Sub() MsgBox("Your " & OTAName.Text & " OTA has been downloaded!"))
                 End If
             End If
         Else
-            MsgBox("Your URL must end in .jad for the OTA to be downloaded.")
+            Invoke(Sub() MsgBox("Your URL must end in .jad for the OTA to be downloaded."))
         End If
-        DownloadOTA.Enabled = True
+        Invoke(Sub() DownloadOTA.Enabled = True)
     End Sub
 
     Private Shared Function IsPlainFileName(ByVal value As String) As Boolean

@@ -6,9 +6,9 @@ Partial Public Class Form1
     Private a As NumberOnlyTextbox
 
     Private Sub PullTweetWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles PullTweetWorker.DoWork
-        ToolStripStatusLabel1.Text = "Grabbing latest tweets..."
-        TweetBox.Clear()
-        Me.UseWaitCursor = True
+        Invoke(Sub() ToolStripStatusLabel1.Text = "Grabbing latest tweets...")
+        Invoke(Sub() TweetBox.Clear())
+        Invoke(Sub() Me.UseWaitCursor = True)
         If bbhplustwitter.Checked = True Then
             PullTweets("DORNEZAPlus")
         End If
@@ -55,8 +55,8 @@ Partial Public Class Form1
         End If
         ' The wait cursor and welcome status are restored only after every selected account has
         ' been fetched.
-        Me.UseWaitCursor = False
-        ToolStripStatusLabel1.Text = WelcomeText
+        Invoke(Sub() Me.UseWaitCursor = False)
+        Invoke(Sub() ToolStripStatusLabel1.Text = WelcomeText)
     End Sub
 
     Sub PullTweets(ByVal User As String)
@@ -76,7 +76,7 @@ Partial Public Class Form1
                         Dim tweet1 As String = tweet.Replace("</text>", "")
                         tweet = tweet1.Replace("&amp;", "&")
                         Dim tweet2 As String = tweet.Replace("&quot;", Chr(34))
-                        TweetBox.AppendText(tweet2 & vbCrLf)
+                        Invoke(Sub() TweetBox.AppendText(tweet2 & vbCrLf))
                     End If
                 End While
             End Using

@@ -19,7 +19,7 @@ Partial Public Class Form1
         ' CodList is a persisted setting. It is cleared here so the erase command only names
         ' themes found in this run.
         My.Settings.CodList = ""
-        ToolStripStatusLabel1.Text = "Shrinking your OS Live..."
+        Invoke(Sub() ToolStripStatusLabel1.Text = "Shrinking your OS Live...")
 
 
         ' Every tickbox block runs once for each entry in JavaLoaderBox, whatever that entry is. A
@@ -354,7 +354,7 @@ Partial Public Class Form1
             If Portuguese.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MovingFiles("_pt.cod", "LiveShrink")
                 MovingFiles("portuguese", "LiveShrink")
-                MovingFiles("_pl_br.cod", "LiveShrink")
+                MovingFiles("_pt_br.cod", "LiveShrink")
             End If
 
             If Dutch.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -928,7 +928,7 @@ Partial Public Class Form1
             ElseIf CustomShrinkBox.Text = "net_rim_bb_*" Then
             Else
 
-                ToolStripStatusLabel1.Text = "Shrinking your Custom Shrink files..."
+                Invoke(Sub() ToolStripStatusLabel1.Text = "Shrinking your Custom Shrink files...")
                 ' Lines also returns blank lines and any trailing empty line. The file check below
                 ' filters these out.
                 For Each CustomShrinkItem As String In CustomShrinkBox.Lines
@@ -967,18 +967,21 @@ Partial Public Class Form1
         StartProgress.RedirectStandardOutput = True
         ProgresstoExecute.StartInfo = StartProgress
         ProgresstoExecute.Start()
-        ' Close only releases this Process object's handle. It neither waits for the loader nor
-        ' stops it, so the loader may still be running when the message below appears.
+        ' The message below waits for the loader's answer and its exit code.
+        Dim LoaderOutput As String = ProgresstoExecute.StandardOutput.ReadToEnd()
+        ProgresstoExecute.WaitForExit()
+        Dim LoaderExitCode As Integer = ProgresstoExecute.ExitCode
         ProgresstoExecute.Close()
 
-        ' The outcome shown depends only on whether any theme names were queued, not on the
-        ' loader's exit code or its output.
         If My.Settings.CodList = "" Then
-            ToolStripStatusLabel1.Text = "No .COD file(s) to remove... Your OS has already been shrunk!"
-            MsgBox("No .COD file(s) to remove... Your OS has already been shrunk!")
+            Invoke(Sub() ToolStripStatusLabel1.Text = "No .COD file(s) to remove... Your OS has already been shrunk!")
+            Invoke(Sub() MsgBox("No .COD file(s) to remove... Your OS has already been shrunk!"))
+        ElseIf LoaderExitCode <> 0 Then
+            Invoke(Sub() ToolStripStatusLabel1.Text = ".COD file(s) were NOT removed.")
+            Invoke(Sub() MsgBox(".COD file(s) were NOT removed: " & LoaderOutput))
         Else
-            ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed."
-            MsgBox(".COD file(s) were successfully removed.")
+            Invoke(Sub() ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed.")
+            Invoke(Sub() MsgBox(".COD file(s) were successfully removed."))
         End If
 
         ' Cleared again after the erase so the names from this run are not left in the stored

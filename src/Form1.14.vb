@@ -6,7 +6,11 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub WC_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WC.DownloadFileCompleted
-        If My.Settings.CodList.Contains(".bar") Then
+        If e.Error IsNot Nothing Then
+            ' A failed download is reported as a failed install, with the error in the results.
+            Results = e.Error.Message & vbCrLf
+            Invoke(If(My.Settings.CodList.Contains(".bar"), Installed, APKInstalled))
+        ElseIf My.Settings.CodList.Contains(".bar") Then
             AltInstallBar(My.Settings.CodList)
         ElseIf My.Settings.CodList.Contains(".apk") Then
             APKInstall(My.Settings.CodList)
@@ -63,29 +67,29 @@ Partial Public Class Form1
         Dim BarStrings As String
 
         If RemoteBarLink.Text.EndsWith(".bar") Then
-            UseWaitCursor = True
-            PlayBookProgressBar.MarqueeAnimationSpeed = 20
+            Invoke(Sub() UseWaitCursor = True)
+            Invoke(Sub() PlayBookProgressBar.MarqueeAnimationSpeed = 20)
             For Each BarStrings In RemoteBarLink.Text.Split("/")
                 If BarStrings.Contains(".bar") Then
                     BAR = BarStrings
                 End If
             Next
-            RemoteBarStatus.Text = "Downloading " & BAR & "..."
+            Invoke(Sub() RemoteBarStatus.Text = "Downloading " & BAR & "...")
             My.Settings.CodList = BAR
             WC.DownloadFileAsync(New Uri(RemoteBarLink.Text), BAR)
         ElseIf RemoteBarLink.Text.EndsWith(".apk") Then
-            UseWaitCursor = True
-            PlayBookProgressBar.MarqueeAnimationSpeed = 20
+            Invoke(Sub() UseWaitCursor = True)
+            Invoke(Sub() PlayBookProgressBar.MarqueeAnimationSpeed = 20)
             For Each APKStrings In RemoteBarLink.Text.Split("/")
                 If APKStrings.Contains(".apk") Then
                     APK = APKStrings
                 End If
             Next
-            RemoteBarStatus.Text = "Downloading " & APK & "..."
+            Invoke(Sub() RemoteBarStatus.Text = "Downloading " & APK & "...")
             My.Settings.CodList = APK
             WC.DownloadFileAsync(New Uri(RemoteBarLink.Text), APK)
         ElseIf PBBox.CheckedItems.Count = 0 Then
-            MsgBox("No files selected to be installed.")
+            Invoke(Sub() MsgBox("No files selected to be installed."))
             Exit Sub
         End If
     End Sub
@@ -107,8 +111,8 @@ Partial Public Class Form1
         ProcInfo.CreateNoWindow = True
         InstallPBBar.StartInfo = ProcInfo
         InstallPBBar.Start()
-        UseWaitCursor = True
-        PlayBookProgressBar.MarqueeAnimationSpeed = 20
+        Invoke(Sub() UseWaitCursor = True)
+        Invoke(Sub() PlayBookProgressBar.MarqueeAnimationSpeed = 20)
         ChildInstallPBBarStream = InstallPBBar.StandardOutput
         Dim InstallPBBarStream As StreamWriter = InstallPBBar.StandardInput
         InstallPBBarStream.WriteLine("@echo off")
@@ -117,7 +121,7 @@ Partial Public Class Form1
         For Each PBBoxFileInstall In PBBox.CheckedItems
             If PBBoxFileInstall.Contains(".bar") Then
                 InstallPBBarStream.WriteLine(PlayBookInfo & " " & Chr(34) & PBBoxFileInstall & Chr(34))
-                ToolStripStatusLabel1.Text = "Installing .BAR(s)..."
+                Invoke(Sub() ToolStripStatusLabel1.Text = "Installing .BAR(s)...")
             End If
         Next
         InstallPBBarStream.WriteLine("exit")
@@ -153,7 +157,7 @@ Partial Public Class Form1
         If LaunchBarAfterInstall.Checked = True Then
             PlayBookInfo = "-Xmx512M -jar lib\BarDeploy.jar -installApp -launchApp -device " & QuoteArgument(PlayBookIP.Text) & " -password " & QuoteArgument(PlayBookPassword.Text)
         End If
-        ToolStripStatusLabel1.Text = "Installing " & BarFile & "..."
+        Invoke(Sub() ToolStripStatusLabel1.Text = "Installing " & BarFile & "...")
         Dim BarInstall As New Process()
         Dim BarInstallInfo As ProcessStartInfo = New ProcessStartInfo("java.exe", PlayBookInfo & " " & QuoteArgument(BarFile))
         BarInstallInfo.UseShellExecute = False
@@ -191,6 +195,7 @@ Partial Public Class Form1
     Private Sub AltInstallBarProcessExited(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The tool's answer decides the message, as for the other installs.
         Results = CType(sender, Process).StandardOutput.ReadToEnd()
+        CType(sender, Process).Dispose()
         Invoke(Installed)
     End Sub
 #End Region
@@ -207,8 +212,8 @@ Partial Public Class Form1
         APKProcInfo.CreateNoWindow = True
         InstallPlayBookAPK.StartInfo = APKProcInfo
         InstallPlayBookAPK.Start()
-        UseWaitCursor = True
-        PlayBookProgressBar.MarqueeAnimationSpeed = 20
+        Invoke(Sub() UseWaitCursor = True)
+        Invoke(Sub() PlayBookProgressBar.MarqueeAnimationSpeed = 20)
         ChildPlayBookAPKStream = InstallPlayBookAPK.StandardOutput
         Dim InstallPlayBookAPKStream As StreamWriter = InstallPlayBookAPK.StandardInput
         InstallPlayBookAPKStream.WriteLine("cd " & Chr(34) & My.Computer.FileSystem.CurrentDirectory & "\lib\" & Chr(34))
@@ -221,11 +226,11 @@ Partial Public Class Form1
             If PBBoxAPK.Contains(".apk") Then
                 InstallPlayBookAPKStream.WriteLine("set apkfile=" & Chr(34) & PBBoxAPK & Chr(34))
                 InstallPlayBookAPKStream.WriteLine("adb install %apkfile%")
-                ToolStripStatusLabel1.Text = "Installing " & PBBoxAPK & "..."
+                Invoke(Sub() ToolStripStatusLabel1.Text = "Installing " & PBBoxAPK & "...")
             End If
         Next
         If RemoteBarLink.Text.EndsWith(".apk") Then
-            MsgBox("")
+            Invoke(Sub() MsgBox(""))
         End If
         InstallPlayBookAPKStream.WriteLine("exit")
         Results = ChildPlayBookAPKStream.ReadToEnd
@@ -265,8 +270,8 @@ Partial Public Class Form1
     Sub UnInstallBar()
         Dim BarToUninstall As String
         PlayBookInfo = "java -Xmx512M -jar lib\BarDeploy.jar -uninstallApp -device " & Chr(34) & PlayBookIP.Text & Chr(34) & " -password " & Chr(34) & PlayBookPassword.Text & Chr(34)
-        PlayBookProgressBar.MarqueeAnimationSpeed = 20
-        UseWaitCursor = True
+        Invoke(Sub() PlayBookProgressBar.MarqueeAnimationSpeed = 20)
+        Invoke(Sub() UseWaitCursor = True)
         Dim UninstallFromPB As Process = New Process
         Dim ChildUninstallFromPBStream As StreamReader
         Dim UninstallProcInfo As ProcessStartInfo = New ProcessStartInfo()
@@ -277,18 +282,18 @@ Partial Public Class Form1
         UninstallProcInfo.CreateNoWindow = True
         UninstallFromPB.StartInfo = UninstallProcInfo
         UninstallFromPB.Start()
-        UseWaitCursor = True
-        PlayBookProgressBar.MarqueeAnimationSpeed = 20
+        Invoke(Sub() UseWaitCursor = True)
+        Invoke(Sub() PlayBookProgressBar.MarqueeAnimationSpeed = 20)
         ChildUninstallFromPBStream = UninstallFromPB.StandardOutput
         Dim UninstallFromPBStream As StreamWriter = UninstallFromPB.StandardInput
         UninstallFromPBStream.WriteLine("@echo off")
         UninstallFromPBStream.WriteLine("cd " & My.Computer.FileSystem.CurrentDirectory)
         For Each BarToUninstall In PBBox.CheckedItems
             If BarToUninstall.Contains(".apk") Then
-                MsgBox("APK files can not be uninstalled using this method. To remove the app go to Settings > Applications > Manage Applications")
+                Invoke(Sub() MsgBox("APK files can not be uninstalled using this method. To remove the app go to Settings > Applications > Manage Applications"))
             Else
                 UninstallFromPBStream.WriteLine(PlayBookInfo & " " & Chr(34) & BarToUninstall & Chr(34))
-                ToolStripStatusLabel1.Text = "Uninstalling " & BarToUninstall & "..."
+                Invoke(Sub() ToolStripStatusLabel1.Text = "Uninstalling " & BarToUninstall & "...")
             End If
         Next
         UninstallFromPBStream.WriteLine("exit")
@@ -303,8 +308,13 @@ Partial Public Class Form1
         EventLogs.EventLogBox.AppendText(Results)
         UseWaitCursor = False
         PlayBookProgressBar.MarqueeAnimationSpeed = 0
-        ToolStripStatusLabel1.Text = "Selected .BAR(s) have been uninstalled from the connected PlayBook. Enjoy!"
-        MsgBox("Selected .BAR(s) have been uninstalled from the connected PlayBook. Enjoy!")
+        If Results.Contains("success") Then
+            ToolStripStatusLabel1.Text = "Selected .BAR(s) have been uninstalled from the connected PlayBook. Enjoy!"
+            MsgBox("Selected .BAR(s) have been uninstalled from the connected PlayBook. Enjoy!")
+        Else
+            ToolStripStatusLabel1.Text = "Selected .BAR(s) have NOT been uninstalled from the connected PlayBook. Please try again."
+            MsgBox("Selected .BAR(s) have NOT been uninstalled from the connected PlayBook. Please try again.")
+        End If
     End Sub
 #End Region
 

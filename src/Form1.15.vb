@@ -310,8 +310,8 @@ Partial Public Class Form1
     Private Sub CreateShortcut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateShortcut.Click
         ' The button text is the state and must match this string exactly.
         If CreateShortcut.Text = "Remove Desktop Shortcut" Then
-            ' DeleteFile throws if the shortcut is already gone.
-            My.Computer.FileSystem.DeleteFile(DesktopFolder & "\IxveRen.lnk")
+            ' A shortcut already deleted by hand only needs the button reset.
+            If My.Computer.FileSystem.FileExists(DesktopFolder & "\IxveRen.lnk") Then My.Computer.FileSystem.DeleteFile(DesktopFolder & "\IxveRen.lnk")
             CreateShortcut.Text = "Create Desktop Shortcut"
         Else
             Dim WshShell As New IWshRuntimeLibrary.WshShellClass()
@@ -381,8 +381,8 @@ Public Class NumberOnlyTextbox
         ' This is reset on every key, so an earlier suppression does not carry over.
         e.SuppressKeyPress = False
         Select Case e.KeyCode
-            ' When decimals are off, these keys are still not suppressed. Only the callback is
-            ' skipped, so they reach the box.
+            ' When decimals are off, a point or a V without Ctrl is kept out of the box; Ctrl+V
+            ' still pastes.
             Case Keys.OemPeriod, Keys.Decimal, Keys.Control, Keys.V
                 'Allow them here
 
@@ -391,6 +391,9 @@ Public Class NumberOnlyTextbox
                     If (Not (Me.m_throw) Is Nothing) Then
                         Me.m_throw(sender, e)
                     End If
+                ElseIf Not e.Control Then
+                    e.Handled = True
+                    e.SuppressKeyPress = True
                 End If
             ' Filtering is by key code only, so Shift+digit symbols pass, and text pasted with V
             ' is not checked.

@@ -447,7 +447,7 @@ Partial Class Form1
         Me.MaskedTextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.MaskedTextBox3.Location = New System.Drawing.Point(75, 72)
         Me.MaskedTextBox3.Name = "MaskedTextBox3"
-        Me.MaskedTextBox3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.MaskedTextBox3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.MaskedTextBox3.Size = New System.Drawing.Size(253, 21)
         Me.MaskedTextBox3.TabIndex = 250
         Me.ToolTip1.SetToolTip(Me.MaskedTextBox3, "Hybrid Builder")
@@ -470,7 +470,7 @@ Partial Class Form1
         Me.MaskedTextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.MaskedTextBox2.Location = New System.Drawing.Point(75, 45)
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
-        Me.MaskedTextBox2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.MaskedTextBox2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.MaskedTextBox2.Size = New System.Drawing.Size(253, 21)
         Me.MaskedTextBox2.TabIndex = 248
         Me.ToolTip1.SetToolTip(Me.MaskedTextBox2, "Hybrid Version")
@@ -493,7 +493,7 @@ Partial Class Form1
         Me.MaskedTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.MaskedTextBox1.Location = New System.Drawing.Point(75, 18)
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
-        Me.MaskedTextBox1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.MaskedTextBox1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(253, 21)
         Me.MaskedTextBox1.TabIndex = 208
         Me.ToolTip1.SetToolTip(Me.MaskedTextBox1, "Hybrid title")

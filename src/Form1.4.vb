@@ -794,6 +794,8 @@ Partial Public Class Form1
         'German
         '
         Me.German.AutoSize = True
+        Me.German.Checked = My.MySettings.Default.German
+        Me.German.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "German", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.German.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.German.Location = New System.Drawing.Point(82, 34)
         Me.German.Name = "German"

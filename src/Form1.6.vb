@@ -419,9 +419,8 @@ Partial Public Class Form1
         If Command = "LiveShrink" Then
             ' Only names that match a whole item in JavaLoaderBox are recorded.
             If JavaLoaderBox.Items.Contains(SearchString) = True Then
-                ' CodList.Contains is a substring test on the whole string, so a name that already
-                ' appears inside a longer recorded name counts as recorded and is skipped.
-                If My.Settings.CodList.Contains(SearchString) Then Return
+                ' A name already recorded whole is not recorded twice.
+                If My.Settings.CodList.Split(" "c).Contains(SearchString) Then Return
                 ' New names go in front, separated by a space: with CodList "x.cod", adding
                 ' "a.cod" gives "a.cod x.cod".
                 My.Settings.CodList = SearchString + " " + My.Settings.CodList

@@ -340,11 +340,6 @@ Partial Public Class Form1
             MovingFiles("*pinyin*.cod", "Shrink")
             MovingFiles("*_zh.cod", "Shrink")
             MovingFiles("*_zh_*.cod", "Shrink")
-            ' These two code-page files are the same ones moved in the Hebrew block. When both
-            ' boxes are ticked, the second pair of calls runs after those files have already been
-            ' moved.
-            MovingFiles("net_rim_tid_dynamic_transcoding_data_CP1255.cod", "Shrink")
-            MovingFiles("net_rim_tid_dynamic_transcoding_data_CP1256.cod", "Shrink")
             MovingFiles("net_rim_tid_dynamic_ling_data_HK*.cod", "Shrink")
             MovingFiles("net_rim_tid_dynamic_transcoding_data_Big5_HKSCS.cod", "Shrink")
             MovingFiles("net_rim_tid_dynamic_transcoding_data_EUC_CN.cod", "Shrink")

@@ -178,6 +178,7 @@ Partial Public Class Form1
 
                         End Select
                     End While
+                    reader.Close()
 
                     ' Takes the first four text nodes as name, description, version and vendor, in
                     ' that order. A file with fewer than four text nodes throws here.
@@ -201,7 +202,7 @@ Partial Public Class Form1
                                 line2 = line.TrimStart
                                 DragCOD.Hide()
                                 Dim Result3 As Integer
-                                For Result3 = 0 To MyFilez.Length - 1
+                                For Result3 = Result2 To Result2
                                     fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
 
                                     ' Strips the wrapping tags, and TrimStart drops the indent.
@@ -322,7 +323,7 @@ Partial Public Class Form1
                                 DragCOD.Hide()
 
                                 Dim Result3 As Integer
-                                For Result3 = 0 To MyFilez.Length - 1
+                                For Result3 = Result2 To Result2
                                     fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
 
                                     ToolStripStatusLabel1.Text = line2 & " is being added to the file list..."
@@ -464,6 +465,7 @@ Partial Public Class Form1
 
                         End Select
                     End While
+                    reader.Close()
 
                     ' Takes the first four text nodes as name, description, version and vendor, in
                     ' that order. A file with fewer than four text nodes throws here.
@@ -506,7 +508,7 @@ Partial Public Class Form1
                                 line2 = line.TrimStart
                                 DragCOD.Hide()
                                 Dim Result3 As Integer
-                                For Result3 = 0 To MyFilez.Length - 1
+                                For Result3 = Result2 To Result2
                                     fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
 
                                     ' Strips the wrapping tags and keeps the leading indent until
@@ -614,7 +616,7 @@ Partial Public Class Form1
                                 Next
                                 DragCOD.Hide()
                                 Dim Result3 As Integer
-                                For Result3 = 0 To MyFilez.Length - 1
+                                For Result3 = Result2 To Result2
                                     fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
 
                                     ToolStripStatusLabel1.Text = line & " is being added to the file list..."

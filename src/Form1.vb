@@ -66,7 +66,7 @@ Partial Public Class Form1
     ''' form and holds back every event, including worker progress and completion. Sleep(0) gives up
     ''' only the rest of the current time slice.
     ''' </summary>
-    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
     ''' <summary>
     ''' Nothing until assigned; code that reads tables from it must handle the unassigned case.

@@ -1818,6 +1818,18 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property German() As Boolean
+            Get
+                Return CType(Me("German"),Boolean)
+            End Get
+            Set
+                Me("German") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
         Public Property Hebrew() As Boolean
             Get
                 Return CType(Me("Hebrew"),Boolean)
