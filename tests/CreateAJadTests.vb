@@ -94,9 +94,10 @@ Public Class CreateAJadTests
             Main.Create.PerformClick()
             Main.ClearAll.PerformClick()
             Main.AddCODsToList.Checked = True
-            Main.FileBox_DragDrop(Main.FileBox, Drop({Path.Combine(Output, "App.alx")}))
+            File.Copy(Path.Combine(Output, "App.alx"), Path.Combine(Output, "Copy.alx"))
+            Main.FileBox_DragDrop(Main.FileBox, Drop({Path.Combine(Output, "App.alx"), Path.Combine(Output, "Copy.alx")}))
             Assert.Equal({"App", "An app", "1.2", "Maker"}, {Main.AppText.Text, Main.Description.Text, Main.VersionText.Text, Main.VendorText.Text})
-            Assert.Equal({"App.cod", "App-1.cod"}, Main.FileBox.Items.Cast(Of String)().ToArray())
+            Assert.Equal({"App.cod", "App-1.cod", "App.cod", "App-1.cod"}, Main.FileBox.Items.Cast(Of String)().ToArray())
         End Using
     End Sub
 
@@ -121,6 +122,21 @@ Public Class CreateAJadTests
             Main.CaJBrowse.PerformClick()
             Main.Create.PerformClick()
             Assert.Equal({"RIM-COD-URL: golf.cod", "RIM-COD-Size: 7", "RIM-COD-URL-1: golf-1.cod", "RIM-COD-Size-1: 2", "RIM-COD-URL-2: Foxtrot.cod", "RIM-COD-Size-2: 5"}, File.ReadAllLines(Path.Combine(Output, "GolfOut.jad")).Skip(4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachDroppedFileListsItsOwnModulesOnce()
+        Dim Jads As String() = {W.Put("a.jad", "MIDlet-Name: A" & vbLf & "RIM-COD-URL-1: a-1.cod" & vbLf & "RIM-COD-Size-1: 3"), W.Put("b.jad", "MIDlet-Name: B" & vbLf & "RIM-COD-URL-1: b-1.cod" & vbLf & "RIM-COD-Size-1: 4")}
+        Dim Alxs As String() = {W.Put("a.alx", "<loader><n>A</n><d>-</d><v>1</v><m>-</m><files>" & vbLf & " a.cod" & vbLf & "</files></loader>"), W.Put("b.alx", "<loader><n>B</n><d>-</d><v>1</v><m>-</m><files>" & vbLf & " b.cod" & vbLf & "</files></loader>")}
+        Using Main As IxveRen.Form1 = StartForm()
+            Main.TabControl1.SelectedTab = Main.CaJTab
+            Main.AddCODsToList.Checked = True
+            Main.FileBox_DragDrop(Main.FileBox, Drop(Jads))
+            Main.DragCOD_DragDrop(Main.DragCOD, Drop(Jads))
+            Main.DragCOD_DragDrop(Main.DragCOD, Drop(Alxs))
+            Assert.Equal({"a-1.cod", "b-1.cod", "a-1.cod", "b-1.cod", "a.cod", "b.cod"}, Main.FileBox.Items.Cast(Of String)().ToArray())
+            Assert.Equal({"3", "4"}, Main.SizeBox.Items.Cast(Of String)().Take(2).ToArray())
         End Using
     End Sub
 
@@ -150,12 +166,34 @@ Public Class OTADownloaderTests
             Main.OTALink.Text = "http://ota.example/apps/Game.jad"
             Main.OTASave.Text = W.Root
             Main.Convert2Alx.Checked = True
+            Dim Point As New KeyEventArgs(Keys.OemPeriod)
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main.OTADevice, {Point})
+            Assert.True(Point.SuppressKeyPress)
+            Dim OffThread As New List(Of String)
+            AddHandler Main.OTAName.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("OTAName")
+            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
             Completes(Main.OTAWorker, AddressOf Main.DownloadOTA.PerformClick)
+            Assert.Empty(OffThread)
+            Assert.True(File.Exists(CStr(Main.FilePathBox.Items(Main.FilePathBox.Items.Count - 1))))
             Assert.Equal("game", File.ReadAllText(Path.Combine(W.Root, "Game/Game.cod")))
             Assert.Equal("g1", File.ReadAllText(Path.Combine(W.Root, "Game/Game-1.cod")))
             Assert.Contains("MIDlet-Name: Game", File.ReadAllText(Path.Combine(W.Root, "Game/Game.jad")))
             Assert.Contains(vbTab & vbTab & vbTab & vbTab & " Game-1.cod", File.ReadAllText(Path.Combine(W.Root, "Game/Game.alx")))
             Assert.True(Main.DownloadOTA.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AJadThatListsNoCodFilesIsStillDownloaded()
+        Dim W As New World()
+        Serve("ota.example/apps/Bare.jad", "MIDlet-Name: Bare" & vbLf & "MIDlet-Version: 1.0")
+        Using Main As IxveRen.Form1 = StartForm(), Answers As New Dialogs()
+            Main.TabControl1.SelectedTab = Main.OTADownloader
+            Main.OTALink.Text = "http://ota.example/apps/Bare.jad"
+            Main.OTASave.Text = W.Root
+            Completes(Main.OTAWorker, AddressOf Main.DownloadOTA.PerformClick)
+            Assert.Equal("Your Bare OTA has been downloaded!", Answers.Texts.Single())
+            Assert.True(File.Exists(Path.Combine(W.Root, "Bare/Bare.jad")))
         End Using
     End Sub
 

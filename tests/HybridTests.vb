@@ -45,6 +45,7 @@ Public Class HybridTests
             Assert.Equal("br-old", File.ReadAllText(Path.Combine(Java, "ChangedFiles/net_rim_bb_browser.cod")))
             Assert.Equal({"net_rim_bb_browser.cod", "net_rim_bb_camera.cod", "net_rim_bb_camera_extra.cod"}, Main.IaHInstallList.Items.Cast(Of String)().OrderBy(Function(n) n).ToArray())
             Assert.Equal("5.0.0.700", Main.CameraText.Text)
+            Assert.All({Main.MaskedTextBox1, Main.MaskedTextBox2, Main.MaskedTextBox3}, Sub(Info) Assert.Equal(ChrW(0), Info.PasswordChar))
             Assert.Equal("5.0.0.800", Main.BrowserTxt.Text)
             Assert.True(Main.BuildHybrid.Enabled)
         End Using

@@ -93,6 +93,8 @@ Public Class PlayBookTests
             Main.UninstallFromPB.PerformClick()
             Said("Selected .BAR(s) have been uninstalled")
             Assert.Equal({"beta"}, TabletApps())
+            Main.UninstallFromPB.PerformClick()
+            Said("Selected .BAR(s) have NOT been uninstalled")
         End Using
     End Sub
 
@@ -140,10 +142,24 @@ Public Class PlayBookTests
         Serve("bars.example/apps/remote.bar", "remote package")
         Using Main As IxveRen.Form1 = OnTab()
             Main.RemoteBarLink.Text = "http://bars.example/apps/remote.bar"
+            Dim OffThread As New List(Of String)
+            AddHandler Main.RemoteBarStatus.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.RemoteBarStatus.Text)
+            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
             Main.InstallToPB.PerformClick()
             Said("Selected .BAR(s) have been installed")
+            Assert.Empty(OffThread)
             Assert.Equal({"remote"}, TabletApps())
             Assert.Equal("remote package", File.ReadAllText("remote.bar"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ARemoteBarThatCannotBeDownloadedIsNotInstalled()
+        Using Main As IxveRen.Form1 = OnTab()
+            Main.RemoteBarLink.Text = "http://bars.example/apps/missing.bar"
+            Main.InstallToPB.PerformClick()
+            Said("Selected .BAR(s) have NOT been successfull installed")
+            Assert.Contains("404", Main.txtResults.Text)
         End Using
     End Sub
 End Class

@@ -35,8 +35,10 @@ Public Class ShrinkTests
     <Fact>
     Public Sub ShrinkMovesExactlyTheTickedFilesAndFillsTheStats()
         Using Main As IxveRen.Form1 = OpenOnOS(StartForm()), Answers As New Dialogs()
+            W.Put(Path.Combine("drive", World.Rim, "Shared/Loader Files", OSName, "Java/net_rim_tid_dynamic_transcoding_data_CP1255.cod"))
             Main.Arial.Checked = True
             Main.Maps.Checked = True
+            Main.Chinese.Checked = True
             ' The worker hands the shrink info, the OS folder and the status line to the window's thread.
             Dim OffThread As New List(Of String)
             AddHandler Main.JavaSize.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("JavaSize")
@@ -44,10 +46,10 @@ Public Class ShrinkTests
             AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
             ShrinkAndWait(Main)
             Assert.Empty(OffThread)
-            Assert.Equal({"keep.cod", "net_rim_bb_camera.cod"}, Directory.GetFiles(Path.Combine(OS, "Java")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
+            Assert.Equal({"keep.cod", "net_rim_bb_camera.cod", "net_rim_tid_dynamic_transcoding_data_CP1255.cod"}, Directory.GetFiles(Path.Combine(OS, "Java")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
             Assert.Equal({"net_rim_bb_maps.alx", "net_rim_font_arial.cod", "net_rim_font_arial_1.cod"}, Directory.GetFiles(Path.Combine(OS, "Java/RemovedFiles")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
-            Assert.Equal("4", Main.BeforeFiles.Text)
-            Assert.Equal("2", Main.AfterFiles.Text)
+            Assert.Equal("5", Main.BeforeFiles.Text)
+            Assert.Equal("3", Main.AfterFiles.Text)
             Assert.False(File.Exists(Path.Combine(W.Drive, World.Rim, "AppLoader/vendor.xml")))
             Assert.Contains("Your OS has been shrunk!", Answers.Texts)
         End Using
@@ -110,9 +112,26 @@ Public Class ShrinkTests
         File.WriteAllText(Path.Combine(W.Phone, "modules/other.cod"), "other")
         Using Main As IxveRen.Form1 = OpenOnOS(StartForm()), Answers As New Dialogs(DialogResult.Yes)
             Main.OTTCamera.Checked = True
+            Dim OffThread As New List(Of String)
+            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
             Main.LiveShrink.PerformClick()
             WaitFor(Function() Not Main.LiveShrinkWorker.IsBusy AndAlso Not File.Exists(Path.Combine(W.Phone, "modules/net_rim_bb_camera.cod")))
             Assert.True(File.Exists(Path.Combine(W.Phone, "modules/other.cod")))
+            Assert.Equal(".COD file(s) were successfully removed.", Answers.Texts.Last())
+            Assert.Empty(OffThread)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LiveShrinkSaysSoWhenThePhoneIsUnpluggedBeforeTheErase()
+        File.WriteAllText(Path.Combine(W.Phone, "modules/net_rim_bb_camera.cod"), "cam")
+        Using Main As IxveRen.Form1 = OpenOnOS(StartForm()), Answers As New Dialogs(DialogResult.Yes)
+            Main.OTTCamera.Checked = True
+            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.ToolStripStatusLabel1.Text = "Shrinking your OS Live..." Then File.WriteAllText(Path.Combine(W.Phone, "disconnected"), "")
+            Main.LiveShrink.PerformClick()
+            WaitFor(Function() Not Main.LiveShrinkWorker.IsBusy AndAlso Answers.Texts.Count = 2)
+            Assert.Equal(".COD file(s) were NOT removed: Error: No device connected." & vbLf, Answers.Texts.Last().Replace(vbCr, ""))
+            Assert.True(File.Exists(Path.Combine(W.Phone, "modules/net_rim_bb_camera.cod")))
         End Using
     End Sub
 
