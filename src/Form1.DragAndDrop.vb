@@ -58,17 +58,17 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub FileBox_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles FileBox.DragDrop
         If (e.Data.GetDataPresent(DataFormats.FileDrop)) Then
-            Dim MyFiles() As String
+            Dim CodFiles() As String
             ' FileInfo.Extension includes the dot. The checks below are exact, case-sensitive
             ' string comparisons, so ".COD" falls through to the message box.
-            Dim ofp As New System.IO.FileInfo(CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
-            Dim Result As Integer
+            Dim FirstFile As New System.IO.FileInfo(CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
+            Dim CodIndex As Integer
 
             ' cod dragdrop
-            If ofp.Extension = ".cod" Then
+            If FirstFile.Extension = ".cod" Then
                 e.Effect = DragDropEffects.All
 
-                MyFiles = (e.Data.GetData(DataFormats.FileDrop))
+                CodFiles = e.Data.GetData(DataFormats.FileDrop)
 
                 DragCOD.Hide()
 
@@ -78,42 +78,41 @@ Partial Public Class Form1
 
                 Alx2Jadbox.Items.Clear()
 
-                For Result = 0 To MyFiles.Length - 1
-                    Dim filePath As String = IO.Path.GetFileName(MyFiles(Result))
+                For CodIndex = 0 To CodFiles.Length - 1
+                    Dim CodName As String = IO.Path.GetFileName(CodFiles(CodIndex))
                     Dim fi As System.IO.FileInfo
-                    fi = My.Computer.FileSystem.GetFileInfo(MyFiles(Result))
+                    fi = My.Computer.FileSystem.GetFileInfo(CodFiles(CodIndex))
 
                     ' FilePathBox keeps the full path, while FileBox gets only the file name.
-                    FilePathBox.Items.Add(MyFiles(Result))
+                    FilePathBox.Items.Add(CodFiles(CodIndex))
 
                     ' Detecting Status Output
-                    ToolStripStatusLabel1.Text = filePath & " is being added to the file list..."
+                    ToolStripStatusLabel1.Text = CodName & " is being added to the file list..."
 
                     ' Add each file to the filebox for install creator
-                    FileBox.Items.Add(filePath)
+                    FileBox.Items.Add(CodName)
 
-                    ToolStripStatusLabel1.Text = "Detecting size of " & filePath & "..."
+                    ToolStripStatusLabel1.Text = "Detecting size of " & CodName & "..."
                     ' Length in bytes. In this branch each file adds one row to FileBox and one to
                     ' SizeBox, in the same order.
                     SizeBox.Items.Add(fi.Length)
 
                     ' Counts every row in FileBox, including rows from earlier drops, not just
                     ' this batch.
-                    Dim bbhcount As String = FileBox.Items.Count.ToString
-                    FileCount.Text = "Total Files: " & bbhcount
+                    FileCount.Text = "Total Files: " & FileBox.Items.Count
 
                     ToolStripStatusLabel1.Text = WelcomeText
                 Next
-            ElseIf ofp.Extension = ".alx" Then
+            ElseIf FirstFile.Extension = ".alx" Then
                 e.Effect = DragDropEffects.All
 
-                Dim MyFilez() As String
-                MyFilez = e.Data.GetData(DataFormats.FileDrop)
+                Dim AlxFiles() As String
+                AlxFiles = e.Data.GetData(DataFormats.FileDrop)
 
-                Dim Result2 As Integer
+                Dim AlxIndex As Integer
                 ' Fields and lists are cleared for each file, so when several .alx files are
                 ' dropped only the last one's values remain.
-                For Result2 = 0 To MyFilez.Length - 1
+                For AlxIndex = 0 To AlxFiles.Length - 1
                     FilePathBox.Items.Clear()
                     Alx2Jadbox.Items.Clear()
                     AppText.Text = ""
@@ -121,21 +120,13 @@ Partial Public Class Form1
                     VersionText.Text = ""
                     VendorText.Text = ""
 
-                    Dim filePath2 As String = IO.Path.GetFileName(MyFilez(Result2))
-                    Dim fi As System.IO.FileInfo
-                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result2))
-
+                    Dim AlxName As String = IO.Path.GetFileName(AlxFiles(AlxIndex))
 
                     ' Add each file to the filebox for install creator
-                    ToolStripStatusLabel1.Text = filePath2 & "'s info being input for you..."
-                    FilePathBox.Items.Add(MyFilez(Result2))
+                    ToolStripStatusLabel1.Text = AlxName & "'s info being input for you..."
+                    FilePathBox.Items.Add(AlxFiles(AlxIndex))
 
-
-                    Dim fileName As String
-                    fileName = MyFilez(Result2)
-                    Dim reader As Xml.XmlTextReader
-
-                    reader = New Xml.XmlTextReader(fileName)
+                    Dim reader As New Xml.XmlTextReader(AlxFiles(AlxIndex))
                     ' With no resolver the reader does not fetch external DTDs or entities
                     ' referenced by the dropped file.
                     reader.XmlResolver = Nothing
@@ -188,7 +179,7 @@ Partial Public Class Form1
                     VendorText.Text = Alx2Jadbox.Items.Item(3)
                     FilePathBox.Items.Clear()
 
-                    Dim lines As String() = System.IO.File.ReadAllLines(MyFilez(Result2))
+                    Dim lines As String() = System.IO.File.ReadAllLines(AlxFiles(AlxIndex))
 
                     ' A second, line-based pass over the same file picks out the module entries.
                     For Each line As String In lines
@@ -196,30 +187,18 @@ Partial Public Class Form1
                             ' Any line containing ".cod" counts as a module entry, whatever
                             ' element it sits in.
                             If line.Contains(".cod") Then
-                                Dim line2 As String
-                                Dim line3 As String
-                                Dim line4 As String
-                                line2 = line.TrimStart
                                 DragCOD.Hide()
-                                Dim Result3 As Integer
-                                For Result3 = Result2 To Result2
-                                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
+                                ' Strips the wrapping tags, and TrimStart drops the indent.
+                                ' For example "    <files>app.cod</files>" becomes "app.cod".
+                                ' Trailing whitespace is kept.
+                                Dim CodName As String = line.Replace("<files>", "").Replace("</files>", "").Replace("</fileset>", "").TrimStart
 
-                                    ' Strips the wrapping tags, and TrimStart drops the indent.
-                                    ' For example "    <files>app.cod</files>" becomes "app.cod".
-                                    ' Trailing whitespace is kept.
-                                    line2 = Replace(line, "<files>", "")
-                                    line3 = Replace(line2, "</files>", "")
-                                    line4 = Replace(line3, "</fileset>", "")
+                                ToolStripStatusLabel1.Text = CodName & " is being added to the file list..."
+                                FileBox.Items.Add(CodName)
 
-                                    ToolStripStatusLabel1.Text = line4.TrimStart & " is being added to the file list..."
-                                    FileBox.Items.Add(line4.TrimStart)
+                                FileCount.Text = "Total Files: " & FileBox.Items.Count
 
-                                    Dim bbhcount As String = FileBox.Items.Count.ToString
-                                    FileCount.Text = "Total Files: " & bbhcount
-
-                                    ToolStripStatusLabel1.Text = WelcomeText
-                                Next
+                                ToolStripStatusLabel1.Text = WelcomeText
                             End If
                         End If
                     Next
@@ -227,113 +206,88 @@ Partial Public Class Form1
                     ToolStripStatusLabel1.Text = WelcomeText
                 Next
 
-            ElseIf ofp.Extension = ".jad" Then
+            ElseIf FirstFile.Extension = ".jad" Then
                 e.Effect = DragDropEffects.All
 
-                Dim MyFilez() As String
-                MyFilez = e.Data.GetData(DataFormats.FileDrop)
+                Dim JadFiles() As String
+                JadFiles = e.Data.GetData(DataFormats.FileDrop)
 
-                Dim Result2 As Integer
+                Dim JadIndex As Integer
                 ' Each .jad file clears the four fields first, so with several files the last
                 ' one's values win.
-                For Result2 = 0 To MyFilez.Length - 1
+                For JadIndex = 0 To JadFiles.Length - 1
                     AppText.Text = ""
                     Description.Text = ""
                     VersionText.Text = ""
                     VendorText.Text = ""
 
-                    Dim filePath2 As String = IO.Path.GetFileName(MyFilez(Result2))
-                    Dim fi As System.IO.FileInfo
-                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result2))
-
+                    Dim JadName As String = IO.Path.GetFileName(JadFiles(JadIndex))
 
                     ' Add each file to the filebox for install creator
-                    ToolStripStatusLabel1.Text = filePath2 & "'s info being input for you..."
-                    FilePathBox.Items.Add(MyFilez(Result2))
-
-
-                    Dim fileName As String
-                    fileName = MyFilez(Result2)
-                    Dim reader As Xml.XmlTextReader
-
-                    reader = New Xml.XmlTextReader(fileName)
+                    ToolStripStatusLabel1.Text = JadName & "'s info being input for you..."
+                    FilePathBox.Items.Add(JadFiles(JadIndex))
 
                     ' The descriptor is read as plain "Key: value" lines.
-                    Dim lines2 As String() = System.IO.File.ReadAllLines(MyFilez(Result2))
+                    Dim lines As String() = System.IO.File.ReadAllLines(JadFiles(JadIndex))
 
-
-                    For Each line2 As String In lines2
+                    For Each line As String In lines
 
                         ' Keys must start the line and match case. Only "Key: " with a single
                         ' space is removed, so "MIDlet-Name:Foo" is appended whole, prefix
                         ' included. A key that appears twice gets both values concatenated.
-                        If line2.StartsWith("MIDlet-Name:") Then
-                            Dim line2b As String
-                            line2b = (Replace(line2, "MIDlet-Name: ", ""))
-                            AppText.Text = AppText.Text & line2b
+                        If line.StartsWith("MIDlet-Name:") Then
+                            AppText.Text = AppText.Text & Replace(line, "MIDlet-Name: ", "")
                         End If
-                        If line2.StartsWith("MIDlet-Description:") Then
-                            Dim line2b As String
-                            line2b = (Replace(line2, "MIDlet-Description: ", ""))
-                            Description.Text = Description.Text & line2b
+                        If line.StartsWith("MIDlet-Description:") Then
+                            Description.Text = Description.Text & Replace(line, "MIDlet-Description: ", "")
                         End If
-                        If line2.StartsWith("MIDlet-Version:") Then
-                            Dim line2b As String
-                            line2b = (Replace(line2, "MIDlet-Version: ", ""))
-                            VersionText.Text = VersionText.Text & line2b
+                        If line.StartsWith("MIDlet-Version:") Then
+                            VersionText.Text = VersionText.Text & Replace(line, "MIDlet-Version: ", "")
                         End If
-                        If line2.StartsWith("MIDlet-Vendor:") Then
-                            Dim line2b As String
-                            line2b = (Replace(line2, "MIDlet-Vendor: ", ""))
-                            VendorText.Text = VendorText.Text & line2b
+                        If line.StartsWith("MIDlet-Vendor:") Then
+                            VendorText.Text = VendorText.Text & Replace(line, "MIDlet-Vendor: ", "")
                         End If
                         If (AddCODsToList.Checked = True) Then
                             ' Size keys carry a numeric suffix. The loop below removes "N: " where
                             ' N matches the start of the rest. For example "RIM-COD-Size-12: 4096"
                             ' becomes "12: 4096", then "4096" when the loop reaches 12. A plain
                             ' "RIM-COD-Size:" key has no dash and is skipped.
-                            If line2.StartsWith("RIM-COD-Size-") Then
-                                line2 = line2.Replace("RIM-COD-Size-", "")
-                                line2 = line2.TrimStart
-                                Dim Result22 As Integer
+                            If line.StartsWith("RIM-COD-Size-") Then
+                                line = line.Replace("RIM-COD-Size-", "")
+                                line = line.TrimStart
+                                Dim Number As Integer
                                 ' The size loop starts at 1, the URL loop at 0. Each pass first
                                 ' removes a doubled number such as "11: ".
-                                For Result22 = 1 To 99
-                                    line2 = line2.Replace(CStr(Result22) & CStr(Result22) & ": ", "")
-                                    If line2.StartsWith(CStr(Result22)) Then
-                                        line2 = line2.Replace(CStr(Result22) & ": ", "")
+                                For Number = 1 To 99
+                                    line = line.Replace(Number & Number & ": ", "")
+                                    If line.StartsWith(CStr(Number)) Then
+                                        line = line.Replace(Number & ": ", "")
                                     End If
                                 Next
                                 ' Sizes here are kept as text, whereas a .cod drop stores the
                                 ' numeric file length.
-                                SizeBox.Items.Add(line2)
+                                SizeBox.Items.Add(line)
                             End If
                             ' For example "RIM-COD-URL-1: app-1.cod" becomes "app-1.cod". At 1 the
                             ' value starts with "1", so "1: " is removed.
-                            If line2.StartsWith("RIM-COD-URL-") Then
-                                line2 = line2.Replace("RIM-COD-URL-", "")
-                                line2 = line2.TrimStart
-                                Dim Result22 As Integer
-                                For Result22 = 0 To 99
-                                    line2 = line2.Replace(CStr(Result22) & CStr(Result22) & ": ", "")
-                                    If line2.StartsWith(CStr(Result22)) Then
-                                        line2 = line2.Replace(CStr(Result22) & ": ", "")
+                            If line.StartsWith("RIM-COD-URL-") Then
+                                line = line.Replace("RIM-COD-URL-", "")
+                                line = line.TrimStart
+                                Dim Number As Integer
+                                For Number = 0 To 99
+                                    line = line.Replace(Number & Number & ": ", "")
+                                    If line.StartsWith(CStr(Number)) Then
+                                        line = line.Replace(Number & ": ", "")
                                     End If
                                 Next
                                 DragCOD.Hide()
 
-                                Dim Result3 As Integer
-                                For Result3 = Result2 To Result2
-                                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
+                                ToolStripStatusLabel1.Text = line & " is being added to the file list..."
+                                FileBox.Items.Add(line)
 
-                                    ToolStripStatusLabel1.Text = line2 & " is being added to the file list..."
-                                    FileBox.Items.Add(line2)
+                                FileCount.Text = "Total Files: " & FileBox.Items.Count
 
-                                    Dim bbhcount As String = FileBox.Items.Count.ToString
-                                    FileCount.Text = "Total Files: " & bbhcount
-
-                                    ToolStripStatusLabel1.Text = WelcomeText
-                                Next
+                                ToolStripStatusLabel1.Text = WelcomeText
                             End If
                         End If
                     Next
@@ -360,47 +314,47 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub DragCOD_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles DragCOD.DragDrop
         If (e.Data.GetDataPresent(DataFormats.FileDrop)) Then
-            Dim MyFiles() As String
-            Dim ofp As New System.IO.FileInfo(CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
-            Dim Result As Integer
+            Dim CodFiles() As String
+            Dim FirstFile As New System.IO.FileInfo(CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
+            Dim CodIndex As Integer
 
             ' cod dragdrop
-            If ofp.Extension = ".cod" Then
+            If FirstFile.Extension = ".cod" Then
                 e.Effect = DragDropEffects.All
 
-                MyFiles = (e.Data.GetData(DataFormats.FileDrop))
+                CodFiles = e.Data.GetData(DataFormats.FileDrop)
 
                 ' The label is hidden as soon as a .cod batch is accepted, before any file is
                 ' read.
                 DragCOD.Hide()
 
-                For Result = 0 To MyFiles.Length - 1
-                    Dim filePath As String = IO.Path.GetFileName(MyFiles(Result))
+                For CodIndex = 0 To CodFiles.Length - 1
+                    Dim CodName As String = IO.Path.GetFileName(CodFiles(CodIndex))
                     Dim fi As System.IO.FileInfo
-                    fi = My.Computer.FileSystem.GetFileInfo(MyFiles(Result))
+                    fi = My.Computer.FileSystem.GetFileInfo(CodFiles(CodIndex))
 
                     ' Add each file to the filebox for install creator
-                    ToolStripStatusLabel1.Text = filePath & " is being added to the file list..."
-                    FileBox.Items.Add(filePath)
+                    ToolStripStatusLabel1.Text = CodName & " is being added to the file list..."
+                    FileBox.Items.Add(CodName)
 
-                    ToolStripStatusLabel1.Text = "Detecting size of " & filePath & "..."
+                    ToolStripStatusLabel1.Text = "Detecting size of " & CodName & "..."
                     SizeBox.Items.Add(fi.Length)
 
-                    ' Counts only the files of this drop (Result is zero-based), not the rows
+                    ' Counts only the files of this drop (CodIndex is zero-based), not the rows
                     ' already in FileBox.
-                    FileCount.Text = "Total Files: " & Result + 1
+                    FileCount.Text = "Total Files: " & CodIndex + 1
 
                     ToolStripStatusLabel1.Text = WelcomeText
                 Next
-            ElseIf ofp.Extension = ".alx" Then
+            ElseIf FirstFile.Extension = ".alx" Then
                 e.Effect = DragDropEffects.All
 
-                Dim MyFilez() As String
-                MyFilez = e.Data.GetData(DataFormats.FileDrop)
+                Dim AlxFiles() As String
+                AlxFiles = e.Data.GetData(DataFormats.FileDrop)
 
 
-                Dim Result2 As Integer
-                For Result2 = 0 To MyFilez.Length - 1
+                Dim AlxIndex As Integer
+                For AlxIndex = 0 To AlxFiles.Length - 1
                     FilePathBox.Items.Clear()
                     Alx2Jadbox.Items.Clear()
                     AppText.Text = ""
@@ -408,21 +362,13 @@ Partial Public Class Form1
                     VersionText.Text = ""
                     VendorText.Text = ""
 
-                    Dim filePath2 As String = IO.Path.GetFileName(MyFilez(Result2))
-                    Dim fi As System.IO.FileInfo
-                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result2))
-
+                    Dim AlxName As String = IO.Path.GetFileName(AlxFiles(AlxIndex))
 
                     ' Add each file to the filebox for install creator
-                    ToolStripStatusLabel1.Text = filePath2 & "'s info being input for you..."
-                    FilePathBox.Items.Add(MyFilez(Result2))
+                    ToolStripStatusLabel1.Text = AlxName & "'s info being input for you..."
+                    FilePathBox.Items.Add(AlxFiles(AlxIndex))
 
-
-                    Dim fileName As String
-                    fileName = MyFilez(Result2)
-                    Dim reader As Xml.XmlTextReader
-
-                    reader = New Xml.XmlTextReader(fileName)
+                    Dim reader As New Xml.XmlTextReader(AlxFiles(AlxIndex))
                     ' With no resolver the reader does not fetch external DTDs or entities
                     ' referenced by the dropped file.
                     reader.XmlResolver = Nothing
@@ -475,57 +421,36 @@ Partial Public Class Form1
                     VendorText.Text = Alx2Jadbox.Items.Item(3)
                     FilePathBox.Items.Clear()
 
-                    Dim lines As String() = System.IO.File.ReadAllLines(MyFilez(Result2))
+                    Dim lines As String() = System.IO.File.ReadAllLines(AlxFiles(AlxIndex))
 
                     For Each line As String In lines
                         ' In this branch MIDlet keys are also read from the .alx lines and
                         ' appended after the values already taken from the XML.
                         If line.StartsWith("MIDlet-Name:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Name: ", ""))
-                            AppText.Text = AppText.Text & line2
+                            AppText.Text = AppText.Text & Replace(line, "MIDlet-Name: ", "")
                         End If
                         If line.StartsWith("MIDlet-Description:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Description: ", ""))
-                            Description.Text = Description.Text & line2
+                            Description.Text = Description.Text & Replace(line, "MIDlet-Description: ", "")
                         End If
                         If line.StartsWith("MIDlet-Version:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Version: ", ""))
-                            VersionText.Text = VersionText.Text & line2
+                            VersionText.Text = VersionText.Text & Replace(line, "MIDlet-Version: ", "")
                         End If
                         If line.StartsWith("MIDlet-Vendor:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Vendor: ", ""))
-                            VendorText.Text = VendorText.Text & line2
+                            VendorText.Text = VendorText.Text & Replace(line, "MIDlet-Vendor: ", "")
                         End If
                         If (AddCODsToList.Checked = True) Then
                             If line.Contains(".cod") Then
-                                Dim line2 As String
-                                Dim line3 As String
-                                Dim line4 As String
-                                line2 = line.TrimStart
                                 DragCOD.Hide()
-                                Dim Result3 As Integer
-                                For Result3 = Result2 To Result2
-                                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
+                                ' Strips the wrapping tags and the leading indent. For example
+                                ' "<files>a.cod</fileset>" becomes "a.cod".
+                                Dim CodName As String = line.Replace("<files>", "").Replace("</files>", "").Replace("</fileset>", "").TrimStart
 
-                                    ' Strips the wrapping tags and keeps the leading indent until
-                                    ' TrimStart below. For example "<files>a.cod</fileset>"
-                                    ' becomes "a.cod".
-                                    line2 = Replace(line, "<files>", "")
-                                    line3 = Replace(line2, "</files>", "")
-                                    line4 = Replace(line3, "</fileset>", "")
+                                ToolStripStatusLabel1.Text = CodName & " is being added to the file list..."
+                                FileBox.Items.Add(CodName)
 
-                                    ToolStripStatusLabel1.Text = line4.TrimStart & " is being added to the file list..."
-                                    FileBox.Items.Add(line4.TrimStart)
+                                FileCount.Text = "Total Files: " & FileBox.Items.Count
 
-                                    Dim bbhcount As String = FileBox.Items.Count.ToString
-                                    FileCount.Text = "Total Files: " & bbhcount
-
-                                    ToolStripStatusLabel1.Text = WelcomeText
-                                Next
+                                ToolStripStatusLabel1.Text = WelcomeText
                             End If
                         End If
                     Next
@@ -533,60 +458,41 @@ Partial Public Class Form1
                     ToolStripStatusLabel1.Text = WelcomeText
                 Next
 
-            ElseIf ofp.Extension = ".jad" Then
+            ElseIf FirstFile.Extension = ".jad" Then
                 e.Effect = DragDropEffects.All
 
-                Dim MyFilez() As String
-                MyFilez = e.Data.GetData(DataFormats.FileDrop)
+                Dim JadFiles() As String
+                JadFiles = e.Data.GetData(DataFormats.FileDrop)
 
-                Dim Result2 As Integer
-                For Result2 = 0 To MyFilez.Length - 1
+                Dim JadIndex As Integer
+                For JadIndex = 0 To JadFiles.Length - 1
                     AppText.Text = ""
                     Description.Text = ""
                     VersionText.Text = ""
                     VendorText.Text = ""
 
-                    Dim filePath2 As String = IO.Path.GetFileName(MyFilez(Result2))
-                    Dim fi As System.IO.FileInfo
-                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result2))
-
+                    Dim JadName As String = IO.Path.GetFileName(JadFiles(JadIndex))
 
                     ' Add each file to the filebox for install creator
-                    ToolStripStatusLabel1.Text = filePath2 & "'s info being input for you..."
-                    FilePathBox.Items.Add(MyFilez(Result2))
+                    ToolStripStatusLabel1.Text = JadName & "'s info being input for you..."
+                    FilePathBox.Items.Add(JadFiles(JadIndex))
 
-
-                    Dim fileName As String
-                    fileName = MyFilez(Result2)
-                    Dim reader As Xml.XmlTextReader
-
-                    reader = New Xml.XmlTextReader(fileName)
-
-                    Dim lines As String() = System.IO.File.ReadAllLines(MyFilez(Result2))
-
+                    Dim lines As String() = System.IO.File.ReadAllLines(JadFiles(JadIndex))
 
                     ' The descriptor is read as plain "Key: value" lines.
                     For Each line As String In lines
 
                         If line.StartsWith("MIDlet-Name:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Name: ", ""))
-                            AppText.Text = AppText.Text & line2
+                            AppText.Text = AppText.Text & Replace(line, "MIDlet-Name: ", "")
                         End If
                         If line.StartsWith("MIDlet-Description:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Description: ", ""))
-                            Description.Text = Description.Text & line2
+                            Description.Text = Description.Text & Replace(line, "MIDlet-Description: ", "")
                         End If
                         If line.StartsWith("MIDlet-Version:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Version: ", ""))
-                            VersionText.Text = VersionText.Text & line2
+                            VersionText.Text = VersionText.Text & Replace(line, "MIDlet-Version: ", "")
                         End If
                         If line.StartsWith("MIDlet-Vendor:") Then
-                            Dim line2 As String
-                            line2 = (Replace(line, "MIDlet-Vendor: ", ""))
-                            VendorText.Text = VendorText.Text & line2
+                            VendorText.Text = VendorText.Text & Replace(line, "MIDlet-Vendor: ", "")
                         End If
                         If (AddCODsToList.Checked = True) Then
                             ' Same suffix stripping as in the FileBox handler. For example
@@ -594,11 +500,11 @@ Partial Public Class Form1
                             If line.StartsWith("RIM-COD-Size-") Then
                                 line = line.Replace("RIM-COD-Size-", "")
                                 line = line.TrimStart
-                                Dim Result22 As Integer
-                                For Result22 = 1 To 99
-                                    line = line.Replace(CStr(Result22) & CStr(Result22) & ": ", "")
-                                    If line.StartsWith(CStr(Result22)) Then
-                                        line = line.Replace(CStr(Result22) & ": ", "")
+                                Dim Number As Integer
+                                For Number = 1 To 99
+                                    line = line.Replace(Number & Number & ": ", "")
+                                    If line.StartsWith(CStr(Number)) Then
+                                        line = line.Replace(Number & ": ", "")
                                     End If
                                 Next
                                 SizeBox.Items.Add(line)
@@ -607,26 +513,20 @@ Partial Public Class Form1
                             If line.StartsWith("RIM-COD-URL-") Then
                                 line = line.Replace("RIM-COD-URL-", "")
                                 line = line.TrimStart
-                                Dim Result22 As Integer
-                                For Result22 = 0 To 99
-                                    line = line.Replace(CStr(Result22) & CStr(Result22) & ": ", "")
-                                    If line.StartsWith(CStr(Result22)) Then
-                                        line = line.Replace(CStr(Result22) & ": ", "")
+                                Dim Number As Integer
+                                For Number = 0 To 99
+                                    line = line.Replace(Number & Number & ": ", "")
+                                    If line.StartsWith(CStr(Number)) Then
+                                        line = line.Replace(Number & ": ", "")
                                     End If
                                 Next
                                 DragCOD.Hide()
-                                Dim Result3 As Integer
-                                For Result3 = Result2 To Result2
-                                    fi = My.Computer.FileSystem.GetFileInfo(MyFilez(Result3))
+                                ToolStripStatusLabel1.Text = line & " is being added to the file list..."
+                                FileBox.Items.Add(line)
 
-                                    ToolStripStatusLabel1.Text = line & " is being added to the file list..."
-                                    FileBox.Items.Add(line)
+                                FileCount.Text = "Total Files: " & FileBox.Items.Count
 
-                                    Dim bbhcount As String = FileBox.Items.Count.ToString
-                                    FileCount.Text = "Total Files: " & bbhcount
-
-                                    ToolStripStatusLabel1.Text = WelcomeText
-                                Next
+                                ToolStripStatusLabel1.Text = WelcomeText
                             End If
                         End If
                     Next
