@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private textb As NumberOnlyTextbox
+    Private PlayBookIPNumberBox As NumberOnlyTextbox
 
     ''' <summary>
     ''' Reads the descriptor at OTALink, downloads it and every .cod file it lists into a folder

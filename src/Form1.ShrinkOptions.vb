@@ -20,47 +20,47 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveAllLangs(ByVal Variable As Boolean)
+    Sub RemoveAllLangs(ByVal Ticked As Boolean)
         ' Setting Checked from code raises CheckedChanged but not Click, so writing the master box
         ' here does not re-enter RemoveLangs_Click. It also lets SelectAll and SelectNone bring
         ' the master box into line with its group.
-        RemoveLangs.Checked = Variable
-        Afrikaans.Checked = Variable
-        Arabic.Checked = Variable
-        Basque.Checked = Variable
-        Catalan.Checked = Variable
-        Chinese.Checked = Variable
-        Croatian.Checked = Variable
-        Czech.Checked = Variable
-        Danish.Checked = Variable
-        Dutch.Checked = Variable
-        French.Checked = Variable
-        Galician.Checked = Variable
-        German.Checked = Variable
-        Greek.Checked = Variable
-        Hebrew.Checked = Variable
-        Hindi.Checked = Variable
-        Hungarian.Checked = Variable
-        Indonesian.Checked = Variable
-        Italian.Checked = Variable
-        Japanese.Checked = Variable
-        Korean.Checked = Variable
-        Norwegian.Checked = Variable
-        Polish.Checked = Variable
-        Portuguese.Checked = Variable
-        Romanian.Checked = Variable
-        Russian.Checked = Variable
-        Spanish.Checked = Variable
-        Swedish.Checked = Variable
-        Thai.Checked = Variable
-        Turkish.Checked = Variable
-        UKEnglish.Checked = Variable
-        Vietnamese.Checked = Variable
+        RemoveLangs.Checked = Ticked
+        Afrikaans.Checked = Ticked
+        Arabic.Checked = Ticked
+        Basque.Checked = Ticked
+        Catalan.Checked = Ticked
+        Chinese.Checked = Ticked
+        Croatian.Checked = Ticked
+        Czech.Checked = Ticked
+        Danish.Checked = Ticked
+        Dutch.Checked = Ticked
+        French.Checked = Ticked
+        Galician.Checked = Ticked
+        German.Checked = Ticked
+        Greek.Checked = Ticked
+        Hebrew.Checked = Ticked
+        Hindi.Checked = Ticked
+        Hungarian.Checked = Ticked
+        Indonesian.Checked = Ticked
+        Italian.Checked = Ticked
+        Japanese.Checked = Ticked
+        Korean.Checked = Ticked
+        Norwegian.Checked = Ticked
+        Polish.Checked = Ticked
+        Portuguese.Checked = Ticked
+        Romanian.Checked = Ticked
+        Russian.Checked = Ticked
+        Spanish.Checked = Ticked
+        Swedish.Checked = Ticked
+        Thai.Checked = Ticked
+        Turkish.Checked = Ticked
+        UKEnglish.Checked = Ticked
+        Vietnamese.Checked = Ticked
         ' Financial, Legal and Medical follow the language master as well, so ticking or clearing
         ' all languages also ticks or clears these three.
-        Financial.Checked = Variable
-        Legal.Checked = Variable
-        Medical.Checked = Variable
+        Financial.Checked = Ticked
+        Legal.Checked = Ticked
+        Medical.Checked = Ticked
     End Sub
     'Removes All Default Games
     Sub RemoveGames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveGames.Click
@@ -73,21 +73,21 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveAllGames(ByVal Variable As Boolean)
-        ' Every game box, master included, ends up equal to Variable. A game added to the form
+    Sub RemoveAllGames(ByVal Ticked As Boolean)
+        ' Every game box, master included, ends up equal to Ticked. A game added to the form
         ' must be listed here to follow the master.
-        RemoveGames.Checked = Variable
-        BlockBreaker.Checked = Variable
-        Bejeweled.Checked = Variable
-        Brickbreaker.Checked = Variable
-        Klondike.Checked = Variable
-        Monoply.Checked = Variable
-        Peggle.Checked = Variable
-        Sudoku.Checked = Variable
-        Tetris.Checked = Variable
-        Texas.Checked = Variable
-        TheSims.Checked = Variable
-        WordMole.Checked = Variable
+        RemoveGames.Checked = Ticked
+        BlockBreaker.Checked = Ticked
+        Bejeweled.Checked = Ticked
+        Brickbreaker.Checked = Ticked
+        Klondike.Checked = Ticked
+        Monoply.Checked = Ticked
+        Peggle.Checked = Ticked
+        Sudoku.Checked = Ticked
+        Tetris.Checked = Ticked
+        Texas.Checked = Ticked
+        TheSims.Checked = Ticked
+        WordMole.Checked = Ticked
     End Sub
     'Removes All Default Docs2Go
     Protected Sub RemoveDocsToGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveDocsToGo.Click
@@ -99,14 +99,14 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveDocs2Go(ByVal Variable As Boolean)
+    Sub RemoveDocs2Go(ByVal Ticked As Boolean)
         ' RemoveApps sets these same five boxes, so ticking or clearing the apps master also
         ' changes this group.
-        RemoveDocsToGo.Checked = Variable
-        PDFToGo.Checked = Variable
-        SheetToGo.Checked = Variable
-        SlideshowsToGo.Checked = Variable
-        WordToGo.Checked = Variable
+        RemoveDocsToGo.Checked = Ticked
+        PDFToGo.Checked = Ticked
+        SheetToGo.Checked = Ticked
+        SlideshowsToGo.Checked = Ticked
+        WordToGo.Checked = Ticked
     End Sub
     'Removes All Default IM
     Protected Sub RemoveIM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveIM.Click
@@ -118,21 +118,21 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveIMs(ByVal Variable As Boolean)
-        RemoveIM.Checked = Variable
-        AIM.Checked = Variable
-        BBM.Checked = Variable
-        Facebook.Checked = Variable
-        Fetion.Checked = Variable
-        Feeds.Checked = Variable
-        Flickr.Checked = Variable
-        Gmail.Checked = Variable
-        Google.Checked = Variable
-        ICQ.Checked = Variable
-        MSN.Checked = Variable
-        MySpace.Checked = Variable
-        Twitter.Checked = Variable
-        Yahoo.Checked = Variable
+    Sub RemoveIMs(ByVal Ticked As Boolean)
+        RemoveIM.Checked = Ticked
+        AIM.Checked = Ticked
+        BBM.Checked = Ticked
+        Facebook.Checked = Ticked
+        Fetion.Checked = Ticked
+        Feeds.Checked = Ticked
+        Flickr.Checked = Ticked
+        Gmail.Checked = Ticked
+        Google.Checked = Ticked
+        ICQ.Checked = Ticked
+        MSN.Checked = Ticked
+        MySpace.Checked = Ticked
+        Twitter.Checked = Ticked
+        Yahoo.Checked = Ticked
     End Sub
     'Removes All Default Fonts
     Protected Sub RemoveFonts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveFonts.Click
@@ -144,30 +144,30 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveAllFonts(ByVal Variable As Boolean)
+    Sub RemoveAllFonts(ByVal Ticked As Boolean)
         ' Latin is left out of the bulk assignment. It is cleared without a prompt but only ticked
         ' after the user confirms.
-        RemoveFonts.Checked = Variable
-        Arial.Checked = Variable
-        ArabicFont.Checked = Variable
-        Courier.Checked = Variable
-        Emoji.Checked = Variable
-        European.Checked = Variable
-        Georgia.Checked = Variable
-        GlobalFont.Checked = Variable
-        Indic.Checked = Variable
-        JapaneseFont.Checked = Variable
-        Misc.Checked = Variable
-        Monotype.Checked = Variable
-        Tahoma.Checked = Variable
-        ThaiFont.Checked = Variable
-        Times.Checked = Variable
-        Trebuchet.Checked = Variable
-        Verdana.Checked = Variable
+        RemoveFonts.Checked = Ticked
+        Arial.Checked = Ticked
+        ArabicFont.Checked = Ticked
+        Courier.Checked = Ticked
+        Emoji.Checked = Ticked
+        European.Checked = Ticked
+        Georgia.Checked = Ticked
+        GlobalFont.Checked = Ticked
+        Indic.Checked = Ticked
+        JapaneseFont.Checked = Ticked
+        Misc.Checked = Ticked
+        Monotype.Checked = Ticked
+        Tahoma.Checked = Ticked
+        ThaiFont.Checked = Ticked
+        Times.Checked = Ticked
+        Trebuchet.Checked = Ticked
+        Verdana.Checked = Ticked
         ' Clearing returns here, so SelectNone never shows the Latin prompt and leaves the status
         ' label alone.
-        If Variable = False Then
-            Latin.Checked = Variable
+        If Ticked = False Then
+            Latin.Checked = Ticked
             Return
         End If
         Dim MessageBoxVariable As MsgBoxResult
@@ -198,17 +198,17 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveDefault(ByVal Variable As Boolean)
+    Sub RemoveDefault(ByVal Ticked As Boolean)
         ' Ringtones is handled like Latin in the font group: cleared directly, and ticked only on
         ' a Yes to the prompt below.
-        RemoveMedia.Checked = Variable
-        Backgrounds.Checked = Variable
-        Music.Checked = Variable
-        Themes.Checked = Variable
-        Videos.Checked = Variable
+        RemoveMedia.Checked = Ticked
+        Backgrounds.Checked = Ticked
+        Music.Checked = Ticked
+        Themes.Checked = Ticked
+        Videos.Checked = Ticked
         ' Return skips the prompt and the status message when clearing.
-        If Variable = False Then
-            Ringtones.Checked = Variable
+        If Ticked = False Then
+            Ringtones.Checked = Ticked
             Return
         End If
         Dim MessageBoxVariable As MsgBoxResult
@@ -238,66 +238,66 @@ Partial Public Class Form1
         End If
     End Sub
     'Verifies check/uncheck box
-    Sub RemoveApps(ByVal Variable As Boolean)
+    Sub RemoveApps(ByVal Ticked As Boolean)
         ' This list repeats the Docs To Go master and its four boxes from RemoveDocs2Go. Keep both
         ' lists in step when Docs To Go items change.
-        RemoveAllApps.Checked = Variable
-        AppWorld.Checked = Variable
-        DeviceAnalyzer.Checked = Variable
-        Maps.Checked = Variable
-        MobileConf.Checked = Variable
-        News.Checked = Variable
-        Plans.Checked = Variable
-        Podcasts.Checked = Variable
-        BBProtect.Checked = Variable
-        BBRadio.Checked = Variable
-        Amazon.Checked = Variable
-        AppCenter.Checked = Variable
-        ATTHotSpot.Checked = Variable
-        Backup.Checked = Variable
-        BBMMusic.Checked = Variable
-        CityID.Checked = Variable
-        ChineseDictionary.Checked = Variable
-        RemoveDocsToGo.Checked = Variable
-        PDFToGo.Checked = Variable
-        SheetToGo.Checked = Variable
-        SlideshowsToGo.Checked = Variable
-        WordToGo.Checked = Variable
-        DoDCerts.Checked = Variable
-        ShrinkEventLog.Checked = Variable
-        G3eWalk.Checked = Variable
-        HelpFiles.Checked = Variable
-        ITPolicyViewer.Checked = Variable
-        LunarCalendar.Checked = Variable
-        MemoPad.Checked = Variable
-        MobileReader.Checked = Variable
-        MobileMarket.Checked = Variable
-        MusicCN.Checked = Variable
-        Movitalk.Checked = Variable
-        MyFaves.Checked = Variable
-        Stock.Checked = Variable
-        PassApps.Checked = Variable
-        PIMClient.Checked = Variable
-        SetupWiz.Checked = Variable
-        Slacker.Checked = Variable
-        SuretypeT12.Checked = Variable
-        SMime.Checked = Variable
-        MobileBackup.Checked = Variable
-        TMONameID.Checked = Variable
-        Tasks.Checked = Variable
-        TeleNav.Checked = Variable
-        TTY.Checked = Variable
-        VcastMusic.Checked = Variable
-        Vcast.Checked = Variable
-        VZWNameID.Checked = Variable
-        VZWPTT.Checked = Variable
-        VVM.Checked = Variable
-        Vodafone.Checked = Variable
-        VNR.Checked = Variable
-        VAD.Checked = Variable
-        VZNav.Checked = Variable
-        Wikitude.Checked = Variable
-        YouTube.Checked = Variable
+        RemoveAllApps.Checked = Ticked
+        AppWorld.Checked = Ticked
+        DeviceAnalyzer.Checked = Ticked
+        Maps.Checked = Ticked
+        MobileConf.Checked = Ticked
+        News.Checked = Ticked
+        Plans.Checked = Ticked
+        Podcasts.Checked = Ticked
+        BBProtect.Checked = Ticked
+        BBRadio.Checked = Ticked
+        Amazon.Checked = Ticked
+        AppCenter.Checked = Ticked
+        ATTHotSpot.Checked = Ticked
+        Backup.Checked = Ticked
+        BBMMusic.Checked = Ticked
+        CityID.Checked = Ticked
+        ChineseDictionary.Checked = Ticked
+        RemoveDocsToGo.Checked = Ticked
+        PDFToGo.Checked = Ticked
+        SheetToGo.Checked = Ticked
+        SlideshowsToGo.Checked = Ticked
+        WordToGo.Checked = Ticked
+        DoDCerts.Checked = Ticked
+        ShrinkEventLog.Checked = Ticked
+        G3eWalk.Checked = Ticked
+        HelpFiles.Checked = Ticked
+        ITPolicyViewer.Checked = Ticked
+        LunarCalendar.Checked = Ticked
+        MemoPad.Checked = Ticked
+        MobileReader.Checked = Ticked
+        MobileMarket.Checked = Ticked
+        MusicCN.Checked = Ticked
+        Movitalk.Checked = Ticked
+        MyFaves.Checked = Ticked
+        Stock.Checked = Ticked
+        PassApps.Checked = Ticked
+        PIMClient.Checked = Ticked
+        SetupWiz.Checked = Ticked
+        Slacker.Checked = Ticked
+        SuretypeT12.Checked = Ticked
+        SMime.Checked = Ticked
+        MobileBackup.Checked = Ticked
+        TMONameID.Checked = Ticked
+        Tasks.Checked = Ticked
+        TeleNav.Checked = Ticked
+        TTY.Checked = Ticked
+        VcastMusic.Checked = Ticked
+        Vcast.Checked = Ticked
+        VZWNameID.Checked = Ticked
+        VZWPTT.Checked = Ticked
+        VVM.Checked = Ticked
+        Vodafone.Checked = Ticked
+        VNR.Checked = Ticked
+        VAD.Checked = Ticked
+        VZNav.Checked = Ticked
+        Wikitude.Checked = Ticked
+        YouTube.Checked = Ticked
     End Sub
     'Select All Button
     Protected Sub SelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAll.Click
@@ -378,11 +378,11 @@ Partial Public Class Form1
         If Command = "Shrink" Then
             ' GetFiles returns a finished collection, so moving files while looping over it does
             ' not disturb the loop.
-            For Each Files As String In My.Computer.FileSystem.GetFiles(InDir + "\Java\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim _FileInfo As New IO.FileInfo(Files)
+            For Each FilePath As String In My.Computer.FileSystem.GetFiles(InDir + "\Java\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim _FileInfo As New IO.FileInfo(FilePath)
                 ' Overwrite is True, so a file of the same name already in RemovedFiles is
                 ' replaced.
-                My.Computer.FileSystem.MoveFile(Files, InDir + "\Java\RemovedFiles\" + _FileInfo.Name, True)
+                My.Computer.FileSystem.MoveFile(FilePath, InDir + "\Java\RemovedFiles\" + _FileInfo.Name, True)
             Next
             Return
         End If
@@ -391,9 +391,9 @@ Partial Public Class Form1
             ' Files from the install folder root land in the same RemovedFiles folder as the Java
             ' files, so names from both places share one holding folder and can replace each
             ' other.
-            For Each Files2 As String In My.Computer.FileSystem.GetFiles(InDir + "\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim _FileInfo2 As New IO.FileInfo(Files2)
-                My.Computer.FileSystem.MoveFile(Files2, InDir + "\Java\RemovedFiles\" + _FileInfo2.Name, True)
+            For Each FilePath As String In My.Computer.FileSystem.GetFiles(InDir + "\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim _FileInfo As New IO.FileInfo(FilePath)
+                My.Computer.FileSystem.MoveFile(FilePath, InDir + "\Java\RemovedFiles\" + _FileInfo.Name, True)
             Next
             Return
         End If
@@ -401,18 +401,18 @@ Partial Public Class Form1
             ' PutBack and PutBackALX read the same holding folder, so only SearchString decides
             ' which files return to Java here. A pattern that also matches files taken from the
             ' install folder root would move those into Java.
-            For Each Files3 As String In My.Computer.FileSystem.GetFiles(InDir + "\Java\RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim _FileInfo3 As New IO.FileInfo(Files3)
-                My.Computer.FileSystem.MoveFile(Files3, InDir + "\Java\" + _FileInfo3.Name, True)
+            For Each FilePath As String In My.Computer.FileSystem.GetFiles(InDir + "\Java\RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim _FileInfo As New IO.FileInfo(FilePath)
+                My.Computer.FileSystem.MoveFile(FilePath, InDir + "\Java\" + _FileInfo.Name, True)
             Next
             Return
         End If
         If Command = "PutBackALX" Then
-            For Each Files4 As String In My.Computer.FileSystem.GetFiles(InDir + "\Java\RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim _FileInfo4 As New IO.FileInfo(Files4)
+            For Each FilePath As String In My.Computer.FileSystem.GetFiles(InDir + "\Java\RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim _FileInfo As New IO.FileInfo(FilePath)
                 ' Returning files go to the install folder root and replace any file of the same
                 ' name there.
-                My.Computer.FileSystem.MoveFile(Files4, InDir + "\" + _FileInfo4.Name, True)
+                My.Computer.FileSystem.MoveFile(FilePath, InDir + "\" + _FileInfo.Name, True)
             Next
             Return
         End If

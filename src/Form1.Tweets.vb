@@ -3,7 +3,7 @@ Imports System.Net
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private a As NumberOnlyTextbox
+    Private OTAOSNumberBox As NumberOnlyTextbox
 
     Private Sub PullTweetWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles PullTweetWorker.DoWork
         Invoke(Sub() ToolStripStatusLabel1.Text = "Grabbing latest tweets...")
@@ -60,11 +60,11 @@ Partial Public Class Form1
     End Sub
 
     Sub PullTweets(ByVal User As String)
-        Dim request2 As WebRequest = WebRequest.Create("http://api.twitter.com/1/statuses/user_timeline/" & User & ".xml")
+        Dim request As WebRequest = WebRequest.Create("http://api.twitter.com/1/statuses/user_timeline/" & User & ".xml")
         Try
             ' An account with no timeline answers 404; it is skipped like an empty one.
-            Dim response2 As WebResponse = request2.GetResponse()
-            Using reader As StreamReader = New StreamReader(response2.GetResponseStream())
+            Dim response As WebResponse = request.GetResponse()
+            Using reader As StreamReader = New StreamReader(response.GetResponseStream())
                 ' There is no exit test here. At end of stream ReadLine returns Nothing, Contains
                 ' then throws, and the empty Catch ends the loop.
                 While 1 = 1
@@ -72,11 +72,8 @@ Partial Public Class Form1
                     ' Only lines starting with exactly two spaces then "<text>" count as posts.
                     ' For example, "  <text>Hi &amp; bye</text>" becomes "@User: Hi & bye".
                     If tweetxml.Contains("  <text>") Then
-                        Dim tweet As String = tweetxml.Replace("  <text>", "@" & User & ": ")
-                        Dim tweet1 As String = tweet.Replace("</text>", "")
-                        tweet = tweet1.Replace("&amp;", "&")
-                        Dim tweet2 As String = tweet.Replace("&quot;", Chr(34))
-                        Invoke(Sub() TweetBox.AppendText(tweet2 & vbCrLf))
+                        Dim tweet As String = tweetxml.Replace("  <text>", "@" & User & ": ").Replace("</text>", "").Replace("&amp;", "&").Replace("&quot;", Chr(34))
+                        Invoke(Sub() TweetBox.AppendText(tweet & vbCrLf))
                     End If
                 End While
             End Using

@@ -83,7 +83,7 @@ Partial Public Class Form1
     ''' Nothing until assigned, so it cannot be used before an instance has been created and stored
     ''' here.
     ''' </summary>
-    Dim NumberBox As NumberOnlyTextbox
+    Dim OTADeviceNumberBox As NumberOnlyTextbox
     Dim Results As String
 #End Region
 
