@@ -945,7 +945,7 @@ Partial Public Class Form1
         Next
 
 
-        Dim ProgresstoExecute As New System.Diagnostics.Process()
+        Dim LoaderProcess As New System.Diagnostics.Process()
         ' The password is escaped for the usual Windows command-line rules, because it sits inside
         ' a double-quoted argument. Any run of backslashes in front of a quote is doubled and the
         ' quote gets its own backslash. For example, x\"y becomes x\\\"y, which the loader reads
@@ -959,19 +959,19 @@ Partial Public Class Form1
         ' The -w switch and the password are quoted together, so a password with spaces stays one
         ' argument. CodList is added unquoted: its names are split on spaces, and the trailing
         ' space it always has does no harm. The loader is started even when CodList is empty.
-        Dim StartProgress As New System.Diagnostics.ProcessStartInfo("JavaLoader.exe", " ""-w" & QuotedPass & """ erase -f " & My.Settings.CodList)
+        Dim LoaderStartInfo As New System.Diagnostics.ProcessStartInfo("JavaLoader.exe", " ""-w" & QuotedPass & """ erase -f " & My.Settings.CodList)
         ' UseShellExecute must be False. RedirectStandardOutput throws otherwise, and
         ' CreateNoWindow is only honoured without the shell.
-        StartProgress.UseShellExecute = False
-        StartProgress.CreateNoWindow = True
-        StartProgress.RedirectStandardOutput = True
-        ProgresstoExecute.StartInfo = StartProgress
-        ProgresstoExecute.Start()
+        LoaderStartInfo.UseShellExecute = False
+        LoaderStartInfo.CreateNoWindow = True
+        LoaderStartInfo.RedirectStandardOutput = True
+        LoaderProcess.StartInfo = LoaderStartInfo
+        LoaderProcess.Start()
         ' The message below waits for the loader's answer and its exit code.
-        Dim LoaderOutput As String = ProgresstoExecute.StandardOutput.ReadToEnd()
-        ProgresstoExecute.WaitForExit()
-        Dim LoaderExitCode As Integer = ProgresstoExecute.ExitCode
-        ProgresstoExecute.Close()
+        Dim LoaderOutput As String = LoaderProcess.StandardOutput.ReadToEnd()
+        LoaderProcess.WaitForExit()
+        Dim LoaderExitCode As Integer = LoaderProcess.ExitCode
+        LoaderProcess.Close()
 
         If My.Settings.CodList = "" Then
             Invoke(Sub() ToolStripStatusLabel1.Text = "No .COD file(s) to remove... Your OS has already been shrunk!")

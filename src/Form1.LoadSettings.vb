@@ -30,348 +30,348 @@ Partial Public Class Form1
       ' If the path cannot be opened, the constructor throws and control goes straight to the
       ' Catch. Using disposes the reader whether or not reading finishes.
       Using sr As StreamReader = New StreamReader(SettingsPath)
-        Dim x As String
+        Dim line As String
         ' The loop ends as soon as ReadLine reaches the end of the file.
         Do
-          x = sr.ReadLine
-          If x Is Nothing Then Exit Do
+          line = sr.ReadLine
+          If line Is Nothing Then Exit Do
           ' A line must equal the option name exactly. Extra spaces or trailing text keep it from
           ' matching.
-          If x = "Amazon" Then
+          If line = "Amazon" Then
             Amazon.Checked = True
-          ElseIf x = "AppCenter" Then
+          ElseIf line = "AppCenter" Then
             AppCenter.Checked = True
-          ElseIf x = "ATTHotSpot" Then
+          ElseIf line = "ATTHotSpot" Then
             ATTHotSpot.Checked = True
-          ElseIf x = "Backup" Then
+          ElseIf line = "Backup" Then
             Backup.Checked = True
-          ElseIf x = "BBMMusic" Then
+          ElseIf line = "BBMMusic" Then
             BBMMusic.Checked = True
-          ElseIf x = "CityID" Then
+          ElseIf line = "CityID" Then
             CityID.Checked = True
-          ElseIf x = "ChineseDictionary" Then
+          ElseIf line = "ChineseDictionary" Then
             ChineseDictionary.Checked = True
-          ElseIf x = "DoDCerts" Then
+          ElseIf line = "DoDCerts" Then
             DoDCerts.Checked = True
-          ElseIf x = "Backgrounds" Then
+          ElseIf line = "Backgrounds" Then
             Backgrounds.Checked = True
-          ElseIf x = "Themes" Then
+          ElseIf line = "Themes" Then
             Themes.Checked = True
-          ElseIf x = "Music" Then
+          ElseIf line = "Music" Then
             Music.Checked = True
-          ElseIf x = "Videos" Then
+          ElseIf line = "Videos" Then
             Videos.Checked = True
-          ElseIf x = "RemoveDocsToGo" Then
+          ElseIf line = "RemoveDocsToGo" Then
             RemoveDocsToGo.Checked = True
-          ElseIf x = "PDFToGo" Then
+          ElseIf line = "PDFToGo" Then
             PDFToGo.Checked = True
-          ElseIf x = "SheetToGo" Then
+          ElseIf line = "SheetToGo" Then
             SheetToGo.Checked = True
-          ElseIf x = "SlideshowsToGo" Then
+          ElseIf line = "SlideshowsToGo" Then
             SlideshowsToGo.Checked = True
-          ElseIf x = "WordToGo" Then
+          ElseIf line = "WordToGo" Then
             WordToGo.Checked = True
-          ElseIf x = "EventLog" Then
+          ElseIf line = "EventLog" Then
             ' The file token "EventLog" ticks ShrinkEventLog.
             ShrinkEventLog.Checked = True
-          ElseIf x = "G3eWalk" Then
+          ElseIf line = "G3eWalk" Then
             G3eWalk.Checked = True
-          ElseIf x = "HelpFiles" Then
+          ElseIf line = "HelpFiles" Then
             HelpFiles.Checked = True
-          ElseIf x = "ITPolicyViewer" Then
+          ElseIf line = "ITPolicyViewer" Then
             ITPolicyViewer.Checked = True
-          ElseIf x = "LunarCalendar" Then
+          ElseIf line = "LunarCalendar" Then
             LunarCalendar.Checked = True
-          ElseIf x = "Movitalk" Then
+          ElseIf line = "Movitalk" Then
             Movitalk.Checked = True
-          ElseIf x = "MobileMarket" Then
+          ElseIf line = "MobileMarket" Then
             MobileMarket.Checked = True
-          ElseIf x = "MobileReader" Then
+          ElseIf line = "MobileReader" Then
             MobileReader.Checked = True
-          ElseIf x = "MusicCN" Then
+          ElseIf line = "MusicCN" Then
             MusicCN.Checked = True
-          ElseIf x = "MyFaves" Then
+          ElseIf line = "MyFaves" Then
             MyFaves.Checked = True
-          ElseIf x = "MemoPad" Then
+          ElseIf line = "MemoPad" Then
             MemoPad.Checked = True
-          ElseIf x = "PassApps" Then
+          ElseIf line = "PassApps" Then
             PassApps.Checked = True
-          ElseIf x = "PIMClient" Then
+          ElseIf line = "PIMClient" Then
             PIMClient.Checked = True
-          ElseIf x = "Ringtones" Then
+          ElseIf line = "Ringtones" Then
             Ringtones.Checked = True
-          ElseIf x = "SetupWiz" Then
+          ElseIf line = "SetupWiz" Then
             SetupWiz.Checked = True
-          ElseIf x = "Stock" Then
+          ElseIf line = "Stock" Then
             Stock.Checked = True
-          ElseIf x = "Slacker" Then
+          ElseIf line = "Slacker" Then
             Slacker.Checked = True
-          ElseIf x = "SureType12" Then
+          ElseIf line = "SureType12" Then
             SuretypeT12.Checked = True
-          ElseIf x = "SMime" Then
+          ElseIf line = "SMime" Then
             SMime.Checked = True
-          ElseIf x = "MobileBackup" Then
+          ElseIf line = "MobileBackup" Then
             MobileBackup.Checked = True
-          ElseIf x = "TMONameID" Then
+          ElseIf line = "TMONameID" Then
             TMONameID.Checked = True
-          ElseIf x = "Tasks" Then
+          ElseIf line = "Tasks" Then
             Tasks.Checked = True
-          ElseIf x = "Telenav" Then
+          ElseIf line = "Telenav" Then
             TeleNav.Checked = True
-          ElseIf x = "TTY" Then
+          ElseIf line = "TTY" Then
             TTY.Checked = True
-          ElseIf x = "VcastMusic" Then
+          ElseIf line = "VcastMusic" Then
             VcastMusic.Checked = True
-          ElseIf x = "Vcast" Then
+          ElseIf line = "Vcast" Then
             Vcast.Checked = True
-          ElseIf x = "VZWNameID" Then
+          ElseIf line = "VZWNameID" Then
             VZWNameID.Checked = True
-          ElseIf x = "VZWPTT" Then
+          ElseIf line = "VZWPTT" Then
             VZWPTT.Checked = True
-          ElseIf x = "VVM" Then
+          ElseIf line = "VVM" Then
             VVM.Checked = True
-          ElseIf x = "Vodafone" Then
+          ElseIf line = "Vodafone" Then
             Vodafone.Checked = True
-          ElseIf x = "VNR" Then
+          ElseIf line = "VNR" Then
             VNR.Checked = True
-          ElseIf x = "VAD" Then
+          ElseIf line = "VAD" Then
             VAD.Checked = True
-          ElseIf x = "VZNav" Then
+          ElseIf line = "VZNav" Then
             VZNav.Checked = True
-          ElseIf x = "Wikitude" Then
+          ElseIf line = "Wikitude" Then
             Wikitude.Checked = True
-          ElseIf x = "YouTube" Then
+          ElseIf line = "YouTube" Then
             YouTube.Checked = True
             ' bb reg
-          ElseIf x = "AppWorld" Then
+          ElseIf line = "AppWorld" Then
             AppWorld.Checked = True
-          ElseIf x = "DeviceAnalyzer" Then
+          ElseIf line = "DeviceAnalyzer" Then
             DeviceAnalyzer.Checked = True
-          ElseIf x = "Maps" Then
+          ElseIf line = "Maps" Then
             Maps.Checked = True
-          ElseIf x = "MobileConf" Then
+          ElseIf line = "MobileConf" Then
             MobileConf.Checked = True
-          ElseIf x = "News" Then
+          ElseIf line = "News" Then
             News.Checked = True
-          ElseIf x = "PodCasts" Then
+          ElseIf line = "PodCasts" Then
             Podcasts.Checked = True
-          ElseIf x = "Plans" Then
+          ElseIf line = "Plans" Then
             Plans.Checked = True
-          ElseIf x = "Protect" Then
+          ElseIf line = "Protect" Then
             BBProtect.Checked = True
-          ElseIf x = "Radio" Then
+          ElseIf line = "Radio" Then
             BBRadio.Checked = True
             ' end bb reg
-          ElseIf x = "RemoveLangs" Then
+          ElseIf line = "RemoveLangs" Then
             RemoveLangs.Checked = True
-          ElseIf x = "Afrikaans" Then
+          ElseIf line = "Afrikaans" Then
             Afrikaans.Checked = True
-          ElseIf x = "Arabic" Then
+          ElseIf line = "Arabic" Then
             Arabic.Checked = True
-          ElseIf x = "Basque" Then
+          ElseIf line = "Basque" Then
             Basque.Checked = True
-          ElseIf x = "Catalan" Then
+          ElseIf line = "Catalan" Then
             Catalan.Checked = True
-          ElseIf x = "Chinese" Then
+          ElseIf line = "Chinese" Then
             Chinese.Checked = True
-          ElseIf x = "Croatian" Then
+          ElseIf line = "Croatian" Then
             Croatian.Checked = True
-          ElseIf x = "Czech" Then
+          ElseIf line = "Czech" Then
             Czech.Checked = True
-          ElseIf x = "Danish" Then
+          ElseIf line = "Danish" Then
             Danish.Checked = True
-          ElseIf x = "Dutch" Then
+          ElseIf line = "Dutch" Then
             Dutch.Checked = True
-          ElseIf x = "French" Then
+          ElseIf line = "French" Then
             French.Checked = True
-          ElseIf x = "Galician" Then
+          ElseIf line = "Galician" Then
             Galician.Checked = True
-          ElseIf x = "German" Then
+          ElseIf line = "German" Then
             German.Checked = True
-          ElseIf x = "Greek" Then
+          ElseIf line = "Greek" Then
             Greek.Checked = True
-          ElseIf x = "Hebrew" Then
+          ElseIf line = "Hebrew" Then
             Hebrew.Checked = True
-          ElseIf x = "Hindi" Then
+          ElseIf line = "Hindi" Then
             Hindi.Checked = True
-          ElseIf x = "Hungarian" Then
+          ElseIf line = "Hungarian" Then
             Hungarian.Checked = True
-          ElseIf x = "Indonesian" Then
+          ElseIf line = "Indonesian" Then
             Indonesian.Checked = True
-          ElseIf x = "Italian" Then
+          ElseIf line = "Italian" Then
             Italian.Checked = True
-          ElseIf x = "Japanese" Then
+          ElseIf line = "Japanese" Then
             Japanese.Checked = True
-          ElseIf x = "Korean" Then
+          ElseIf line = "Korean" Then
             Korean.Checked = True
-          ElseIf x = "Norwegian" Then
+          ElseIf line = "Norwegian" Then
             Norwegian.Checked = True
-          ElseIf x = "Polish" Then
+          ElseIf line = "Polish" Then
             Polish.Checked = True
-          ElseIf x = "Portuguese" Then
+          ElseIf line = "Portuguese" Then
             Portuguese.Checked = True
-          ElseIf x = "Romanian" Then
+          ElseIf line = "Romanian" Then
             Romanian.Checked = True
-          ElseIf x = "Russian" Then
+          ElseIf line = "Russian" Then
             Russian.Checked = True
-          ElseIf x = "Spanish" Then
+          ElseIf line = "Spanish" Then
             Spanish.Checked = True
-          ElseIf x = "Swedish" Then
+          ElseIf line = "Swedish" Then
             Swedish.Checked = True
-          ElseIf x = "Thai" Then
+          ElseIf line = "Thai" Then
             Thai.Checked = True
-          ElseIf x = "Turkish" Then
+          ElseIf line = "Turkish" Then
             Turkish.Checked = True
-          ElseIf x = "UKEnglish" Then
+          ElseIf line = "UKEnglish" Then
             UKEnglish.Checked = True
-          ElseIf x = "Vietnamese" Then
+          ElseIf line = "Vietnamese" Then
             Vietnamese.Checked = True
-          ElseIf x = "Financial" Then
+          ElseIf line = "Financial" Then
             Financial.Checked = True
-          ElseIf x = "Legal" Then
+          ElseIf line = "Legal" Then
             Legal.Checked = True
-          ElseIf x = "Medical" Then
+          ElseIf line = "Medical" Then
             Medical.Checked = True
-          ElseIf x = "AIM" Then
+          ElseIf line = "AIM" Then
             AIM.Checked = True
-          ElseIf x = "BBM" Then
+          ElseIf line = "BBM" Then
             BBM.Checked = True
-          ElseIf x = "Facebook" Then
+          ElseIf line = "Facebook" Then
             Facebook.Checked = True
-          ElseIf x = "Feeds" Then
+          ElseIf line = "Feeds" Then
             Feeds.Checked = True
-          ElseIf x = "Fetion" Then
+          ElseIf line = "Fetion" Then
             Fetion.Checked = True
-          ElseIf x = "Flickr" Then
+          ElseIf line = "Flickr" Then
             Flickr.Checked = True
-          ElseIf x = "Gmail" Then
+          ElseIf line = "Gmail" Then
             Gmail.Checked = True
-          ElseIf x = "Google" Then
+          ElseIf line = "Google" Then
             Google.Checked = True
-          ElseIf x = "ICQ" Then
+          ElseIf line = "ICQ" Then
             ICQ.Checked = True
-          ElseIf x = "MSN" Then
+          ElseIf line = "MSN" Then
             MSN.Checked = True
-          ElseIf x = "MySpace" Then
+          ElseIf line = "MySpace" Then
             MySpace.Checked = True
-          ElseIf x = "Twitter" Then
+          ElseIf line = "Twitter" Then
             Twitter.Checked = True
-          ElseIf x = "Yahoo" Then
+          ElseIf line = "Yahoo" Then
             Yahoo.Checked = True
-          ElseIf x = "Arial" Then
+          ElseIf line = "Arial" Then
             Arial.Checked = True
-          ElseIf x = "ArabicFont" Then
+          ElseIf line = "ArabicFont" Then
             ArabicFont.Checked = True
-          ElseIf x = "Courier" Then
+          ElseIf line = "Courier" Then
             Courier.Checked = True
-          ElseIf x = "Emoji" Then
+          ElseIf line = "Emoji" Then
             Emoji.Checked = True
-          ElseIf x = "European" Then
+          ElseIf line = "European" Then
             European.Checked = True
-          ElseIf x = "Georgia" Then
+          ElseIf line = "Georgia" Then
             Georgia.Checked = True
-          ElseIf x = "GlobalFont" Then
+          ElseIf line = "GlobalFont" Then
             GlobalFont.Checked = True
-          ElseIf x = "Indic" Then
+          ElseIf line = "Indic" Then
             Indic.Checked = True
-          ElseIf x = "Japanese Fonts" Then
+          ElseIf line = "Japanese Fonts" Then
             JapaneseFont.Checked = True
-          ElseIf x = "Latin" Then
+          ElseIf line = "Latin" Then
             Latin.Checked = True
-          ElseIf x = "Misc" Then
+          ElseIf line = "Misc" Then
             Misc.Checked = True
-          ElseIf x = "Monotype" Then
+          ElseIf line = "Monotype" Then
             Monotype.Checked = True
-          ElseIf x = "Tahoma" Then
+          ElseIf line = "Tahoma" Then
             Tahoma.Checked = True
-          ElseIf x = "ThaiFont" Then
+          ElseIf line = "ThaiFont" Then
             ThaiFont.Checked = True
-          ElseIf x = "Times" Then
+          ElseIf line = "Times" Then
             Times.Checked = True
-          ElseIf x = "Trebuchet" Then
+          ElseIf line = "Trebuchet" Then
             Trebuchet.Checked = True
-          ElseIf x = "Verdana" Then
+          ElseIf line = "Verdana" Then
             Verdana.Checked = True
-          ElseIf x = "BlockBreaker" Then
+          ElseIf line = "BlockBreaker" Then
             BlockBreaker.Checked = True
-          ElseIf x = "Bejeweled" Then
+          ElseIf line = "Bejeweled" Then
             Bejeweled.Checked = True
-          ElseIf x = "Brickbreaker" Then
+          ElseIf line = "Brickbreaker" Then
             Brickbreaker.Checked = True
-          ElseIf x = "Klondike" Then
+          ElseIf line = "Klondike" Then
             Klondike.Checked = True
-          ElseIf x = "Monopoly" Then
+          ElseIf line = "Monopoly" Then
             ' The file token "Monopoly" ticks the Monoply control.
             Monoply.Checked = True
-          ElseIf x = "Peggle" Then
+          ElseIf line = "Peggle" Then
             Peggle.Checked = True
-          ElseIf x = "Sudoku" Then
+          ElseIf line = "Sudoku" Then
             Sudoku.Checked = True
-          ElseIf x = "Tetris" Then
+          ElseIf line = "Tetris" Then
             Tetris.Checked = True
-          ElseIf x = "Texas" Then
+          ElseIf line = "Texas" Then
             Texas.Checked = True
-          ElseIf x = "TheSims" Then
+          ElseIf line = "TheSims" Then
             TheSims.Checked = True
-          ElseIf x = "WordMole" Then
+          ElseIf line = "WordMole" Then
             WordMole.Checked = True
             ' get settings
-          ElseIf x.Contains("CAJ_SaveFolder") = True Then
-            SaveTo.Text = x.Replace("CAJ_SaveFolder=", "")
-          ElseIf x = "CAJ_MoveFiles=1" Then
+          ElseIf line.Contains("CAJ_SaveFolder") = True Then
+            SaveTo.Text = line.Replace("CAJ_SaveFolder=", "")
+          ElseIf line = "CAJ_MoveFiles=1" Then
             MoveToDir.Checked = True
-          ElseIf x = "CAJ_Upload=1" Then
+          ElseIf line = "CAJ_Upload=1" Then
             UploadIt.Checked = True
-          ElseIf x = "CAJ_TweetIt=1" Then
+          ElseIf line = "CAJ_TweetIt=1" Then
             TweetOTA.Checked = True
-          ElseIf x = "CAJ_ZipIt=1" Then
+          ElseIf line = "CAJ_ZipIt=1" Then
             ZipIt.Checked = True
-          ElseIf x.Contains("OTA_SaveFolder") = True Then
-            OTASave.Text = x.Replace("OTA_SaveFolder=", "")
-          ElseIf x = "OTA_ConvertToALX=1" Then
+          ElseIf line.Contains("OTA_SaveFolder") = True Then
+            OTASave.Text = line.Replace("OTA_SaveFolder=", "")
+          ElseIf line = "OTA_ConvertToALX=1" Then
             Convert2Alx.Checked = True
-          ElseIf x = "OfflineMode=1" Then
+          ElseIf line = "OfflineMode=1" Then
             OfflineMode.Checked = True
-          ElseIf x = "AlwaysOnTop=1" Then
+          ElseIf line = "AlwaysOnTop=1" Then
             AlwaysOnTopToolStripMenuItem.Checked = True
-          ElseIf x = "AutoTweetShrink=1" Then
+          ElseIf line = "AutoTweetShrink=1" Then
             AutoTweetToolStripMenuItem1.Checked = True
-          ElseIf x = "LaunchLoader=1" Then
+          ElseIf line = "LaunchLoader=1" Then
             LaunchLoaderAfterShrinkToolStripMenuItem.Checked = True
-          ElseIf x = "SaveOnShrink=1" Then
+          ElseIf line = "SaveOnShrink=1" Then
             SaveSettingsOnShrinkToolStripMenuItem.Checked = True
-          ElseIf x = "ShowAdvanced=1" Then
+          ElseIf line = "ShowAdvanced=1" Then
             ShowAdvancedShrinkOptionsToolStripMenuItem.Checked = True
-          ElseIf x.Contains("ShortenService=") = True Then
-            Shortener.SelectedItem = x.Replace("ShortenService=", "")
-          ElseIf x = "CopyURLToClipboard=1" Then
+          ElseIf line.Contains("ShortenService=") = True Then
+            Shortener.SelectedItem = line.Replace("ShortenService=", "")
+          ElseIf line = "CopyURLToClipboard=1" Then
             Autocopy.Checked = True
-          ElseIf x = "TweetURL=1" Then
+          ElseIf line = "TweetURL=1" Then
             AutoTweetLink.Checked = True
-          ElseIf x = "Skin=Default" Then
+          ElseIf line = "Skin=Default" Then
             DefaultToolStripMenuItem.Checked = True
-          ElseIf x = "Skin=Black/Pink" Then
+          ElseIf line = "Skin=Black/Pink" Then
             BlackPinkToolStripMenuItem.Checked = True
-          ElseIf x = "Skin=Black/Gray" Then
+          ElseIf line = "Skin=Black/Gray" Then
             ' The file value "Black/Gray" ticks BlackWhiteToolStripMenuItem.
             BlackWhiteToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=Shrink" Then
+          ElseIf line = "StartTab=Shrink" Then
             ShrinkAOSToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=CAJ" Then
+          ElseIf line = "StartTab=CAJ" Then
             CreateAJADToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=OTA" Then
+          ElseIf line = "StartTab=OTA" Then
             OTADownloaderToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=BAH" Then
+          ElseIf line = "StartTab=BAH" Then
             BuildAHybridToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=IAH" Then
+          ElseIf line = "StartTab=IAH" Then
             InstallAHybridToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=Tools" Then
+          ElseIf line = "StartTab=Tools" Then
             PhoneToolsToolStripMenuItem.Checked = True
-          ElseIf x = "StartTab=Other" Then
+          ElseIf line = "StartTab=Other" Then
             OtherToolStripMenuItem.Checked = True
           End If
 
-        Loop Until x Is Nothing
+        Loop Until line Is Nothing
         sr.Close()
       End Using
       ' The status label and message change only when the whole file was read without an

@@ -96,7 +96,6 @@ Partial Public Class Form1
 
 #Region "Install Bar"
     Private Sub InstallBar()
-        Dim BARFileName As String = ""
         PlayBookInfo = "java -Xmx512M -jar lib\BarDeploy.jar -installApp -device " & Chr(34) & PlayBookIP.Text & Chr(34) & " -password " & Chr(34) & PlayBookPassword.Text & Chr(34)
         If LaunchBarAfterInstall.Checked = True Then
             PlayBookInfo = "java -Xmx512M -jar lib\BarDeploy.jar -installApp -launchApp -device " & Chr(34) & PlayBookIP.Text & Chr(34) & " -password " & Chr(34) & PlayBookPassword.Text & Chr(34)

@@ -29,20 +29,20 @@ Partial Public Class Form1
         ' Output is read on the UI thread, so the form does not respond until the tool's output
         ' ends.
         Dim info As System.IO.StreamReader = app.StandardOutput()
-        Dim lan As String
+        Dim outputLine As String
         Dim line As String
         line = ""
         ' The body runs at least once. If the tool writes nothing, ReadLine returns Nothing and
         ' Split throws, so the status shows the connect failure.
         Do
 
-            lan = info.ReadLine()
+            outputLine = info.ReadLine()
             ' The Try is inside the loop, so one bad line does not stop the read. The status text
             ' reflects the last line processed.
             Try
                 ' Each output line holds comma-separated key::value fields, and each field is
                 ' matched on its own.
-                For Each line In lan.Split(","c)
+                For Each line In outputLine.Split(","c)
                     '-----print nice---
                     If line.Contains("name") Then
                         line = line.Replace("name::", "Name: ")
@@ -265,7 +265,7 @@ Partial Public Class Form1
     ''' This handles Click, which fires after the box toggles, so Checked already holds the new
     ''' state.
     ''' </summary>
-    Private Sub DisplayEventLog_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayEventLog.Click
+    Private Sub DisplayEventLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayEventLog.Click
         If DisplayEventLog.Checked = True Then
             EventLogs.Show()
         ElseIf DisplayEventLog.Checked = False Then

@@ -22,14 +22,13 @@ Partial Public Class Form1
         End If
         ' InstallDir is joined with a leading backslash. For example, C:\Tool gives
         ' C:\Tool\Java\RemovedFiles\.
-        Dim drive As String
-        drive = My.Settings.InstallDir
+        Dim InstallDir As String = My.Settings.InstallDir
         'Here, it checks if the folder \Java\RemovedFiles\ exists, and if not, creates the folder
-        If My.Computer.FileSystem.DirectoryExists(drive & "\Java\RemovedFiles\") Then
+        If My.Computer.FileSystem.DirectoryExists(InstallDir & "\Java\RemovedFiles\") Then
         Else
             ' CreateDirectory also builds any missing parent folders, so RemovedFiles exists
             ' before the first MovingFiles call below.
-            My.Computer.FileSystem.CreateDirectory(drive & "\Java\RemovedFiles\")
+            My.Computer.FileSystem.CreateDirectory(InstallDir & "\Java\RemovedFiles\")
         End If
         'It gets the foldersize of the OS to display in the stats box
         GetFolderSize(OSFolder.Text + "/Java/", False)
