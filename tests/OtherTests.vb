@@ -12,9 +12,7 @@ Public Class OtherTests
             Main.Crackberry.Checked = True
             Main.oblevio.Checked = True
             Main.OtherUser.Text = "@someone"
-            Dim OffThread As New List(Of String)
-            AddHandler Main.TweetBox.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("TweetBox")
-            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
+            Dim OffThread As List(Of String) = OffThreadWrites(Main, Main.TweetBox)
             Completes(Main.PullTweetWorker, AddressOf Main.ShowTweets.PerformClick)
             Assert.Empty(OffThread)
             Assert.Equal({"@BBTweaks: Hello & welcome", "@oblevio: Hybrid out", "@someone: First", "@someone: Say ""hi""", ""}, Main.TweetBox.Lines)

@@ -142,9 +142,7 @@ Public Class PlayBookTests
         Serve("bars.example/apps/remote.bar", "remote package")
         Using Main As IxveRen.Form1 = OnTab()
             Main.RemoteBarLink.Text = "http://bars.example/apps/remote.bar"
-            Dim OffThread As New List(Of String)
-            AddHandler Main.RemoteBarStatus.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.RemoteBarStatus.Text)
-            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
+            Dim OffThread As List(Of String) = OffThreadWrites(Main, Main.RemoteBarStatus)
             Main.InstallToPB.PerformClick()
             Said("Selected .BAR(s) have been installed")
             Assert.Empty(OffThread)

@@ -40,10 +40,7 @@ Public Class ShrinkTests
             Main.Maps.Checked = True
             Main.Chinese.Checked = True
             ' The worker hands the shrink info, the OS folder and the status line to the window's thread.
-            Dim OffThread As New List(Of String)
-            AddHandler Main.JavaSize.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("JavaSize")
-            AddHandler Main.OSFolder.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add("OSFolder")
-            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
+            Dim OffThread As List(Of String) = OffThreadWrites(Main, Main.JavaSize, Main.OSFolder)
             ShrinkAndWait(Main)
             Assert.Empty(OffThread)
             Assert.Equal({"keep.cod", "net_rim_bb_camera.cod", "net_rim_tid_dynamic_transcoding_data_CP1255.cod"}, Directory.GetFiles(Path.Combine(OS, "Java")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
@@ -112,8 +109,7 @@ Public Class ShrinkTests
         File.WriteAllText(Path.Combine(W.Phone, "modules/other.cod"), "other")
         Using Main As IxveRen.Form1 = OpenOnOS(StartForm()), Answers As New Dialogs(DialogResult.Yes)
             Main.OTTCamera.Checked = True
-            Dim OffThread As New List(Of String)
-            AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then OffThread.Add(Main.ToolStripStatusLabel1.Text)
+            Dim OffThread As List(Of String) = OffThreadWrites(Main)
             Main.LiveShrink.PerformClick()
             WaitFor(Function() Not Main.LiveShrinkWorker.IsBusy AndAlso Not File.Exists(Path.Combine(W.Phone, "modules/net_rim_bb_camera.cod")))
             Assert.True(File.Exists(Path.Combine(W.Phone, "modules/other.cod")))

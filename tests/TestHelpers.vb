@@ -103,6 +103,19 @@ Friend Module Helpers
     Function Drop(ByVal Files As String()) As DragEventArgs
         Return New DragEventArgs(New DataObject(DataFormats.FileDrop, Files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
     End Function
+
+    ''' <summary>
+    ''' Collects what is written to Main's status line (its text) and to the Watched controls (their
+    ''' names) from another thread than the window's. Empty means every write went through Invoke.
+    ''' </summary>
+    Function OffThreadWrites(ByVal Main As IxveRen.Form1, ParamArray Watched As Control()) As List(Of String)
+        Dim Writes As New List(Of String)
+        AddHandler Main.ToolStripStatusLabel1.TextChanged, Sub() If Main.InvokeRequired Then Writes.Add(Main.ToolStripStatusLabel1.Text)
+        For Each Box As Control In Watched
+            AddHandler Box.TextChanged, Sub() If Main.InvokeRequired Then Writes.Add(Box.Name)
+        Next
+        Return Writes
+    End Function
 End Module
 
 ''' <summary>
